@@ -1,0 +1,2 @@
+Partial Class DatabaseDataSet6
+End Class

@@ -1,0 +1,2 @@
+Partial Class DatabaseDataSet7
+End Class

@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RibbonPanel3 As System.Windows.Forms.RibbonPanel
+    Friend WithEvents RibbonButton10 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton11 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton12 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton13 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonPanel5 As System.Windows.Forms.RibbonPanel
+    Friend WithEvents RibbonButton14 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton15 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton16 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton17 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonPanel6 As System.Windows.Forms.RibbonPanel
+    Friend WithEvents RibbonButton18 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton19 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton20 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton21 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonPanel7 As System.Windows.Forms.RibbonPanel
+    Friend WithEvents RibbonButton22 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton23 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton24 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton25 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonTab8 As System.Windows.Forms.RibbonTab
+    Friend WithEvents RibbonButton9 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton8 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton7 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton6 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonPanel2 As System.Windows.Forms.RibbonPanel
+    Friend WithEvents RibbonButton26 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton27 As System.Windows.Forms.RibbonButton
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents RibbonTab11 As System.Windows.Forms.RibbonTab
+    Friend WithEvents RibbonButton29 As System.Windows.Forms.RibbonButton
+    Friend WithEvents DataGridView7 As System.Windows.Forms.DataGridView
+    Friend WithEvents RibbonPanel4 As System.Windows.Forms.RibbonPanel
+    Friend WithEvents RibbonButton28 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton30 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton31 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton32 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonPanel8 As System.Windows.Forms.RibbonPanel
+    Friend WithEvents RibbonButton33 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton34 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton35 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton36 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonPanel9 As System.Windows.Forms.RibbonPanel
+    Friend WithEvents RibbonButton37 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton38 As System.Windows.Forms.RibbonButton
+    Public WithEvents TextBox85 As System.Windows.Forms.TextBox
+    Friend WithEvents RibbonButton39 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton40 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton41 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton42 As System.Windows.Forms.RibbonButton
+    Friend WithEvents RibbonButton43 As System.Windows.Forms.RibbonButton
+End Class
