@@ -79,4 +79,50 @@ Partial Class Form1
     Friend WithEvents Label110 As System.Windows.Forms.Label
     Friend WithEvents Label111 As System.Windows.Forms.Label
 
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        '[frame: new]
+        '[/frame: new]
+        '
+        '[records: new]
+        '[/records: new]
+        '
+        '[frame: suspend]
+        '[/frame: suspend]
+        '
+        '[records: suspend]
+        '[/records: suspend]
+        '
+        '[frame: properties]
+        '[/frame: properties]
+        '
+        '[records: properties]
+        '[/records: properties]
+        '
+        '[frame: resume]
+        '[/frame: resume]
+        '
+        '[records: resume]
+        '[/records: resume]
+        '
+        '[frame: form]
+        '[/frame: form]
+    End Sub
+
 End Class
