@@ -100,26 +100,38 @@ Partial Class Form1
         '[frame: new]
         '[/frame: new]
         '
-        '[records: new]
-        '[/records: new]
+        '[customers, invoices: new]
+        '[/customers, invoices: new]
+        '
+        '[inventory, employees, expenses: new]
+        '[/inventory, employees, expenses: new]
         '
         '[frame: suspend]
         '[/frame: suspend]
         '
-        '[records: suspend]
-        '[/records: suspend]
+        '[customers, invoices: suspend]
+        '[/customers, invoices: suspend]
+        '
+        '[inventory, employees, expenses: suspend]
+        '[/inventory, employees, expenses: suspend]
         '
         '[frame: properties]
         '[/frame: properties]
         '
-        '[records: properties]
-        '[/records: properties]
+        '[customers, invoices: properties]
+        '[/customers, invoices: properties]
+        '
+        '[inventory, employees, expenses: properties]
+        '[/inventory, employees, expenses: properties]
         '
         '[frame: resume]
         '[/frame: resume]
         '
-        '[records: resume]
-        '[/records: resume]
+        '[customers, invoices: resume]
+        '[/customers, invoices: resume]
+        '
+        '[inventory, employees, expenses: resume]
+        '[/inventory, employees, expenses: resume]
         '
         '[frame: form]
         '[/frame: form]
