@@ -104,6 +104,232 @@ Partial Class Form1
         '[/customers, invoices: new]
         '
         '[inventory, employees, expenses: new]
+        Me.GroupBox14 = New System.Windows.Forms.GroupBox()
+        Me.TextBox107 = New System.Windows.Forms.TextBox()
+        Me.Label126 = New System.Windows.Forms.Label()
+        Me.TextBox106 = New System.Windows.Forms.TextBox()
+        Me.Label125 = New System.Windows.Forms.Label()
+        Me.TextBox9 = New System.Windows.Forms.TextBox()
+        Me.Label15 = New System.Windows.Forms.Label()
+        Me.TextBox8 = New System.Windows.Forms.TextBox()
+        Me.Label14 = New System.Windows.Forms.Label()
+        Me.TextBox7 = New System.Windows.Forms.TextBox()
+        Me.Label13 = New System.Windows.Forms.Label()
+        Me.TextBox21 = New System.Windows.Forms.TextBox()
+        Me.Label31 = New System.Windows.Forms.Label()
+        Me.GroupBox13 = New System.Windows.Forms.GroupBox()
+        Me.TextBox103 = New System.Windows.Forms.TextBox()
+        Me.Label122 = New System.Windows.Forms.Label()
+        Me.ComboBox2 = New System.Windows.Forms.ComboBox()
+        Me.Label121 = New System.Windows.Forms.Label()
+        Me.TextBox102 = New System.Windows.Forms.TextBox()
+        Me.Label120 = New System.Windows.Forms.Label()
+        Me.TextBox101 = New System.Windows.Forms.TextBox()
+        Me.Label119 = New System.Windows.Forms.Label()
+        Me.TextBox22 = New System.Windows.Forms.TextBox()
+        Me.Label33 = New System.Windows.Forms.Label()
+        Me.TextBox23 = New System.Windows.Forms.TextBox()
+        Me.TextBox24 = New System.Windows.Forms.TextBox()
+        Me.Label35 = New System.Windows.Forms.Label()
+        Me.Label36 = New System.Windows.Forms.Label()
+        Me.Label37 = New System.Windows.Forms.Label()
+        Me.TextBox25 = New System.Windows.Forms.TextBox()
+        Me.GroupBox12 = New System.Windows.Forms.GroupBox()
+        Me.DateTimePicker3 = New System.Windows.Forms.DateTimePicker()
+        Me.Label75 = New System.Windows.Forms.Label()
+        Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker()
+        Me.Label29 = New System.Windows.Forms.Label()
+        Me.GroupBox11 = New System.Windows.Forms.GroupBox()
+        Me.TextBox105 = New System.Windows.Forms.TextBox()
+        Me.Label124 = New System.Windows.Forms.Label()
+        Me.TextBox104 = New System.Windows.Forms.TextBox()
+        Me.Label123 = New System.Windows.Forms.Label()
+        Me.TextBox18 = New System.Windows.Forms.TextBox()
+        Me.Label118 = New System.Windows.Forms.Label()
+        Me.TextBox81 = New System.Windows.Forms.TextBox()
+        Me.Button24 = New System.Windows.Forms.Button()
+        Me.Label27 = New System.Windows.Forms.Label()
+        Me.PictureBox3 = New System.Windows.Forms.PictureBox()
+        Me.Button63 = New System.Windows.Forms.Button()
+        Me.Label28 = New System.Windows.Forms.Label()
+        Me.TextBox19 = New System.Windows.Forms.TextBox()
+        Me.Button25 = New System.Windows.Forms.Button()
+        Me.Button55 = New System.Windows.Forms.Button()
+        Me.Button40 = New System.Windows.Forms.Button()
+        Me.Button41 = New System.Windows.Forms.Button()
+        Me.Button54 = New System.Windows.Forms.Button()
+        Me.DataGridView3 = New System.Windows.Forms.DataGridView()
+        Me.BindingNavigator3 = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.ToolStripButton15 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton16 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton17 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton25 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton26 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton27 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton28 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripLabel2 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripTextBox2 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripSeparator8 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator9 = New System.Windows.Forms.ToolStripSeparator()
+        Me.DataGridView7 = New System.Windows.Forms.DataGridView()
+        Me.ItemidDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.NameinventoryDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.InternaldescriptionDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CodeDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ManufacturerDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CategoryDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.PurchaseunitpriceDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.MarginDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SellingpriceDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.ProfitmarginDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TaxDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CurrencyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.QuantityDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.DatemodifiedDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SellingPriceDataGridViewTextBoxColumn1 = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SearchtheinventoryDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.EndofwarrantyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.CountryoforiginDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.WarehouseDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.SubmitedbyDataGridViewTextBoxColumn = New System.Windows.Forms.DataGridViewTextBoxColumn()
+        Me.TextBox84 = New System.Windows.Forms.TextBox()
+        Me.Label61 = New System.Windows.Forms.Label()
+        Me.Label95 = New System.Windows.Forms.Label()
+        Me.TextBox78 = New System.Windows.Forms.TextBox()
+        Me.ComboBox8 = New System.Windows.Forms.ComboBox()
+        Me.Label93 = New System.Windows.Forms.Label()
+        Me.TextBox75 = New System.Windows.Forms.TextBox()
+        Me.TextBox76 = New System.Windows.Forms.TextBox()
+        Me.Label92 = New System.Windows.Forms.Label()
+        Me.Label91 = New System.Windows.Forms.Label()
+        Me.Label90 = New System.Windows.Forms.Label()
+        Me.TextBox74 = New System.Windows.Forms.TextBox()
+        Me.Label89 = New System.Windows.Forms.Label()
+        Me.TextBox73 = New System.Windows.Forms.TextBox()
+        Me.Label86 = New System.Windows.Forms.Label()
+        Me.TextBox71 = New System.Windows.Forms.TextBox()
+        Me.ComboBox7 = New System.Windows.Forms.ComboBox()
+        Me.Label94 = New System.Windows.Forms.Label()
+        Me.TextBox77 = New System.Windows.Forms.TextBox()
+        Me.ComboBox6 = New System.Windows.Forms.ComboBox()
+        Me.Label87 = New System.Windows.Forms.Label()
+        Me.TextBox72 = New System.Windows.Forms.TextBox()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.Label107 = New System.Windows.Forms.Label()
+        Me.Label102 = New System.Windows.Forms.Label()
+        Me.TextBox82 = New System.Windows.Forms.TextBox()
+        Me.Label101 = New System.Windows.Forms.Label()
+        Me.ComboBox5 = New System.Windows.Forms.ComboBox()
+        Me.Label106 = New System.Windows.Forms.Label()
+        Me.ComboBox4 = New System.Windows.Forms.ComboBox()
+        Me.DateTimePicker12 = New System.Windows.Forms.DateTimePicker()
+        Me.Label104 = New System.Windows.Forms.Label()
+        Me.Label105 = New System.Windows.Forms.Label()
+        Me.DateTimePicker11 = New System.Windows.Forms.DateTimePicker()
+        Me.TextBox108 = New System.Windows.Forms.TextBox()
+        Me.Label128 = New System.Windows.Forms.Label()
+        Me.Label129 = New System.Windows.Forms.Label()
+        Me.TextBox109 = New System.Windows.Forms.TextBox()
+        Me.Label130 = New System.Windows.Forms.Label()
+        Me.TextBox110 = New System.Windows.Forms.TextBox()
+        Me.Label99 = New System.Windows.Forms.Label()
+        Me.TextBox83 = New System.Windows.Forms.TextBox()
+        Me.Label100 = New System.Windows.Forms.Label()
+        Me.Label103 = New System.Windows.Forms.Label()
+        Me.TextBox86 = New System.Windows.Forms.TextBox()
+        Me.TextBox90 = New System.Windows.Forms.TextBox()
+        Me.Label108 = New System.Windows.Forms.Label()
+        Me.TextBox91 = New System.Windows.Forms.TextBox()
+        Me.TextBox92 = New System.Windows.Forms.TextBox()
+        Me.Label110 = New System.Windows.Forms.Label()
+        Me.Label111 = New System.Windows.Forms.Label()
+        Me.Label112 = New System.Windows.Forms.Label()
+        Me.TextBox93 = New System.Windows.Forms.TextBox()
+        Me.PictureBox4 = New System.Windows.Forms.PictureBox()
+        Me.Button65 = New System.Windows.Forms.Button()
+        Me.Label62 = New System.Windows.Forms.Label()
+        Me.TextBox45 = New System.Windows.Forms.TextBox()
+        Me.Button64 = New System.Windows.Forms.Button()
+        Me.Button57 = New System.Windows.Forms.Button()
+        Me.Button42 = New System.Windows.Forms.Button()
+        Me.Button43 = New System.Windows.Forms.Button()
+        Me.Button56 = New System.Windows.Forms.Button()
+        Me.DataGridView4 = New System.Windows.Forms.DataGridView()
+        Me.BindingNavigator5 = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.ToolStripButton43 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton44 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton45 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton53 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton54 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton55 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton56 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripLabel4 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripTextBox4 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripSeparator16 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator17 = New System.Windows.Forms.ToolStripSeparator()
+        Me.GroupBox17 = New System.Windows.Forms.GroupBox()
+        Me.TextBox40 = New System.Windows.Forms.TextBox()
+        Me.Label56 = New System.Windows.Forms.Label()
+        Me.TextBox36 = New System.Windows.Forms.TextBox()
+        Me.TextBox1 = New System.Windows.Forms.TextBox()
+        Me.Label40 = New System.Windows.Forms.Label()
+        Me.Label41 = New System.Windows.Forms.Label()
+        Me.TextBox27 = New System.Windows.Forms.TextBox()
+        Me.Label42 = New System.Windows.Forms.Label()
+        Me.TextBox28 = New System.Windows.Forms.TextBox()
+        Me.Label44 = New System.Windows.Forms.Label()
+        Me.GroupBox16 = New System.Windows.Forms.GroupBox()
+        Me.Label51 = New System.Windows.Forms.Label()
+        Me.TextBox35 = New System.Windows.Forms.TextBox()
+        Me.Label50 = New System.Windows.Forms.Label()
+        Me.Label52 = New System.Windows.Forms.Label()
+        Me.TextBox37 = New System.Windows.Forms.TextBox()
+        Me.DateTimePicker5 = New System.Windows.Forms.DateTimePicker()
+        Me.Label39 = New System.Windows.Forms.Label()
+        Me.DateTimePicker4 = New System.Windows.Forms.DateTimePicker()
+        Me.Label43 = New System.Windows.Forms.Label()
+        Me.TextBox30 = New System.Windows.Forms.TextBox()
+        Me.TextBox31 = New System.Windows.Forms.TextBox()
+        Me.Label45 = New System.Windows.Forms.Label()
+        Me.GroupBox15 = New System.Windows.Forms.GroupBox()
+        Me.Label46 = New System.Windows.Forms.Label()
+        Me.TextBox29 = New System.Windows.Forms.TextBox()
+        Me.Label57 = New System.Windows.Forms.Label()
+        Me.TextBox43 = New System.Windows.Forms.TextBox()
+        Me.TextBox32 = New System.Windows.Forms.TextBox()
+        Me.TextBox33 = New System.Windows.Forms.TextBox()
+        Me.Label47 = New System.Windows.Forms.Label()
+        Me.Label48 = New System.Windows.Forms.Label()
+        Me.Label49 = New System.Windows.Forms.Label()
+        Me.TextBox34 = New System.Windows.Forms.TextBox()
+        Me.ComboBox9 = New System.Windows.Forms.ComboBox()
+        Me.Label55 = New System.Windows.Forms.Label()
+        Me.Label53 = New System.Windows.Forms.Label()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.TextBox39 = New System.Windows.Forms.TextBox()
+        Me.Label54 = New System.Windows.Forms.Label()
+        Me.PictureBox6 = New System.Windows.Forms.PictureBox()
+        Me.Button66 = New System.Windows.Forms.Button()
+        Me.Label63 = New System.Windows.Forms.Label()
+        Me.TextBox46 = New System.Windows.Forms.TextBox()
+        Me.Button30 = New System.Windows.Forms.Button()
+        Me.Button27 = New System.Windows.Forms.Button()
+        Me.Button44 = New System.Windows.Forms.Button()
+        Me.Button45 = New System.Windows.Forms.Button()
+        Me.Button48 = New System.Windows.Forms.Button()
+        Me.DataGridView5 = New System.Windows.Forms.DataGridView()
+        Me.BindingNavigator4 = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.ToolStripButton29 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton30 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton31 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton39 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton40 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton41 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton42 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripLabel3 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripTextBox3 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator()
         '[/inventory, employees, expenses: new]
         '
         '[frame: suspend]
@@ -113,6 +339,26 @@ Partial Class Form1
         '[/customers, invoices: suspend]
         '
         '[inventory, employees, expenses: suspend]
+        Me.GroupBox14.SuspendLayout()
+        Me.GroupBox13.SuspendLayout()
+        Me.GroupBox12.SuspendLayout()
+        Me.GroupBox11.SuspendLayout()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BindingNavigator3, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BindingNavigator3.SuspendLayout()
+        CType(Me.DataGridView7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BindingNavigator5, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BindingNavigator5.SuspendLayout()
+        Me.GroupBox17.SuspendLayout()
+        Me.GroupBox16.SuspendLayout()
+        Me.GroupBox15.SuspendLayout()
+        CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BindingNavigator4, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BindingNavigator4.SuspendLayout()
         '[/inventory, employees, expenses: suspend]
         '
         '[frame: properties]
@@ -122,6 +368,2130 @@ Partial Class Form1
         '[/customers, invoices: properties]
         '
         '[inventory, employees, expenses: properties]
+        '
+        'GroupBox14
+        '
+        Me.GroupBox14.Controls.Add(Me.TextBox107)
+        Me.GroupBox14.Controls.Add(Me.Label126)
+        Me.GroupBox14.Controls.Add(Me.TextBox106)
+        Me.GroupBox14.Controls.Add(Me.Label125)
+        Me.GroupBox14.Controls.Add(Me.TextBox9)
+        Me.GroupBox14.Controls.Add(Me.Label15)
+        Me.GroupBox14.Controls.Add(Me.TextBox8)
+        Me.GroupBox14.Controls.Add(Me.Label14)
+        Me.GroupBox14.Controls.Add(Me.TextBox7)
+        Me.GroupBox14.Controls.Add(Me.Label13)
+        Me.GroupBox14.Controls.Add(Me.TextBox21)
+        Me.GroupBox14.Controls.Add(Me.Label31)
+        Me.GroupBox14.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.GroupBox14.Location = New System.Drawing.Point(222, 238)
+        Me.GroupBox14.Name = "GroupBox14"
+        Me.GroupBox14.Size = New System.Drawing.Size(422, 178)
+        Me.GroupBox14.TabIndex = 226
+        Me.GroupBox14.TabStop = False
+        Me.GroupBox14.Text = "Pricing"
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        '
+        'TextBox107
+        '
+        Me.TextBox107.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox107.Location = New System.Drawing.Point(167, 124)
+        Me.TextBox107.Name = "TextBox107"
+        Me.TextBox107.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox107.TabIndex = 10
+        '
+        'Label126
+        '
+        Me.Label126.AutoSize = True
+        Me.Label126.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label126.Location = New System.Drawing.Point(14, 130)
+        Me.Label126.Name = "Label126"
+        Me.Label126.Size = New System.Drawing.Size(41, 15)
+        Me.Label126.TabIndex = 203
+        Me.Label126.Text = "Tax %:"
+        '
+        'TextBox106
+        '
+        Me.TextBox106.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox106.Location = New System.Drawing.Point(167, 153)
+        Me.TextBox106.Name = "TextBox106"
+        Me.TextBox106.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox106.TabIndex = 11
+        '
+        'Label125
+        '
+        Me.Label125.AutoSize = True
+        Me.Label125.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label125.Location = New System.Drawing.Point(12, 153)
+        Me.Label125.Name = "Label125"
+        Me.Label125.Size = New System.Drawing.Size(58, 15)
+        Me.Label125.TabIndex = 201
+        Me.Label125.Text = "Currency:"
+        '
+        'TextBox9
+        '
+        Me.TextBox9.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox9.Location = New System.Drawing.Point(167, 96)
+        Me.TextBox9.Name = "TextBox9"
+        Me.TextBox9.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox9.TabIndex = 9
+        '
+        'Label15
+        '
+        Me.Label15.AutoSize = True
+        Me.Label15.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label15.Location = New System.Drawing.Point(13, 96)
+        Me.Label15.Name = "Label15"
+        Me.Label15.Size = New System.Drawing.Size(80, 15)
+        Me.Label15.TabIndex = 162
+        Me.Label15.Text = "Profit margin:"
+        '
+        'TextBox8
+        '
+        Me.TextBox8.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox8.Location = New System.Drawing.Point(167, 66)
+        Me.TextBox8.Name = "TextBox8"
+        Me.TextBox8.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox8.TabIndex = 8
+        '
+        'Label14
+        '
+        Me.Label14.AutoSize = True
+        Me.Label14.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label14.Location = New System.Drawing.Point(13, 66)
+        Me.Label14.Name = "Label14"
+        Me.Label14.Size = New System.Drawing.Size(74, 15)
+        Me.Label14.TabIndex = 160
+        Me.Label14.Text = "Selling price:"
+        '
+        'TextBox7
+        '
+        Me.TextBox7.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox7.Location = New System.Drawing.Point(167, 39)
+        Me.TextBox7.Name = "TextBox7"
+        Me.TextBox7.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox7.TabIndex = 7
+        Me.TextBox7.Text = "1,35"
+        '
+        'Label13
+        '
+        Me.Label13.AutoSize = True
+        Me.Label13.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label13.Location = New System.Drawing.Point(13, 39)
+        Me.Label13.Name = "Label13"
+        Me.Label13.Size = New System.Drawing.Size(48, 15)
+        Me.Label13.TabIndex = 158
+        Me.Label13.Text = "Margin:"
+        '
+        'TextBox21
+        '
+        Me.TextBox21.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox21.Location = New System.Drawing.Point(167, 13)
+        Me.TextBox21.Name = "TextBox21"
+        Me.TextBox21.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox21.TabIndex = 6
+        '
+        'Label31
+        '
+        Me.Label31.AutoSize = True
+        Me.Label31.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label31.Location = New System.Drawing.Point(13, 16)
+        Me.Label31.Name = "Label31"
+        Me.Label31.Size = New System.Drawing.Size(111, 15)
+        Me.Label31.TabIndex = 67
+        Me.Label31.Text = "Purchase unit price:"
+        '
+        'GroupBox13
+        '
+        Me.GroupBox13.Controls.Add(Me.TextBox103)
+        Me.GroupBox13.Controls.Add(Me.Label122)
+        Me.GroupBox13.Controls.Add(Me.ComboBox2)
+        Me.GroupBox13.Controls.Add(Me.Label121)
+        Me.GroupBox13.Controls.Add(Me.TextBox102)
+        Me.GroupBox13.Controls.Add(Me.Label120)
+        Me.GroupBox13.Controls.Add(Me.TextBox101)
+        Me.GroupBox13.Controls.Add(Me.Label119)
+        Me.GroupBox13.Controls.Add(Me.TextBox22)
+        Me.GroupBox13.Controls.Add(Me.Label33)
+        Me.GroupBox13.Controls.Add(Me.TextBox23)
+        Me.GroupBox13.Controls.Add(Me.TextBox24)
+        Me.GroupBox13.Controls.Add(Me.Label35)
+        Me.GroupBox13.Controls.Add(Me.Label36)
+        Me.GroupBox13.Controls.Add(Me.Label37)
+        Me.GroupBox13.Controls.Add(Me.TextBox25)
+        Me.GroupBox13.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.GroupBox13.Location = New System.Drawing.Point(222, 14)
+        Me.GroupBox13.Name = "GroupBox13"
+        Me.GroupBox13.Size = New System.Drawing.Size(420, 222)
+        Me.GroupBox13.TabIndex = 225
+        Me.GroupBox13.TabStop = False
+        Me.GroupBox13.Text = "Main Info"
+        Me.GroupBox13.ResumeLayout(False)
+        Me.GroupBox13.PerformLayout()
+        '
+        'TextBox103
+        '
+        Me.TextBox103.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox103.Location = New System.Drawing.Point(166, 195)
+        Me.TextBox103.Name = "TextBox103"
+        Me.TextBox103.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox103.TabIndex = 18
+        '
+        'Label122
+        '
+        Me.Label122.AutoSize = True
+        Me.Label122.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label122.Location = New System.Drawing.Point(10, 195)
+        Me.Label122.Name = "Label122"
+        Me.Label122.Size = New System.Drawing.Size(101, 15)
+        Me.Label122.TabIndex = 194
+        Me.Label122.Text = "Country of origin:"
+        '
+        'ComboBox2
+        '
+        Me.ComboBox2.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ComboBox2.FormattingEnabled = True
+        Me.ComboBox2.Items.AddRange(New Object() {"Product", "Service"})
+        Me.ComboBox2.Location = New System.Drawing.Point(166, 147)
+        Me.ComboBox2.Name = "ComboBox2"
+        Me.ComboBox2.Size = New System.Drawing.Size(241, 23)
+        Me.ComboBox2.TabIndex = 5
+        '
+        'Label121
+        '
+        Me.Label121.AutoSize = True
+        Me.Label121.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label121.Location = New System.Drawing.Point(10, 151)
+        Me.Label121.Name = "Label121"
+        Me.Label121.Size = New System.Drawing.Size(58, 15)
+        Me.Label121.TabIndex = 192
+        Me.Label121.Text = "Category:"
+        '
+        'TextBox102
+        '
+        Me.TextBox102.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox102.Location = New System.Drawing.Point(166, 123)
+        Me.TextBox102.Name = "TextBox102"
+        Me.TextBox102.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox102.TabIndex = 4
+        '
+        'Label120
+        '
+        Me.Label120.AutoSize = True
+        Me.Label120.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label120.Location = New System.Drawing.Point(11, 127)
+        Me.Label120.Name = "Label120"
+        Me.Label120.Size = New System.Drawing.Size(82, 15)
+        Me.Label120.TabIndex = 190
+        Me.Label120.Text = "Manufacturer:"
+        '
+        'TextBox101
+        '
+        Me.TextBox101.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox101.Location = New System.Drawing.Point(166, 170)
+        Me.TextBox101.Name = "TextBox101"
+        Me.TextBox101.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox101.TabIndex = 12
+        '
+        'Label119
+        '
+        Me.Label119.AutoSize = True
+        Me.Label119.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label119.Location = New System.Drawing.Point(12, 170)
+        Me.Label119.Name = "Label119"
+        Me.Label119.Size = New System.Drawing.Size(56, 15)
+        Me.Label119.TabIndex = 185
+        Me.Label119.Text = "Quantity:"
+        '
+        'TextBox22
+        '
+        Me.TextBox22.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox22.Location = New System.Drawing.Point(165, 97)
+        Me.TextBox22.Name = "TextBox22"
+        Me.TextBox22.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox22.TabIndex = 3
+        '
+        'Label33
+        '
+        Me.Label33.AutoSize = True
+        Me.Label33.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label33.Location = New System.Drawing.Point(10, 97)
+        Me.Label33.Name = "Label33"
+        Me.Label33.Size = New System.Drawing.Size(38, 15)
+        Me.Label33.TabIndex = 64
+        Me.Label33.Text = "Code:"
+        '
+        'TextBox23
+        '
+        Me.TextBox23.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox23.Location = New System.Drawing.Point(165, 71)
+        Me.TextBox23.Name = "TextBox23"
+        Me.TextBox23.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox23.TabIndex = 2
+        '
+        'TextBox24
+        '
+        Me.TextBox24.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox24.Location = New System.Drawing.Point(165, 45)
+        Me.TextBox24.Name = "TextBox24"
+        Me.TextBox24.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox24.TabIndex = 1
+        '
+        'Label35
+        '
+        Me.Label35.AutoSize = True
+        Me.Label35.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label35.Location = New System.Drawing.Point(11, 71)
+        Me.Label35.Name = "Label35"
+        Me.Label35.Size = New System.Drawing.Size(112, 15)
+        Me.Label35.TabIndex = 59
+        Me.Label35.Text = "Internal description:"
+        '
+        'Label36
+        '
+        Me.Label36.AutoSize = True
+        Me.Label36.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label36.Location = New System.Drawing.Point(12, 45)
+        Me.Label36.Name = "Label36"
+        Me.Label36.Size = New System.Drawing.Size(42, 15)
+        Me.Label36.TabIndex = 58
+        Me.Label36.Text = "Name:"
+        '
+        'Label37
+        '
+        Me.Label37.AutoSize = True
+        Me.Label37.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label37.Location = New System.Drawing.Point(10, 19)
+        Me.Label37.Name = "Label37"
+        Me.Label37.Size = New System.Drawing.Size(48, 15)
+        Me.Label37.TabIndex = 57
+        Me.Label37.Text = "Item ID:"
+        '
+        'TextBox25
+        '
+        Me.TextBox25.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox25.Location = New System.Drawing.Point(164, 19)
+        Me.TextBox25.Name = "TextBox25"
+        Me.TextBox25.Size = New System.Drawing.Size(241, 23)
+        Me.TextBox25.TabIndex = 0
+        '
+        'GroupBox12
+        '
+        Me.GroupBox12.Controls.Add(Me.DateTimePicker3)
+        Me.GroupBox12.Controls.Add(Me.Label75)
+        Me.GroupBox12.Controls.Add(Me.DateTimePicker1)
+        Me.GroupBox12.Controls.Add(Me.Label29)
+        Me.GroupBox12.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.GroupBox12.Location = New System.Drawing.Point(674, 257)
+        Me.GroupBox12.Name = "GroupBox12"
+        Me.GroupBox12.Size = New System.Drawing.Size(484, 71)
+        Me.GroupBox12.TabIndex = 224
+        Me.GroupBox12.TabStop = False
+        Me.GroupBox12.Text = "Dates"
+        Me.GroupBox12.ResumeLayout(False)
+        Me.GroupBox12.PerformLayout()
+        '
+        'DateTimePicker3
+        '
+        Me.DateTimePicker3.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.DateTimePicker3.Location = New System.Drawing.Point(125, 19)
+        Me.DateTimePicker3.Name = "DateTimePicker3"
+        Me.DateTimePicker3.Size = New System.Drawing.Size(343, 23)
+        Me.DateTimePicker3.TabIndex = 13
+        '
+        'Label75
+        '
+        Me.Label75.AutoSize = True
+        Me.Label75.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label75.Location = New System.Drawing.Point(5, 49)
+        Me.Label75.Name = "Label75"
+        Me.Label75.Size = New System.Drawing.Size(93, 15)
+        Me.Label75.TabIndex = 179
+        Me.Label75.Text = "End of warranty:"
+        '
+        'DateTimePicker1
+        '
+        Me.DateTimePicker1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.DateTimePicker1.Location = New System.Drawing.Point(125, 45)
+        Me.DateTimePicker1.Name = "DateTimePicker1"
+        Me.DateTimePicker1.Size = New System.Drawing.Size(343, 23)
+        Me.DateTimePicker1.TabIndex = 17
+        '
+        'Label29
+        '
+        Me.Label29.AutoSize = True
+        Me.Label29.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label29.Location = New System.Drawing.Point(5, 19)
+        Me.Label29.Name = "Label29"
+        Me.Label29.Size = New System.Drawing.Size(85, 15)
+        Me.Label29.TabIndex = 170
+        Me.Label29.Text = "Date modified:"
+        '
+        'GroupBox11
+        '
+        Me.GroupBox11.Controls.Add(Me.TextBox105)
+        Me.GroupBox11.Controls.Add(Me.Label124)
+        Me.GroupBox11.Controls.Add(Me.TextBox104)
+        Me.GroupBox11.Controls.Add(Me.Label123)
+        Me.GroupBox11.Controls.Add(Me.TextBox18)
+        Me.GroupBox11.Controls.Add(Me.Label118)
+        Me.GroupBox11.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.GroupBox11.Location = New System.Drawing.Point(674, 340)
+        Me.GroupBox11.Name = "GroupBox11"
+        Me.GroupBox11.Size = New System.Drawing.Size(484, 115)
+        Me.GroupBox11.TabIndex = 223
+        Me.GroupBox11.TabStop = False
+        Me.GroupBox11.Text = "Location"
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
+        '
+        'TextBox105
+        '
+        Me.TextBox105.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox105.Location = New System.Drawing.Point(125, 45)
+        Me.TextBox105.Name = "TextBox105"
+        Me.TextBox105.Size = New System.Drawing.Size(342, 23)
+        Me.TextBox105.TabIndex = 20
+        '
+        'Label124
+        '
+        Me.Label124.AutoSize = True
+        Me.Label124.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label124.Location = New System.Drawing.Point(6, 42)
+        Me.Label124.Name = "Label124"
+        Me.Label124.Size = New System.Drawing.Size(56, 15)
+        Me.Label124.TabIndex = 199
+        Me.Label124.Text = "Location:"
+        '
+        'TextBox104
+        '
+        Me.TextBox104.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox104.Location = New System.Drawing.Point(126, 16)
+        Me.TextBox104.Name = "TextBox104"
+        Me.TextBox104.Size = New System.Drawing.Size(342, 23)
+        Me.TextBox104.TabIndex = 19
+        '
+        'Label123
+        '
+        Me.Label123.AutoSize = True
+        Me.Label123.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label123.Location = New System.Drawing.Point(6, 19)
+        Me.Label123.Name = "Label123"
+        Me.Label123.Size = New System.Drawing.Size(69, 15)
+        Me.Label123.TabIndex = 197
+        Me.Label123.Text = "Warehouse:"
+        '
+        'TextBox18
+        '
+        Me.TextBox18.Enabled = False
+        Me.TextBox18.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox18.Location = New System.Drawing.Point(125, 71)
+        Me.TextBox18.Name = "TextBox18"
+        Me.TextBox18.Size = New System.Drawing.Size(342, 23)
+        Me.TextBox18.TabIndex = 21
+        '
+        'Label118
+        '
+        Me.Label118.AutoSize = True
+        Me.Label118.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label118.Location = New System.Drawing.Point(6, 74)
+        Me.Label118.Name = "Label118"
+        Me.Label118.Size = New System.Drawing.Size(77, 15)
+        Me.Label118.TabIndex = 183
+        Me.Label118.Text = "Submited by:"
+        '
+        'TextBox81
+        '
+        Me.TextBox81.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox81.Location = New System.Drawing.Point(770, 34)
+        Me.TextBox81.Name = "TextBox81"
+        Me.TextBox81.Size = New System.Drawing.Size(342, 23)
+        Me.TextBox81.TabIndex = 222
+        '
+        'Button24
+        '
+        Me.Button24.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button24.Location = New System.Drawing.Point(1131, 34)
+        Me.Button24.Name = "Button24"
+        Me.Button24.Size = New System.Drawing.Size(70, 24)
+        Me.Button24.TabIndex = 219
+        Me.Button24.Text = "Add"
+        Me.Button24.UseVisualStyleBackColor = True
+        '
+        'Label27
+        '
+        Me.Label27.AutoSize = True
+        Me.Label27.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label27.Location = New System.Drawing.Point(671, 34)
+        Me.Label27.Name = "Label27"
+        Me.Label27.Size = New System.Drawing.Size(47, 15)
+        Me.Label27.TabIndex = 220
+        Me.Label27.Text = "Picture:"
+        '
+        'PictureBox3
+        '
+        Me.PictureBox3.BackColor = System.Drawing.Color.Gray
+        Me.PictureBox3.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PictureBox3.Location = New System.Drawing.Point(770, 61)
+        Me.PictureBox3.Name = "PictureBox3"
+        Me.PictureBox3.Size = New System.Drawing.Size(343, 190)
+        Me.PictureBox3.TabIndex = 221
+        Me.PictureBox3.TabStop = False
+        '
+        'Button63
+        '
+        Me.Button63.Location = New System.Drawing.Point(222, 467)
+        Me.Button63.Name = "Button63"
+        Me.Button63.Size = New System.Drawing.Size(90, 25)
+        Me.Button63.TabIndex = 401
+        Me.Button63.Text = "Load"
+        Me.Button63.UseVisualStyleBackColor = True
+        '
+        'Label28
+        '
+        Me.Label28.AutoSize = True
+        Me.Label28.Location = New System.Drawing.Point(322, 472)
+        Me.Label28.Name = "Label28"
+        Me.Label28.Size = New System.Drawing.Size(44, 13)
+        Me.Label28.TabIndex = 402
+        Me.Label28.Text = "Search:"
+        '
+        'TextBox19
+        '
+        Me.TextBox19.Location = New System.Drawing.Point(372, 469)
+        Me.TextBox19.Name = "TextBox19"
+        Me.TextBox19.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox19.TabIndex = 403
+        '
+        'Button25
+        '
+        Me.Button25.Location = New System.Drawing.Point(538, 467)
+        Me.Button25.Name = "Button25"
+        Me.Button25.Size = New System.Drawing.Size(90, 25)
+        Me.Button25.TabIndex = 404
+        Me.Button25.Text = "Search"
+        Me.Button25.UseVisualStyleBackColor = True
+        '
+        'Button55
+        '
+        Me.Button55.Location = New System.Drawing.Point(648, 467)
+        Me.Button55.Name = "Button55"
+        Me.Button55.Size = New System.Drawing.Size(90, 25)
+        Me.Button55.TabIndex = 405
+        Me.Button55.Text = "New"
+        Me.Button55.UseVisualStyleBackColor = True
+        '
+        'Button40
+        '
+        Me.Button40.Location = New System.Drawing.Point(748, 467)
+        Me.Button40.Name = "Button40"
+        Me.Button40.Size = New System.Drawing.Size(90, 25)
+        Me.Button40.TabIndex = 406
+        Me.Button40.Text = "Save new"
+        Me.Button40.UseVisualStyleBackColor = True
+        '
+        'Button41
+        '
+        Me.Button41.Location = New System.Drawing.Point(848, 467)
+        Me.Button41.Name = "Button41"
+        Me.Button41.Size = New System.Drawing.Size(90, 25)
+        Me.Button41.TabIndex = 407
+        Me.Button41.Text = "Update"
+        Me.Button41.UseVisualStyleBackColor = True
+        '
+        'Button54
+        '
+        Me.Button54.Location = New System.Drawing.Point(948, 467)
+        Me.Button54.Name = "Button54"
+        Me.Button54.Size = New System.Drawing.Size(90, 25)
+        Me.Button54.TabIndex = 408
+        Me.Button54.Text = "Delete"
+        Me.Button54.UseVisualStyleBackColor = True
+        '
+        'DataGridView3
+        '
+        Me.DataGridView3.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView3.Location = New System.Drawing.Point(222, 502)
+        Me.DataGridView3.Name = "DataGridView3"
+        Me.DataGridView3.Size = New System.Drawing.Size(1020, 200)
+        Me.DataGridView3.TabIndex = 409
+        '
+        'BindingNavigator3
+        '
+        Me.BindingNavigator3.AddNewItem = Me.ToolStripButton15
+        Me.BindingNavigator3.BindingSource = Me.InventoryBindingSource
+        Me.BindingNavigator3.CountItem = Me.ToolStripLabel2
+        Me.BindingNavigator3.DeleteItem = Me.ToolStripButton16
+        Me.BindingNavigator3.Dock = System.Windows.Forms.DockStyle.None
+        Me.BindingNavigator3.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton15, Me.ToolStripLabel2, Me.ToolStripButton16, Me.ToolStripButton17, Me.ToolStripSeparator8, Me.ToolStripButton25, Me.ToolStripButton26, Me.ToolStripTextBox2, Me.ToolStripButton27, Me.ToolStripButton28, Me.ToolStripSeparator9})
+        Me.BindingNavigator3.Location = New System.Drawing.Point(222, 712)
+        Me.BindingNavigator3.MoveFirstItem = Me.ToolStripButton25
+        Me.BindingNavigator3.MoveLastItem = Me.ToolStripButton28
+        Me.BindingNavigator3.MoveNextItem = Me.ToolStripButton27
+        Me.BindingNavigator3.MovePreviousItem = Me.ToolStripButton26
+        Me.BindingNavigator3.Name = "BindingNavigator3"
+        Me.BindingNavigator3.PositionItem = Me.ToolStripTextBox2
+        Me.BindingNavigator3.Size = New System.Drawing.Size(420, 25)
+        Me.BindingNavigator3.TabIndex = 410
+        Me.BindingNavigator3.Text = "BindingNavigator3"
+        '
+        'ToolStripButton15
+        '
+        Me.ToolStripButton15.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton15.Name = "ToolStripButton15"
+        Me.ToolStripButton15.Text = "Add new"
+        '
+        'ToolStripButton16
+        '
+        Me.ToolStripButton16.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton16.Name = "ToolStripButton16"
+        Me.ToolStripButton16.Text = "Delete"
+        '
+        'ToolStripButton17
+        '
+        Me.ToolStripButton17.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton17.Name = "ToolStripButton17"
+        Me.ToolStripButton17.Text = "Save"
+        '
+        'ToolStripButton25
+        '
+        Me.ToolStripButton25.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton25.Name = "ToolStripButton25"
+        Me.ToolStripButton25.Text = "First"
+        '
+        'ToolStripButton26
+        '
+        Me.ToolStripButton26.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton26.Name = "ToolStripButton26"
+        Me.ToolStripButton26.Text = "Previous"
+        '
+        'ToolStripButton27
+        '
+        Me.ToolStripButton27.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton27.Name = "ToolStripButton27"
+        Me.ToolStripButton27.Text = "Next"
+        '
+        'ToolStripButton28
+        '
+        Me.ToolStripButton28.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton28.Name = "ToolStripButton28"
+        Me.ToolStripButton28.Text = "Last"
+        '
+        'ToolStripLabel2
+        '
+        Me.ToolStripLabel2.Name = "ToolStripLabel2"
+        Me.ToolStripLabel2.Text = "of {0}"
+        Me.ToolStripLabel2.ToolTipText = "Total number of items"
+        '
+        'ToolStripTextBox2
+        '
+        Me.ToolStripTextBox2.AccessibleName = "Position"
+        Me.ToolStripTextBox2.AutoSize = False
+        Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
+        Me.ToolStripTextBox2.Size = New System.Drawing.Size(50, 23)
+        Me.ToolStripTextBox2.Text = "0"
+        Me.ToolStripTextBox2.ToolTipText = "Current position"
+        '
+        'ToolStripSeparator8
+        '
+        Me.ToolStripSeparator8.Name = "ToolStripSeparator8"
+        Me.ToolStripSeparator8.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripSeparator9
+        '
+        Me.ToolStripSeparator9.Name = "ToolStripSeparator9"
+        Me.ToolStripSeparator9.Size = New System.Drawing.Size(6, 25)
+        '
+        'DataGridView7
+        '
+        Me.DataGridView7.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView7.AutoGenerateColumns = False
+        Me.DataGridView7.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemidDataGridViewTextBoxColumn, Me.NameinventoryDataGridViewTextBoxColumn, Me.InternaldescriptionDataGridViewTextBoxColumn, Me.CodeDataGridViewTextBoxColumn, Me.ManufacturerDataGridViewTextBoxColumn, Me.CategoryDataGridViewTextBoxColumn, Me.PurchaseunitpriceDataGridViewTextBoxColumn, Me.MarginDataGridViewTextBoxColumn, Me.SellingpriceDataGridViewTextBoxColumn, Me.ProfitmarginDataGridViewTextBoxColumn, Me.TaxDataGridViewTextBoxColumn, Me.CurrencyDataGridViewTextBoxColumn, Me.QuantityDataGridViewTextBoxColumn1, Me.DatemodifiedDataGridViewTextBoxColumn, Me.SellingPriceDataGridViewTextBoxColumn1, Me.SearchtheinventoryDataGridViewTextBoxColumn, Me.EndofwarrantyDataGridViewTextBoxColumn, Me.CountryoforiginDataGridViewTextBoxColumn, Me.WarehouseDataGridViewTextBoxColumn, Me.SubmitedbyDataGridViewTextBoxColumn})
+        Me.DataGridView7.DataSource = Me.InventoryBindingSource
+        Me.DataGridView7.Location = New System.Drawing.Point(222, 742)
+        Me.DataGridView7.Name = "DataGridView7"
+        Me.DataGridView7.Size = New System.Drawing.Size(1020, 200)
+        Me.DataGridView7.TabIndex = 411
+        '
+        'ItemidDataGridViewTextBoxColumn
+        '
+        Me.ItemidDataGridViewTextBoxColumn.DataPropertyName = "itemid"
+        Me.ItemidDataGridViewTextBoxColumn.HeaderText = "itemid"
+        Me.ItemidDataGridViewTextBoxColumn.Name = "ItemidDataGridViewTextBoxColumn"
+        '
+        'NameinventoryDataGridViewTextBoxColumn
+        '
+        Me.NameinventoryDataGridViewTextBoxColumn.DataPropertyName = "nameinventory"
+        Me.NameinventoryDataGridViewTextBoxColumn.HeaderText = "nameinventory"
+        Me.NameinventoryDataGridViewTextBoxColumn.Name = "NameinventoryDataGridViewTextBoxColumn"
+        '
+        'InternaldescriptionDataGridViewTextBoxColumn
+        '
+        Me.InternaldescriptionDataGridViewTextBoxColumn.DataPropertyName = "internaldescription"
+        Me.InternaldescriptionDataGridViewTextBoxColumn.HeaderText = "internaldescription"
+        Me.InternaldescriptionDataGridViewTextBoxColumn.Name = "InternaldescriptionDataGridViewTextBoxColumn"
+        '
+        'CodeDataGridViewTextBoxColumn
+        '
+        Me.CodeDataGridViewTextBoxColumn.DataPropertyName = "code"
+        Me.CodeDataGridViewTextBoxColumn.HeaderText = "code"
+        Me.CodeDataGridViewTextBoxColumn.Name = "CodeDataGridViewTextBoxColumn"
+        '
+        'ManufacturerDataGridViewTextBoxColumn
+        '
+        Me.ManufacturerDataGridViewTextBoxColumn.DataPropertyName = "manufacturer"
+        Me.ManufacturerDataGridViewTextBoxColumn.HeaderText = "manufacturer"
+        Me.ManufacturerDataGridViewTextBoxColumn.Name = "ManufacturerDataGridViewTextBoxColumn"
+        '
+        'CategoryDataGridViewTextBoxColumn
+        '
+        Me.CategoryDataGridViewTextBoxColumn.DataPropertyName = "category"
+        Me.CategoryDataGridViewTextBoxColumn.HeaderText = "category"
+        Me.CategoryDataGridViewTextBoxColumn.Name = "CategoryDataGridViewTextBoxColumn"
+        '
+        'PurchaseunitpriceDataGridViewTextBoxColumn
+        '
+        Me.PurchaseunitpriceDataGridViewTextBoxColumn.DataPropertyName = "purchaseunitprice"
+        Me.PurchaseunitpriceDataGridViewTextBoxColumn.HeaderText = "purchaseunitprice"
+        Me.PurchaseunitpriceDataGridViewTextBoxColumn.Name = "PurchaseunitpriceDataGridViewTextBoxColumn"
+        '
+        'MarginDataGridViewTextBoxColumn
+        '
+        Me.MarginDataGridViewTextBoxColumn.DataPropertyName = "margin"
+        Me.MarginDataGridViewTextBoxColumn.HeaderText = "margin"
+        Me.MarginDataGridViewTextBoxColumn.Name = "MarginDataGridViewTextBoxColumn"
+        '
+        'SellingpriceDataGridViewTextBoxColumn
+        '
+        Me.SellingpriceDataGridViewTextBoxColumn.DataPropertyName = "sellingprice"
+        Me.SellingpriceDataGridViewTextBoxColumn.HeaderText = "sellingprice"
+        Me.SellingpriceDataGridViewTextBoxColumn.Name = "SellingpriceDataGridViewTextBoxColumn"
+        '
+        'ProfitmarginDataGridViewTextBoxColumn
+        '
+        Me.ProfitmarginDataGridViewTextBoxColumn.DataPropertyName = "profitmargin"
+        Me.ProfitmarginDataGridViewTextBoxColumn.HeaderText = "profitmargin"
+        Me.ProfitmarginDataGridViewTextBoxColumn.Name = "ProfitmarginDataGridViewTextBoxColumn"
+        '
+        'TaxDataGridViewTextBoxColumn
+        '
+        Me.TaxDataGridViewTextBoxColumn.DataPropertyName = "tax"
+        Me.TaxDataGridViewTextBoxColumn.HeaderText = "tax"
+        Me.TaxDataGridViewTextBoxColumn.Name = "TaxDataGridViewTextBoxColumn"
+        '
+        'CurrencyDataGridViewTextBoxColumn
+        '
+        Me.CurrencyDataGridViewTextBoxColumn.DataPropertyName = "currency"
+        Me.CurrencyDataGridViewTextBoxColumn.HeaderText = "currency"
+        Me.CurrencyDataGridViewTextBoxColumn.Name = "CurrencyDataGridViewTextBoxColumn"
+        '
+        'QuantityDataGridViewTextBoxColumn1
+        '
+        Me.QuantityDataGridViewTextBoxColumn1.DataPropertyName = "quantity"
+        Me.QuantityDataGridViewTextBoxColumn1.HeaderText = "quantity"
+        Me.QuantityDataGridViewTextBoxColumn1.Name = "QuantityDataGridViewTextBoxColumn1"
+        '
+        'DatemodifiedDataGridViewTextBoxColumn
+        '
+        Me.DatemodifiedDataGridViewTextBoxColumn.DataPropertyName = "datemodified"
+        Me.DatemodifiedDataGridViewTextBoxColumn.HeaderText = "datemodified"
+        Me.DatemodifiedDataGridViewTextBoxColumn.Name = "DatemodifiedDataGridViewTextBoxColumn"
+        '
+        'SellingPriceDataGridViewTextBoxColumn1
+        '
+        Me.SellingPriceDataGridViewTextBoxColumn1.DataPropertyName = "selling price"
+        Me.SellingPriceDataGridViewTextBoxColumn1.HeaderText = "selling price"
+        Me.SellingPriceDataGridViewTextBoxColumn1.Name = "SellingPriceDataGridViewTextBoxColumn1"
+        '
+        'SearchtheinventoryDataGridViewTextBoxColumn
+        '
+        Me.SearchtheinventoryDataGridViewTextBoxColumn.DataPropertyName = "searchtheinventory"
+        Me.SearchtheinventoryDataGridViewTextBoxColumn.HeaderText = "searchtheinventory"
+        Me.SearchtheinventoryDataGridViewTextBoxColumn.Name = "SearchtheinventoryDataGridViewTextBoxColumn"
+        '
+        'EndofwarrantyDataGridViewTextBoxColumn
+        '
+        Me.EndofwarrantyDataGridViewTextBoxColumn.DataPropertyName = "endofwarranty"
+        Me.EndofwarrantyDataGridViewTextBoxColumn.HeaderText = "endofwarranty"
+        Me.EndofwarrantyDataGridViewTextBoxColumn.Name = "EndofwarrantyDataGridViewTextBoxColumn"
+        '
+        'CountryoforiginDataGridViewTextBoxColumn
+        '
+        Me.CountryoforiginDataGridViewTextBoxColumn.DataPropertyName = "countryoforigin"
+        Me.CountryoforiginDataGridViewTextBoxColumn.HeaderText = "countryoforigin"
+        Me.CountryoforiginDataGridViewTextBoxColumn.Name = "CountryoforiginDataGridViewTextBoxColumn"
+        '
+        'WarehouseDataGridViewTextBoxColumn
+        '
+        Me.WarehouseDataGridViewTextBoxColumn.DataPropertyName = "warehouse"
+        Me.WarehouseDataGridViewTextBoxColumn.HeaderText = "warehouse"
+        Me.WarehouseDataGridViewTextBoxColumn.Name = "WarehouseDataGridViewTextBoxColumn"
+        '
+        'SubmitedbyDataGridViewTextBoxColumn
+        '
+        Me.SubmitedbyDataGridViewTextBoxColumn.DataPropertyName = "submitedby"
+        Me.SubmitedbyDataGridViewTextBoxColumn.HeaderText = "submitedby"
+        Me.SubmitedbyDataGridViewTextBoxColumn.Name = "SubmitedbyDataGridViewTextBoxColumn"
+        '
+        'TabPage4
+        '
+        Me.TabPage4.Controls.Add(Me.GroupBox14)
+        Me.TabPage4.Controls.Add(Me.GroupBox13)
+        Me.TabPage4.Controls.Add(Me.GroupBox12)
+        Me.TabPage4.Controls.Add(Me.GroupBox11)
+        Me.TabPage4.Controls.Add(Me.TextBox81)
+        Me.TabPage4.Controls.Add(Me.Button24)
+        Me.TabPage4.Controls.Add(Me.Label27)
+        Me.TabPage4.Controls.Add(Me.PictureBox3)
+        Me.TabPage4.Controls.Add(Me.Button63)
+        Me.TabPage4.Controls.Add(Me.Label28)
+        Me.TabPage4.Controls.Add(Me.TextBox19)
+        Me.TabPage4.Controls.Add(Me.Button25)
+        Me.TabPage4.Controls.Add(Me.Button55)
+        Me.TabPage4.Controls.Add(Me.Button40)
+        Me.TabPage4.Controls.Add(Me.Button41)
+        Me.TabPage4.Controls.Add(Me.Button54)
+        Me.TabPage4.Controls.Add(Me.DataGridView3)
+        Me.TabPage4.Controls.Add(Me.BindingNavigator3)
+        Me.TabPage4.Controls.Add(Me.DataGridView7)
+        '
+        'TextBox84
+        '
+        Me.TextBox84.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox84.Location = New System.Drawing.Point(1102, 15)
+        Me.TextBox84.Name = "TextBox84"
+        Me.TextBox84.Size = New System.Drawing.Size(271, 23)
+        Me.TextBox84.TabIndex = 300
+        '
+        'Label61
+        '
+        Me.Label61.AutoSize = True
+        Me.Label61.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label61.Location = New System.Drawing.Point(642, 235)
+        Me.Label61.Name = "Label61"
+        Me.Label61.Size = New System.Drawing.Size(48, 15)
+        Me.Label61.TabIndex = 299
+        Me.Label61.Text = "Gender:"
+        '
+        'Label95
+        '
+        Me.Label95.AutoSize = True
+        Me.Label95.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label95.Location = New System.Drawing.Point(642, 74)
+        Me.Label95.Name = "Label95"
+        Me.Label95.Size = New System.Drawing.Size(93, 15)
+        Me.Label95.TabIndex = 298
+        Me.Label95.Text = "Cost per Month:"
+        '
+        'TextBox78
+        '
+        Me.TextBox78.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox78.Location = New System.Drawing.Point(812, 72)
+        Me.TextBox78.Name = "TextBox78"
+        Me.TextBox78.Size = New System.Drawing.Size(230, 23)
+        Me.TextBox78.TabIndex = 261
+        '
+        'ComboBox8
+        '
+        Me.ComboBox8.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ComboBox8.FormattingEnabled = True
+        Me.ComboBox8.Items.AddRange(New Object() {"Full Time", "Part Time"})
+        Me.ComboBox8.Location = New System.Drawing.Point(812, 177)
+        Me.ComboBox8.Name = "ComboBox8"
+        Me.ComboBox8.Size = New System.Drawing.Size(230, 23)
+        Me.ComboBox8.TabIndex = 266
+        '
+        'Label93
+        '
+        Me.Label93.AutoSize = True
+        Me.Label93.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label93.Location = New System.Drawing.Point(642, 177)
+        Me.Label93.Name = "Label93"
+        Me.Label93.Size = New System.Drawing.Size(115, 15)
+        Me.Label93.TabIndex = 297
+        Me.Label93.Text = "Full Time/Part Time:"
+        '
+        'TextBox75
+        '
+        Me.TextBox75.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox75.Location = New System.Drawing.Point(812, 365)
+        Me.TextBox75.Multiline = True
+        Me.TextBox75.Name = "TextBox75"
+        Me.TextBox75.Size = New System.Drawing.Size(230, 39)
+        Me.TextBox75.TabIndex = 272
+        '
+        'TextBox76
+        '
+        Me.TextBox76.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox76.Location = New System.Drawing.Point(812, 316)
+        Me.TextBox76.Multiline = True
+        Me.TextBox76.Name = "TextBox76"
+        Me.TextBox76.Size = New System.Drawing.Size(230, 38)
+        Me.TextBox76.TabIndex = 271
+        '
+        'Label92
+        '
+        Me.Label92.AutoSize = True
+        Me.Label92.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label92.Location = New System.Drawing.Point(642, 363)
+        Me.Label92.Name = "Label92"
+        Me.Label92.Size = New System.Drawing.Size(142, 15)
+        Me.Label92.TabIndex = 296
+        Me.Label92.Text = "Correspondence Address:"
+        '
+        'Label91
+        '
+        Me.Label91.AutoSize = True
+        Me.Label91.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label91.Location = New System.Drawing.Point(640, 316)
+        Me.Label91.Name = "Label91"
+        Me.Label91.Size = New System.Drawing.Size(113, 15)
+        Me.Label91.TabIndex = 295
+        Me.Label91.Text = "Pernament Address:"
+        '
+        'Label90
+        '
+        Me.Label90.AutoSize = True
+        Me.Label90.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label90.Location = New System.Drawing.Point(642, 290)
+        Me.Label90.Name = "Label90"
+        Me.Label90.Size = New System.Drawing.Size(133, 15)
+        Me.Label90.TabIndex = 294
+        Me.Label90.Text = "Social Security Number:"
+        '
+        'TextBox74
+        '
+        Me.TextBox74.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox74.Location = New System.Drawing.Point(812, 288)
+        Me.TextBox74.Name = "TextBox74"
+        Me.TextBox74.Size = New System.Drawing.Size(230, 23)
+        Me.TextBox74.TabIndex = 270
+        '
+        'Label89
+        '
+        Me.Label89.AutoSize = True
+        Me.Label89.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label89.Location = New System.Drawing.Point(642, 102)
+        Me.Label89.Name = "Label89"
+        Me.Label89.Size = New System.Drawing.Size(98, 15)
+        Me.Label89.TabIndex = 293
+        Me.Label89.Text = "Manager's name:"
+        '
+        'TextBox73
+        '
+        Me.TextBox73.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox73.Location = New System.Drawing.Point(812, 100)
+        Me.TextBox73.Name = "TextBox73"
+        Me.TextBox73.Size = New System.Drawing.Size(230, 23)
+        Me.TextBox73.TabIndex = 262
+        '
+        'Label86
+        '
+        Me.Label86.AutoSize = True
+        Me.Label86.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label86.Location = New System.Drawing.Point(642, 260)
+        Me.Label86.Name = "Label86"
+        Me.Label86.Size = New System.Drawing.Size(127, 15)
+        Me.Label86.TabIndex = 292
+        Me.Label86.Text = "Bank account number:"
+        '
+        'TextBox71
+        '
+        Me.TextBox71.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox71.Location = New System.Drawing.Point(812, 260)
+        Me.TextBox71.Name = "TextBox71"
+        Me.TextBox71.Size = New System.Drawing.Size(230, 23)
+        Me.TextBox71.TabIndex = 269
+        '
+        'ComboBox7
+        '
+        Me.ComboBox7.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ComboBox7.FormattingEnabled = True
+        Me.ComboBox7.Items.AddRange(New Object() {"Male", "Female"})
+        Me.ComboBox7.Location = New System.Drawing.Point(812, 233)
+        Me.ComboBox7.Name = "ComboBox7"
+        Me.ComboBox7.Size = New System.Drawing.Size(230, 23)
+        Me.ComboBox7.TabIndex = 268
+        '
+        'Label94
+        '
+        Me.Label94.AutoSize = True
+        Me.Label94.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label94.Location = New System.Drawing.Point(642, 125)
+        Me.Label94.Name = "Label94"
+        Me.Label94.Size = New System.Drawing.Size(56, 15)
+        Me.Label94.TabIndex = 291
+        Me.Label94.Text = "Location:"
+        '
+        'TextBox77
+        '
+        Me.TextBox77.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox77.Location = New System.Drawing.Point(812, 125)
+        Me.TextBox77.Name = "TextBox77"
+        Me.TextBox77.Size = New System.Drawing.Size(230, 23)
+        Me.TextBox77.TabIndex = 263
+        '
+        'ComboBox6
+        '
+        Me.ComboBox6.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ComboBox6.FormattingEnabled = True
+        Me.ComboBox6.Items.AddRange(New Object() {"Married", "Single"})
+        Me.ComboBox6.Location = New System.Drawing.Point(812, 206)
+        Me.ComboBox6.Name = "ComboBox6"
+        Me.ComboBox6.Size = New System.Drawing.Size(230, 23)
+        Me.ComboBox6.TabIndex = 267
+        '
+        'Label87
+        '
+        Me.Label87.AutoSize = True
+        Me.Label87.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label87.Location = New System.Drawing.Point(642, 154)
+        Me.Label87.Name = "Label87"
+        Me.Label87.Size = New System.Drawing.Size(73, 15)
+        Me.Label87.TabIndex = 290
+        Me.Label87.Text = "Department:"
+        '
+        'TextBox72
+        '
+        Me.TextBox72.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox72.Location = New System.Drawing.Point(812, 151)
+        Me.TextBox72.Name = "TextBox72"
+        Me.TextBox72.Size = New System.Drawing.Size(230, 23)
+        Me.TextBox72.TabIndex = 264
+        '
+        'Button12
+        '
+        Me.Button12.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button12.Location = New System.Drawing.Point(1379, 11)
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(70, 24)
+        Me.Button12.TabIndex = 265
+        Me.Button12.Text = "Add"
+        Me.Button12.UseVisualStyleBackColor = True
+        '
+        'Label107
+        '
+        Me.Label107.AutoSize = True
+        Me.Label107.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label107.Location = New System.Drawing.Point(1048, 14)
+        Me.Label107.Name = "Label107"
+        Me.Label107.Size = New System.Drawing.Size(47, 15)
+        Me.Label107.TabIndex = 288
+        Me.Label107.Text = "Picture:"
+        '
+        'Label102
+        '
+        Me.Label102.AutoSize = True
+        Me.Label102.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label102.Location = New System.Drawing.Point(642, 206)
+        Me.Label102.Name = "Label102"
+        Me.Label102.Size = New System.Drawing.Size(82, 15)
+        Me.Label102.TabIndex = 287
+        Me.Label102.Text = "Marital Status:"
+        '
+        'TextBox82
+        '
+        Me.TextBox82.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox82.Location = New System.Drawing.Point(365, 240)
+        Me.TextBox82.Name = "TextBox82"
+        Me.TextBox82.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox82.TabIndex = 255
+        '
+        'Label101
+        '
+        Me.Label101.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label101.Location = New System.Drawing.Point(234, 240)
+        Me.Label101.Name = "Label101"
+        Me.Label101.Size = New System.Drawing.Size(125, 32)
+        Me.Label101.TabIndex = 286
+        Me.Label101.Text = "Business Telephone number:"
+        '
+        'ComboBox5
+        '
+        Me.ComboBox5.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ComboBox5.FormattingEnabled = True
+        Me.ComboBox5.Items.AddRange(New Object() {"YES", "NO"})
+        Me.ComboBox5.Location = New System.Drawing.Point(364, 335)
+        Me.ComboBox5.Name = "ComboBox5"
+        Me.ComboBox5.Size = New System.Drawing.Size(257, 23)
+        Me.ComboBox5.TabIndex = 258
+        '
+        'Label106
+        '
+        Me.Label106.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label106.Location = New System.Drawing.Point(233, 336)
+        Me.Label106.Name = "Label106"
+        Me.Label106.Size = New System.Drawing.Size(126, 34)
+        Me.Label106.TabIndex = 285
+        Me.Label106.Text = "Contract of Indefinite Duration"
+        '
+        'ComboBox4
+        '
+        Me.ComboBox4.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ComboBox4.FormattingEnabled = True
+        Me.ComboBox4.Items.AddRange(New Object() {"Active", "Not Active"})
+        Me.ComboBox4.Location = New System.Drawing.Point(364, 309)
+        Me.ComboBox4.Name = "ComboBox4"
+        Me.ComboBox4.Size = New System.Drawing.Size(257, 23)
+        Me.ComboBox4.TabIndex = 257
+        '
+        'DateTimePicker12
+        '
+        Me.DateTimePicker12.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.DateTimePicker12.Location = New System.Drawing.Point(812, 14)
+        Me.DateTimePicker12.Name = "DateTimePicker12"
+        Me.DateTimePicker12.Size = New System.Drawing.Size(230, 23)
+        Me.DateTimePicker12.TabIndex = 259
+        '
+        'Label104
+        '
+        Me.Label104.AutoSize = True
+        Me.Label104.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label104.Location = New System.Drawing.Point(640, 18)
+        Me.Label104.Name = "Label104"
+        Me.Label104.Size = New System.Drawing.Size(93, 15)
+        Me.Label104.TabIndex = 284
+        Me.Label104.Text = "End of Contract:"
+        '
+        'Label105
+        '
+        Me.Label105.AutoSize = True
+        Me.Label105.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label105.Location = New System.Drawing.Point(234, 281)
+        Me.Label105.Name = "Label105"
+        Me.Label105.Size = New System.Drawing.Size(86, 15)
+        Me.Label105.TabIndex = 283
+        Me.Label105.Text = "Contract since:"
+        '
+        'DateTimePicker11
+        '
+        Me.DateTimePicker11.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.DateTimePicker11.Location = New System.Drawing.Point(364, 281)
+        Me.DateTimePicker11.Name = "DateTimePicker11"
+        Me.DateTimePicker11.Size = New System.Drawing.Size(258, 23)
+        Me.DateTimePicker11.TabIndex = 256
+        '
+        'TextBox108
+        '
+        Me.TextBox108.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox108.Location = New System.Drawing.Point(366, 178)
+        Me.TextBox108.Name = "TextBox108"
+        Me.TextBox108.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox108.TabIndex = 253
+        '
+        'Label128
+        '
+        Me.Label128.AutoSize = True
+        Me.Label128.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label128.Location = New System.Drawing.Point(234, 178)
+        Me.Label128.Name = "Label128"
+        Me.Label128.Size = New System.Drawing.Size(53, 15)
+        Me.Label128.TabIndex = 282
+        Me.Label128.Text = "Country:"
+        '
+        'Label129
+        '
+        Me.Label129.AutoSize = True
+        Me.Label129.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label129.Location = New System.Drawing.Point(234, 153)
+        Me.Label129.Name = "Label129"
+        Me.Label129.Size = New System.Drawing.Size(39, 15)
+        Me.Label129.TabIndex = 281
+        Me.Label129.Text = "Email:"
+        '
+        'TextBox109
+        '
+        Me.TextBox109.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox109.Location = New System.Drawing.Point(366, 153)
+        Me.TextBox109.Name = "TextBox109"
+        Me.TextBox109.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox109.TabIndex = 252
+        '
+        'Label130
+        '
+        Me.Label130.AutoSize = True
+        Me.Label130.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label130.Location = New System.Drawing.Point(234, 127)
+        Me.Label130.Name = "Label130"
+        Me.Label130.Size = New System.Drawing.Size(74, 15)
+        Me.Label130.TabIndex = 280
+        Me.Label130.Text = "Job Position:"
+        '
+        'TextBox110
+        '
+        Me.TextBox110.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox110.Location = New System.Drawing.Point(366, 127)
+        Me.TextBox110.Name = "TextBox110"
+        Me.TextBox110.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox110.TabIndex = 251
+        '
+        'Label99
+        '
+        Me.Label99.AutoSize = True
+        Me.Label99.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label99.Location = New System.Drawing.Point(235, 309)
+        Me.Label99.Name = "Label99"
+        Me.Label99.Size = New System.Drawing.Size(51, 15)
+        Me.Label99.TabIndex = 279
+        Me.Label99.Text = "Is Active"
+        '
+        'TextBox83
+        '
+        Me.TextBox83.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox83.Location = New System.Drawing.Point(365, 204)
+        Me.TextBox83.Name = "TextBox83"
+        Me.TextBox83.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox83.TabIndex = 254
+        '
+        'Label100
+        '
+        Me.Label100.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label100.Location = New System.Drawing.Point(234, 204)
+        Me.Label100.Name = "Label100"
+        Me.Label100.Size = New System.Drawing.Size(125, 32)
+        Me.Label100.TabIndex = 278
+        Me.Label100.Text = "Personal Telephone number:"
+        '
+        'Label103
+        '
+        Me.Label103.AutoSize = True
+        Me.Label103.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label103.Location = New System.Drawing.Point(642, 46)
+        Me.Label103.Name = "Label103"
+        Me.Label103.Size = New System.Drawing.Size(86, 15)
+        Me.Label103.TabIndex = 277
+        Me.Label103.Text = "Brutto Income:"
+        '
+        'TextBox86
+        '
+        Me.TextBox86.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox86.Location = New System.Drawing.Point(812, 44)
+        Me.TextBox86.Name = "TextBox86"
+        Me.TextBox86.Size = New System.Drawing.Size(230, 23)
+        Me.TextBox86.TabIndex = 260
+        '
+        'TextBox90
+        '
+        Me.TextBox90.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox90.Location = New System.Drawing.Point(366, 96)
+        Me.TextBox90.Name = "TextBox90"
+        Me.TextBox90.Size = New System.Drawing.Size(256, 23)
+        Me.TextBox90.TabIndex = 250
+        '
+        'Label108
+        '
+        Me.Label108.AutoSize = True
+        Me.Label108.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label108.Location = New System.Drawing.Point(234, 18)
+        Me.Label108.Name = "Label108"
+        Me.Label108.Size = New System.Drawing.Size(76, 15)
+        Me.Label108.TabIndex = 276
+        Me.Label108.Text = "Employee ID:"
+        '
+        'TextBox91
+        '
+        Me.TextBox91.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox91.Location = New System.Drawing.Point(367, 70)
+        Me.TextBox91.Name = "TextBox91"
+        Me.TextBox91.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox91.TabIndex = 249
+        '
+        'TextBox92
+        '
+        Me.TextBox92.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox92.Location = New System.Drawing.Point(367, 44)
+        Me.TextBox92.Name = "TextBox92"
+        Me.TextBox92.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox92.TabIndex = 248
+        '
+        'Label110
+        '
+        Me.Label110.AutoSize = True
+        Me.Label110.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label110.Location = New System.Drawing.Point(234, 102)
+        Me.Label110.Name = "Label110"
+        Me.Label110.Size = New System.Drawing.Size(57, 15)
+        Me.Label110.TabIndex = 275
+        Me.Label110.Text = "Surname:"
+        '
+        'Label111
+        '
+        Me.Label111.AutoSize = True
+        Me.Label111.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label111.Location = New System.Drawing.Point(234, 76)
+        Me.Label111.Name = "Label111"
+        Me.Label111.Size = New System.Drawing.Size(80, 15)
+        Me.Label111.TabIndex = 274
+        Me.Label111.Text = "Middle name:"
+        '
+        'Label112
+        '
+        Me.Label112.AutoSize = True
+        Me.Label112.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label112.Location = New System.Drawing.Point(234, 47)
+        Me.Label112.Name = "Label112"
+        Me.Label112.Size = New System.Drawing.Size(65, 15)
+        Me.Label112.TabIndex = 273
+        Me.Label112.Text = "First name:"
+        '
+        'TextBox93
+        '
+        Me.TextBox93.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox93.Location = New System.Drawing.Point(366, 18)
+        Me.TextBox93.Name = "TextBox93"
+        Me.TextBox93.Size = New System.Drawing.Size(256, 23)
+        Me.TextBox93.TabIndex = 247
+        '
+        'PictureBox4
+        '
+        Me.PictureBox4.BackColor = System.Drawing.Color.Gray
+        Me.PictureBox4.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PictureBox4.Location = New System.Drawing.Point(1102, 40)
+        Me.PictureBox4.Name = "PictureBox4"
+        Me.PictureBox4.Size = New System.Drawing.Size(271, 211)
+        Me.PictureBox4.TabIndex = 289
+        Me.PictureBox4.TabStop = False
+        '
+        'Button65
+        '
+        Me.Button65.Location = New System.Drawing.Point(222, 416)
+        Me.Button65.Name = "Button65"
+        Me.Button65.Size = New System.Drawing.Size(90, 25)
+        Me.Button65.TabIndex = 412
+        Me.Button65.Text = "Load"
+        Me.Button65.UseVisualStyleBackColor = True
+        '
+        'Label62
+        '
+        Me.Label62.AutoSize = True
+        Me.Label62.Location = New System.Drawing.Point(322, 421)
+        Me.Label62.Name = "Label62"
+        Me.Label62.Size = New System.Drawing.Size(44, 13)
+        Me.Label62.TabIndex = 413
+        Me.Label62.Text = "Search:"
+        '
+        'TextBox45
+        '
+        Me.TextBox45.Location = New System.Drawing.Point(372, 418)
+        Me.TextBox45.Name = "TextBox45"
+        Me.TextBox45.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox45.TabIndex = 414
+        '
+        'Button64
+        '
+        Me.Button64.Location = New System.Drawing.Point(538, 416)
+        Me.Button64.Name = "Button64"
+        Me.Button64.Size = New System.Drawing.Size(90, 25)
+        Me.Button64.TabIndex = 415
+        Me.Button64.Text = "Search"
+        Me.Button64.UseVisualStyleBackColor = True
+        '
+        'Button57
+        '
+        Me.Button57.Location = New System.Drawing.Point(648, 416)
+        Me.Button57.Name = "Button57"
+        Me.Button57.Size = New System.Drawing.Size(90, 25)
+        Me.Button57.TabIndex = 416
+        Me.Button57.Text = "New"
+        Me.Button57.UseVisualStyleBackColor = True
+        '
+        'Button42
+        '
+        Me.Button42.Location = New System.Drawing.Point(748, 416)
+        Me.Button42.Name = "Button42"
+        Me.Button42.Size = New System.Drawing.Size(90, 25)
+        Me.Button42.TabIndex = 417
+        Me.Button42.Text = "Save new"
+        Me.Button42.UseVisualStyleBackColor = True
+        '
+        'Button43
+        '
+        Me.Button43.Location = New System.Drawing.Point(848, 416)
+        Me.Button43.Name = "Button43"
+        Me.Button43.Size = New System.Drawing.Size(90, 25)
+        Me.Button43.TabIndex = 418
+        Me.Button43.Text = "Update"
+        Me.Button43.UseVisualStyleBackColor = True
+        '
+        'Button56
+        '
+        Me.Button56.Location = New System.Drawing.Point(948, 416)
+        Me.Button56.Name = "Button56"
+        Me.Button56.Size = New System.Drawing.Size(90, 25)
+        Me.Button56.TabIndex = 419
+        Me.Button56.Text = "Delete"
+        Me.Button56.UseVisualStyleBackColor = True
+        '
+        'DataGridView4
+        '
+        Me.DataGridView4.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView4.Location = New System.Drawing.Point(222, 451)
+        Me.DataGridView4.Name = "DataGridView4"
+        Me.DataGridView4.Size = New System.Drawing.Size(1020, 200)
+        Me.DataGridView4.TabIndex = 420
+        '
+        'BindingNavigator5
+        '
+        Me.BindingNavigator5.AddNewItem = Me.ToolStripButton43
+        Me.BindingNavigator5.BindingSource = Me.EmployeesBindingSource
+        Me.BindingNavigator5.CountItem = Me.ToolStripLabel4
+        Me.BindingNavigator5.DeleteItem = Me.ToolStripButton44
+        Me.BindingNavigator5.Dock = System.Windows.Forms.DockStyle.None
+        Me.BindingNavigator5.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton43, Me.ToolStripLabel4, Me.ToolStripButton44, Me.ToolStripButton45, Me.ToolStripSeparator16, Me.ToolStripButton53, Me.ToolStripButton54, Me.ToolStripTextBox4, Me.ToolStripButton55, Me.ToolStripButton56, Me.ToolStripSeparator17})
+        Me.BindingNavigator5.Location = New System.Drawing.Point(222, 661)
+        Me.BindingNavigator5.MoveFirstItem = Me.ToolStripButton53
+        Me.BindingNavigator5.MoveLastItem = Me.ToolStripButton56
+        Me.BindingNavigator5.MoveNextItem = Me.ToolStripButton55
+        Me.BindingNavigator5.MovePreviousItem = Me.ToolStripButton54
+        Me.BindingNavigator5.Name = "BindingNavigator5"
+        Me.BindingNavigator5.PositionItem = Me.ToolStripTextBox4
+        Me.BindingNavigator5.Size = New System.Drawing.Size(420, 25)
+        Me.BindingNavigator5.TabIndex = 421
+        Me.BindingNavigator5.Text = "BindingNavigator5"
+        '
+        'ToolStripButton43
+        '
+        Me.ToolStripButton43.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton43.Name = "ToolStripButton43"
+        Me.ToolStripButton43.Text = "Add new"
+        '
+        'ToolStripButton44
+        '
+        Me.ToolStripButton44.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton44.Name = "ToolStripButton44"
+        Me.ToolStripButton44.Text = "Delete"
+        '
+        'ToolStripButton45
+        '
+        Me.ToolStripButton45.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton45.Name = "ToolStripButton45"
+        Me.ToolStripButton45.Text = "Save"
+        '
+        'ToolStripButton53
+        '
+        Me.ToolStripButton53.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton53.Name = "ToolStripButton53"
+        Me.ToolStripButton53.Text = "First"
+        '
+        'ToolStripButton54
+        '
+        Me.ToolStripButton54.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton54.Name = "ToolStripButton54"
+        Me.ToolStripButton54.Text = "Previous"
+        '
+        'ToolStripButton55
+        '
+        Me.ToolStripButton55.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton55.Name = "ToolStripButton55"
+        Me.ToolStripButton55.Text = "Next"
+        '
+        'ToolStripButton56
+        '
+        Me.ToolStripButton56.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton56.Name = "ToolStripButton56"
+        Me.ToolStripButton56.Text = "Last"
+        '
+        'ToolStripLabel4
+        '
+        Me.ToolStripLabel4.Name = "ToolStripLabel4"
+        Me.ToolStripLabel4.Text = "of {0}"
+        Me.ToolStripLabel4.ToolTipText = "Total number of items"
+        '
+        'ToolStripTextBox4
+        '
+        Me.ToolStripTextBox4.AccessibleName = "Position"
+        Me.ToolStripTextBox4.AutoSize = False
+        Me.ToolStripTextBox4.Name = "ToolStripTextBox4"
+        Me.ToolStripTextBox4.Size = New System.Drawing.Size(50, 23)
+        Me.ToolStripTextBox4.Text = "0"
+        Me.ToolStripTextBox4.ToolTipText = "Current position"
+        '
+        'ToolStripSeparator16
+        '
+        Me.ToolStripSeparator16.Name = "ToolStripSeparator16"
+        Me.ToolStripSeparator16.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripSeparator17
+        '
+        Me.ToolStripSeparator17.Name = "ToolStripSeparator17"
+        Me.ToolStripSeparator17.Size = New System.Drawing.Size(6, 25)
+        '
+        'TabPage6
+        '
+        Me.TabPage6.Controls.Add(Me.TextBox84)
+        Me.TabPage6.Controls.Add(Me.Label61)
+        Me.TabPage6.Controls.Add(Me.Label95)
+        Me.TabPage6.Controls.Add(Me.TextBox78)
+        Me.TabPage6.Controls.Add(Me.ComboBox8)
+        Me.TabPage6.Controls.Add(Me.Label93)
+        Me.TabPage6.Controls.Add(Me.TextBox75)
+        Me.TabPage6.Controls.Add(Me.TextBox76)
+        Me.TabPage6.Controls.Add(Me.Label92)
+        Me.TabPage6.Controls.Add(Me.Label91)
+        Me.TabPage6.Controls.Add(Me.Label90)
+        Me.TabPage6.Controls.Add(Me.TextBox74)
+        Me.TabPage6.Controls.Add(Me.Label89)
+        Me.TabPage6.Controls.Add(Me.TextBox73)
+        Me.TabPage6.Controls.Add(Me.Label86)
+        Me.TabPage6.Controls.Add(Me.TextBox71)
+        Me.TabPage6.Controls.Add(Me.ComboBox7)
+        Me.TabPage6.Controls.Add(Me.Label94)
+        Me.TabPage6.Controls.Add(Me.TextBox77)
+        Me.TabPage6.Controls.Add(Me.ComboBox6)
+        Me.TabPage6.Controls.Add(Me.Label87)
+        Me.TabPage6.Controls.Add(Me.TextBox72)
+        Me.TabPage6.Controls.Add(Me.Button12)
+        Me.TabPage6.Controls.Add(Me.Label107)
+        Me.TabPage6.Controls.Add(Me.Label102)
+        Me.TabPage6.Controls.Add(Me.TextBox82)
+        Me.TabPage6.Controls.Add(Me.Label101)
+        Me.TabPage6.Controls.Add(Me.ComboBox5)
+        Me.TabPage6.Controls.Add(Me.Label106)
+        Me.TabPage6.Controls.Add(Me.ComboBox4)
+        Me.TabPage6.Controls.Add(Me.DateTimePicker12)
+        Me.TabPage6.Controls.Add(Me.Label104)
+        Me.TabPage6.Controls.Add(Me.Label105)
+        Me.TabPage6.Controls.Add(Me.DateTimePicker11)
+        Me.TabPage6.Controls.Add(Me.TextBox108)
+        Me.TabPage6.Controls.Add(Me.Label128)
+        Me.TabPage6.Controls.Add(Me.Label129)
+        Me.TabPage6.Controls.Add(Me.TextBox109)
+        Me.TabPage6.Controls.Add(Me.Label130)
+        Me.TabPage6.Controls.Add(Me.TextBox110)
+        Me.TabPage6.Controls.Add(Me.Label99)
+        Me.TabPage6.Controls.Add(Me.TextBox83)
+        Me.TabPage6.Controls.Add(Me.Label100)
+        Me.TabPage6.Controls.Add(Me.Label103)
+        Me.TabPage6.Controls.Add(Me.TextBox86)
+        Me.TabPage6.Controls.Add(Me.TextBox90)
+        Me.TabPage6.Controls.Add(Me.Label108)
+        Me.TabPage6.Controls.Add(Me.TextBox91)
+        Me.TabPage6.Controls.Add(Me.TextBox92)
+        Me.TabPage6.Controls.Add(Me.Label110)
+        Me.TabPage6.Controls.Add(Me.Label111)
+        Me.TabPage6.Controls.Add(Me.Label112)
+        Me.TabPage6.Controls.Add(Me.TextBox93)
+        Me.TabPage6.Controls.Add(Me.PictureBox4)
+        Me.TabPage6.Controls.Add(Me.Button65)
+        Me.TabPage6.Controls.Add(Me.Label62)
+        Me.TabPage6.Controls.Add(Me.TextBox45)
+        Me.TabPage6.Controls.Add(Me.Button64)
+        Me.TabPage6.Controls.Add(Me.Button57)
+        Me.TabPage6.Controls.Add(Me.Button42)
+        Me.TabPage6.Controls.Add(Me.Button43)
+        Me.TabPage6.Controls.Add(Me.Button56)
+        Me.TabPage6.Controls.Add(Me.DataGridView4)
+        Me.TabPage6.Controls.Add(Me.BindingNavigator5)
+        '
+        'GroupBox17
+        '
+        Me.GroupBox17.Controls.Add(Me.TextBox40)
+        Me.GroupBox17.Controls.Add(Me.Label56)
+        Me.GroupBox17.Controls.Add(Me.TextBox36)
+        Me.GroupBox17.Controls.Add(Me.TextBox1)
+        Me.GroupBox17.Controls.Add(Me.Label40)
+        Me.GroupBox17.Controls.Add(Me.Label41)
+        Me.GroupBox17.Controls.Add(Me.TextBox27)
+        Me.GroupBox17.Controls.Add(Me.Label42)
+        Me.GroupBox17.Controls.Add(Me.TextBox28)
+        Me.GroupBox17.Controls.Add(Me.Label44)
+        Me.GroupBox17.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.GroupBox17.Location = New System.Drawing.Point(646, 22)
+        Me.GroupBox17.Name = "GroupBox17"
+        Me.GroupBox17.Size = New System.Drawing.Size(483, 155)
+        Me.GroupBox17.TabIndex = 283
+        Me.GroupBox17.TabStop = False
+        Me.GroupBox17.Text = "Paid To Party"
+        Me.GroupBox17.ResumeLayout(False)
+        Me.GroupBox17.PerformLayout()
+        '
+        'TextBox40
+        '
+        Me.TextBox40.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox40.Location = New System.Drawing.Point(189, 48)
+        Me.TextBox40.Name = "TextBox40"
+        Me.TextBox40.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox40.TabIndex = 7
+        '
+        'Label56
+        '
+        Me.Label56.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label56.Location = New System.Drawing.Point(4, 51)
+        Me.Label56.Name = "Label56"
+        Me.Label56.Size = New System.Drawing.Size(179, 18)
+        Me.Label56.TabIndex = 238
+        Me.Label56.Text = "Paid To Party Account Number:"
+        '
+        'TextBox36
+        '
+        Me.TextBox36.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox36.Location = New System.Drawing.Point(189, 22)
+        Me.TextBox36.Name = "TextBox36"
+        Me.TextBox36.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox36.TabIndex = 6
+        '
+        'TextBox1
+        '
+        Me.TextBox1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox1.Location = New System.Drawing.Point(189, 129)
+        Me.TextBox1.Name = "TextBox1"
+        Me.TextBox1.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox1.TabIndex = 10
+        '
+        'Label40
+        '
+        Me.Label40.AutoSize = True
+        Me.Label40.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label40.Location = New System.Drawing.Point(7, 132)
+        Me.Label40.Name = "Label40"
+        Me.Label40.Size = New System.Drawing.Size(53, 15)
+        Me.Label40.TabIndex = 163
+        Me.Label40.Text = "Country:"
+        '
+        'Label41
+        '
+        Me.Label41.AutoSize = True
+        Me.Label41.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label41.Location = New System.Drawing.Point(7, 108)
+        Me.Label41.Name = "Label41"
+        Me.Label41.Size = New System.Drawing.Size(31, 15)
+        Me.Label41.TabIndex = 162
+        Me.Label41.Text = "City:"
+        '
+        'TextBox27
+        '
+        Me.TextBox27.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox27.Location = New System.Drawing.Point(189, 102)
+        Me.TextBox27.Name = "TextBox27"
+        Me.TextBox27.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox27.TabIndex = 9
+        '
+        'Label42
+        '
+        Me.Label42.AutoSize = True
+        Me.Label42.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label42.Location = New System.Drawing.Point(4, 78)
+        Me.Label42.Name = "Label42"
+        Me.Label42.Size = New System.Drawing.Size(52, 15)
+        Me.Label42.TabIndex = 160
+        Me.Label42.Text = "Address:"
+        '
+        'TextBox28
+        '
+        Me.TextBox28.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox28.Location = New System.Drawing.Point(189, 75)
+        Me.TextBox28.Name = "TextBox28"
+        Me.TextBox28.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox28.TabIndex = 8
+        '
+        'Label44
+        '
+        Me.Label44.AutoSize = True
+        Me.Label44.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label44.Location = New System.Drawing.Point(4, 25)
+        Me.Label44.Name = "Label44"
+        Me.Label44.Size = New System.Drawing.Size(47, 15)
+        Me.Label44.TabIndex = 86
+        Me.Label44.Text = "Paid to:"
+        '
+        'GroupBox16
+        '
+        Me.GroupBox16.Controls.Add(Me.Label51)
+        Me.GroupBox16.Controls.Add(Me.TextBox35)
+        Me.GroupBox16.Controls.Add(Me.Label50)
+        Me.GroupBox16.Controls.Add(Me.Label52)
+        Me.GroupBox16.Controls.Add(Me.TextBox37)
+        Me.GroupBox16.Controls.Add(Me.DateTimePicker5)
+        Me.GroupBox16.Controls.Add(Me.Label39)
+        Me.GroupBox16.Controls.Add(Me.DateTimePicker4)
+        Me.GroupBox16.Controls.Add(Me.Label43)
+        Me.GroupBox16.Controls.Add(Me.TextBox30)
+        Me.GroupBox16.Controls.Add(Me.TextBox31)
+        Me.GroupBox16.Controls.Add(Me.Label45)
+        Me.GroupBox16.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.GroupBox16.Location = New System.Drawing.Point(227, 187)
+        Me.GroupBox16.Name = "GroupBox16"
+        Me.GroupBox16.Size = New System.Drawing.Size(412, 211)
+        Me.GroupBox16.TabIndex = 282
+        Me.GroupBox16.TabStop = False
+        Me.GroupBox16.Text = "Ammount"
+        Me.GroupBox16.ResumeLayout(False)
+        Me.GroupBox16.PerformLayout()
+        '
+        'Label51
+        '
+        Me.Label51.AutoSize = True
+        Me.Label51.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label51.Location = New System.Drawing.Point(12, 42)
+        Me.Label51.Name = "Label51"
+        Me.Label51.Size = New System.Drawing.Size(41, 15)
+        Me.Label51.TabIndex = 205
+        Me.Label51.Text = "Tax %:"
+        '
+        'TextBox35
+        '
+        Me.TextBox35.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox35.Location = New System.Drawing.Point(145, 179)
+        Me.TextBox35.Name = "TextBox35"
+        Me.TextBox35.Size = New System.Drawing.Size(256, 23)
+        Me.TextBox35.TabIndex = 14
+        '
+        'Label50
+        '
+        Me.Label50.AutoSize = True
+        Me.Label50.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label50.Location = New System.Drawing.Point(14, 179)
+        Me.Label50.Name = "Label50"
+        Me.Label50.Size = New System.Drawing.Size(67, 15)
+        Me.Label50.TabIndex = 174
+        Me.Label50.Text = "Created by:"
+        '
+        'Label52
+        '
+        Me.Label52.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label52.Location = New System.Drawing.Point(12, 119)
+        Me.Label52.Name = "Label52"
+        Me.Label52.Size = New System.Drawing.Size(107, 34)
+        Me.Label52.TabIndex = 172
+        Me.Label52.Text = "Name of the product/service:"
+        '
+        'TextBox37
+        '
+        Me.TextBox37.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox37.Location = New System.Drawing.Point(145, 123)
+        Me.TextBox37.Multiline = True
+        Me.TextBox37.Name = "TextBox37"
+        Me.TextBox37.Size = New System.Drawing.Size(255, 50)
+        Me.TextBox37.TabIndex = 13
+        '
+        'DateTimePicker5
+        '
+        Me.DateTimePicker5.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.DateTimePicker5.Location = New System.Drawing.Point(144, 67)
+        Me.DateTimePicker5.Name = "DateTimePicker5"
+        Me.DateTimePicker5.Size = New System.Drawing.Size(256, 23)
+        Me.DateTimePicker5.TabIndex = 11
+        '
+        'Label39
+        '
+        Me.Label39.AutoSize = True
+        Me.Label39.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label39.Location = New System.Drawing.Point(13, 95)
+        Me.Label39.Name = "Label39"
+        Me.Label39.Size = New System.Drawing.Size(58, 15)
+        Me.Label39.TabIndex = 166
+        Me.Label39.Text = "Due Date:"
+        '
+        'DateTimePicker4
+        '
+        Me.DateTimePicker4.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.DateTimePicker4.Location = New System.Drawing.Point(145, 95)
+        Me.DateTimePicker4.Name = "DateTimePicker4"
+        Me.DateTimePicker4.Size = New System.Drawing.Size(255, 23)
+        Me.DateTimePicker4.TabIndex = 12
+        '
+        'Label43
+        '
+        Me.Label43.AutoSize = True
+        Me.Label43.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label43.Location = New System.Drawing.Point(13, 72)
+        Me.Label43.Name = "Label43"
+        Me.Label43.Size = New System.Drawing.Size(81, 15)
+        Me.Label43.TabIndex = 159
+        Me.Label43.Text = "Date received:"
+        '
+        'TextBox30
+        '
+        Me.TextBox30.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox30.Location = New System.Drawing.Point(146, 39)
+        Me.TextBox30.Name = "TextBox30"
+        Me.TextBox30.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox30.TabIndex = 5
+        '
+        'TextBox31
+        '
+        Me.TextBox31.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox31.Location = New System.Drawing.Point(145, 13)
+        Me.TextBox31.Name = "TextBox31"
+        Me.TextBox31.Size = New System.Drawing.Size(256, 23)
+        Me.TextBox31.TabIndex = 4
+        '
+        'Label45
+        '
+        Me.Label45.AutoSize = True
+        Me.Label45.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label45.Location = New System.Drawing.Point(15, 16)
+        Me.Label45.Name = "Label45"
+        Me.Label45.Size = New System.Drawing.Size(65, 15)
+        Me.Label45.TabIndex = 84
+        Me.Label45.Text = "Ammount:"
+        '
+        'GroupBox15
+        '
+        Me.GroupBox15.Controls.Add(Me.Label46)
+        Me.GroupBox15.Controls.Add(Me.TextBox29)
+        Me.GroupBox15.Controls.Add(Me.Label57)
+        Me.GroupBox15.Controls.Add(Me.TextBox43)
+        Me.GroupBox15.Controls.Add(Me.TextBox32)
+        Me.GroupBox15.Controls.Add(Me.TextBox33)
+        Me.GroupBox15.Controls.Add(Me.Label47)
+        Me.GroupBox15.Controls.Add(Me.Label48)
+        Me.GroupBox15.Controls.Add(Me.Label49)
+        Me.GroupBox15.Controls.Add(Me.TextBox34)
+        Me.GroupBox15.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.GroupBox15.Location = New System.Drawing.Point(235, 18)
+        Me.GroupBox15.Name = "GroupBox15"
+        Me.GroupBox15.Size = New System.Drawing.Size(405, 159)
+        Me.GroupBox15.TabIndex = 281
+        Me.GroupBox15.TabStop = False
+        Me.GroupBox15.Text = "Expense information"
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox15.PerformLayout()
+        '
+        'Label46
+        '
+        Me.Label46.AutoSize = True
+        Me.Label46.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label46.Location = New System.Drawing.Point(7, 49)
+        Me.Label46.Name = "Label46"
+        Me.Label46.Size = New System.Drawing.Size(52, 15)
+        Me.Label46.TabIndex = 169
+        Me.Label46.Text = "Expense:"
+        '
+        'TextBox29
+        '
+        Me.TextBox29.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox29.Location = New System.Drawing.Point(137, 46)
+        Me.TextBox29.Name = "TextBox29"
+        Me.TextBox29.Size = New System.Drawing.Size(256, 23)
+        Me.TextBox29.TabIndex = 1
+        '
+        'Label57
+        '
+        Me.Label57.AutoSize = True
+        Me.Label57.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label57.Location = New System.Drawing.Point(6, 126)
+        Me.Label57.Name = "Label57"
+        Me.Label57.Size = New System.Drawing.Size(96, 15)
+        Me.Label57.TabIndex = 112
+        Me.Label57.Text = " Invoice number:"
+        '
+        'TextBox43
+        '
+        Me.TextBox43.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox43.Location = New System.Drawing.Point(137, 127)
+        Me.TextBox43.Name = "TextBox43"
+        Me.TextBox43.Size = New System.Drawing.Size(256, 23)
+        Me.TextBox43.TabIndex = 15
+        '
+        'TextBox32
+        '
+        Me.TextBox32.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox32.Location = New System.Drawing.Point(138, 98)
+        Me.TextBox32.Name = "TextBox32"
+        Me.TextBox32.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox32.TabIndex = 3
+        '
+        'TextBox33
+        '
+        Me.TextBox33.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox33.Location = New System.Drawing.Point(138, 72)
+        Me.TextBox33.Name = "TextBox33"
+        Me.TextBox33.Size = New System.Drawing.Size(255, 23)
+        Me.TextBox33.TabIndex = 2
+        '
+        'Label47
+        '
+        Me.Label47.AutoSize = True
+        Me.Label47.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label47.Location = New System.Drawing.Point(7, 101)
+        Me.Label47.Name = "Label47"
+        Me.Label47.Size = New System.Drawing.Size(95, 15)
+        Me.Label47.TabIndex = 79
+        Me.Label47.Text = "Type of expense:"
+        '
+        'Label48
+        '
+        Me.Label48.AutoSize = True
+        Me.Label48.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label48.Location = New System.Drawing.Point(7, 75)
+        Me.Label48.Name = "Label48"
+        Me.Label48.Size = New System.Drawing.Size(56, 15)
+        Me.Label48.TabIndex = 78
+        Me.Label48.Text = "Quantity:"
+        '
+        'Label49
+        '
+        Me.Label49.AutoSize = True
+        Me.Label49.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label49.Location = New System.Drawing.Point(6, 20)
+        Me.Label49.Name = "Label49"
+        Me.Label49.Size = New System.Drawing.Size(66, 15)
+        Me.Label49.TabIndex = 77
+        Me.Label49.Text = "Expense ID:"
+        '
+        'TextBox34
+        '
+        Me.TextBox34.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox34.Location = New System.Drawing.Point(137, 20)
+        Me.TextBox34.Name = "TextBox34"
+        Me.TextBox34.Size = New System.Drawing.Size(256, 23)
+        Me.TextBox34.TabIndex = 0
+        '
+        'ComboBox9
+        '
+        Me.ComboBox9.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.ComboBox9.FormattingEnabled = True
+        Me.ComboBox9.Items.AddRange(New Object() {"Regular", "Ad Hoc"})
+        Me.ComboBox9.Location = New System.Drawing.Point(835, 408)
+        Me.ComboBox9.Name = "ComboBox9"
+        Me.ComboBox9.Size = New System.Drawing.Size(294, 23)
+        Me.ComboBox9.TabIndex = 275
+        '
+        'Label55
+        '
+        Me.Label55.AutoSize = True
+        Me.Label55.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label55.Location = New System.Drawing.Point(649, 412)
+        Me.Label55.Name = "Label55"
+        Me.Label55.Size = New System.Drawing.Size(140, 15)
+        Me.Label55.TabIndex = 279
+        Me.Label55.Text = "Regular/Ad Hoc expense:"
+        '
+        'Label53
+        '
+        Me.Label53.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label53.Location = New System.Drawing.Point(649, 216)
+        Me.Label53.Name = "Label53"
+        Me.Label53.Size = New System.Drawing.Size(147, 32)
+        Me.Label53.TabIndex = 278
+        Me.Label53.Text = "Scan preview (double click to open):"
+        '
+        'Button10
+        '
+        Me.Button10.Font = New System.Drawing.Font("Microsoft Sans Serif", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button10.Location = New System.Drawing.Point(1043, 191)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(86, 23)
+        Me.Button10.TabIndex = 277
+        Me.Button10.Text = "Add"
+        Me.Button10.UseVisualStyleBackColor = True
+        '
+        'TextBox39
+        '
+        Me.TextBox39.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.TextBox39.Location = New System.Drawing.Point(835, 191)
+        Me.TextBox39.Name = "TextBox39"
+        Me.TextBox39.Size = New System.Drawing.Size(199, 23)
+        Me.TextBox39.TabIndex = 274
+        '
+        'Label54
+        '
+        Me.Label54.AutoSize = True
+        Me.Label54.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Label54.Location = New System.Drawing.Point(649, 190)
+        Me.Label54.Name = "Label54"
+        Me.Label54.Size = New System.Drawing.Size(59, 15)
+        Me.Label54.TabIndex = 276
+        Me.Label54.Text = "Add scan:"
+        '
+        'PictureBox6
+        '
+        Me.PictureBox6.BackColor = System.Drawing.Color.Gray
+        Me.PictureBox6.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.PictureBox6.Location = New System.Drawing.Point(835, 220)
+        Me.PictureBox6.Name = "PictureBox6"
+        Me.PictureBox6.Size = New System.Drawing.Size(294, 179)
+        Me.PictureBox6.TabIndex = 280
+        Me.PictureBox6.TabStop = False
+        '
+        'Button66
+        '
+        Me.Button66.Location = New System.Drawing.Point(222, 443)
+        Me.Button66.Name = "Button66"
+        Me.Button66.Size = New System.Drawing.Size(90, 25)
+        Me.Button66.TabIndex = 422
+        Me.Button66.Text = "Load"
+        Me.Button66.UseVisualStyleBackColor = True
+        '
+        'Label63
+        '
+        Me.Label63.AutoSize = True
+        Me.Label63.Location = New System.Drawing.Point(322, 448)
+        Me.Label63.Name = "Label63"
+        Me.Label63.Size = New System.Drawing.Size(44, 13)
+        Me.Label63.TabIndex = 423
+        Me.Label63.Text = "Search:"
+        '
+        'TextBox46
+        '
+        Me.TextBox46.Location = New System.Drawing.Point(372, 445)
+        Me.TextBox46.Name = "TextBox46"
+        Me.TextBox46.Size = New System.Drawing.Size(160, 20)
+        Me.TextBox46.TabIndex = 424
+        '
+        'Button30
+        '
+        Me.Button30.Location = New System.Drawing.Point(538, 443)
+        Me.Button30.Name = "Button30"
+        Me.Button30.Size = New System.Drawing.Size(90, 25)
+        Me.Button30.TabIndex = 425
+        Me.Button30.Text = "Search"
+        Me.Button30.UseVisualStyleBackColor = True
+        '
+        'Button27
+        '
+        Me.Button27.Location = New System.Drawing.Point(648, 443)
+        Me.Button27.Name = "Button27"
+        Me.Button27.Size = New System.Drawing.Size(90, 25)
+        Me.Button27.TabIndex = 426
+        Me.Button27.Text = "New"
+        Me.Button27.UseVisualStyleBackColor = True
+        '
+        'Button44
+        '
+        Me.Button44.Location = New System.Drawing.Point(748, 443)
+        Me.Button44.Name = "Button44"
+        Me.Button44.Size = New System.Drawing.Size(90, 25)
+        Me.Button44.TabIndex = 427
+        Me.Button44.Text = "Save new"
+        Me.Button44.UseVisualStyleBackColor = True
+        '
+        'Button45
+        '
+        Me.Button45.Location = New System.Drawing.Point(848, 443)
+        Me.Button45.Name = "Button45"
+        Me.Button45.Size = New System.Drawing.Size(90, 25)
+        Me.Button45.TabIndex = 428
+        Me.Button45.Text = "Update"
+        Me.Button45.UseVisualStyleBackColor = True
+        '
+        'Button48
+        '
+        Me.Button48.Location = New System.Drawing.Point(948, 443)
+        Me.Button48.Name = "Button48"
+        Me.Button48.Size = New System.Drawing.Size(90, 25)
+        Me.Button48.TabIndex = 429
+        Me.Button48.Text = "Delete"
+        Me.Button48.UseVisualStyleBackColor = True
+        '
+        'DataGridView5
+        '
+        Me.DataGridView5.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView5.Location = New System.Drawing.Point(222, 478)
+        Me.DataGridView5.Name = "DataGridView5"
+        Me.DataGridView5.Size = New System.Drawing.Size(1020, 200)
+        Me.DataGridView5.TabIndex = 430
+        '
+        'BindingNavigator4
+        '
+        Me.BindingNavigator4.AddNewItem = Me.ToolStripButton29
+        Me.BindingNavigator4.BindingSource = Me.ExpensesBindingSource
+        Me.BindingNavigator4.CountItem = Me.ToolStripLabel3
+        Me.BindingNavigator4.DeleteItem = Me.ToolStripButton30
+        Me.BindingNavigator4.Dock = System.Windows.Forms.DockStyle.None
+        Me.BindingNavigator4.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton29, Me.ToolStripLabel3, Me.ToolStripButton30, Me.ToolStripButton31, Me.ToolStripSeparator12, Me.ToolStripButton39, Me.ToolStripButton40, Me.ToolStripTextBox3, Me.ToolStripButton41, Me.ToolStripButton42, Me.ToolStripSeparator13})
+        Me.BindingNavigator4.Location = New System.Drawing.Point(222, 688)
+        Me.BindingNavigator4.MoveFirstItem = Me.ToolStripButton39
+        Me.BindingNavigator4.MoveLastItem = Me.ToolStripButton42
+        Me.BindingNavigator4.MoveNextItem = Me.ToolStripButton41
+        Me.BindingNavigator4.MovePreviousItem = Me.ToolStripButton40
+        Me.BindingNavigator4.Name = "BindingNavigator4"
+        Me.BindingNavigator4.PositionItem = Me.ToolStripTextBox3
+        Me.BindingNavigator4.Size = New System.Drawing.Size(420, 25)
+        Me.BindingNavigator4.TabIndex = 431
+        Me.BindingNavigator4.Text = "BindingNavigator4"
+        '
+        'ToolStripButton29
+        '
+        Me.ToolStripButton29.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton29.Name = "ToolStripButton29"
+        Me.ToolStripButton29.Text = "Add new"
+        '
+        'ToolStripButton30
+        '
+        Me.ToolStripButton30.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton30.Name = "ToolStripButton30"
+        Me.ToolStripButton30.Text = "Delete"
+        '
+        'ToolStripButton31
+        '
+        Me.ToolStripButton31.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton31.Name = "ToolStripButton31"
+        Me.ToolStripButton31.Text = "Save"
+        '
+        'ToolStripButton39
+        '
+        Me.ToolStripButton39.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton39.Name = "ToolStripButton39"
+        Me.ToolStripButton39.Text = "First"
+        '
+        'ToolStripButton40
+        '
+        Me.ToolStripButton40.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton40.Name = "ToolStripButton40"
+        Me.ToolStripButton40.Text = "Previous"
+        '
+        'ToolStripButton41
+        '
+        Me.ToolStripButton41.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton41.Name = "ToolStripButton41"
+        Me.ToolStripButton41.Text = "Next"
+        '
+        'ToolStripButton42
+        '
+        Me.ToolStripButton42.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton42.Name = "ToolStripButton42"
+        Me.ToolStripButton42.Text = "Last"
+        '
+        'ToolStripLabel3
+        '
+        Me.ToolStripLabel3.Name = "ToolStripLabel3"
+        Me.ToolStripLabel3.Text = "of {0}"
+        Me.ToolStripLabel3.ToolTipText = "Total number of items"
+        '
+        'ToolStripTextBox3
+        '
+        Me.ToolStripTextBox3.AccessibleName = "Position"
+        Me.ToolStripTextBox3.AutoSize = False
+        Me.ToolStripTextBox3.Name = "ToolStripTextBox3"
+        Me.ToolStripTextBox3.Size = New System.Drawing.Size(50, 23)
+        Me.ToolStripTextBox3.Text = "0"
+        Me.ToolStripTextBox3.ToolTipText = "Current position"
+        '
+        'ToolStripSeparator12
+        '
+        Me.ToolStripSeparator12.Name = "ToolStripSeparator12"
+        Me.ToolStripSeparator12.Size = New System.Drawing.Size(6, 25)
+        '
+        'ToolStripSeparator13
+        '
+        Me.ToolStripSeparator13.Name = "ToolStripSeparator13"
+        Me.ToolStripSeparator13.Size = New System.Drawing.Size(6, 25)
+        '
+        'TabPage9
+        '
+        Me.TabPage9.Controls.Add(Me.GroupBox17)
+        Me.TabPage9.Controls.Add(Me.GroupBox16)
+        Me.TabPage9.Controls.Add(Me.GroupBox15)
+        Me.TabPage9.Controls.Add(Me.ComboBox9)
+        Me.TabPage9.Controls.Add(Me.Label55)
+        Me.TabPage9.Controls.Add(Me.Label53)
+        Me.TabPage9.Controls.Add(Me.Button10)
+        Me.TabPage9.Controls.Add(Me.TextBox39)
+        Me.TabPage9.Controls.Add(Me.Label54)
+        Me.TabPage9.Controls.Add(Me.PictureBox6)
+        Me.TabPage9.Controls.Add(Me.Button66)
+        Me.TabPage9.Controls.Add(Me.Label63)
+        Me.TabPage9.Controls.Add(Me.TextBox46)
+        Me.TabPage9.Controls.Add(Me.Button30)
+        Me.TabPage9.Controls.Add(Me.Button27)
+        Me.TabPage9.Controls.Add(Me.Button44)
+        Me.TabPage9.Controls.Add(Me.Button45)
+        Me.TabPage9.Controls.Add(Me.Button48)
+        Me.TabPage9.Controls.Add(Me.DataGridView5)
+        Me.TabPage9.Controls.Add(Me.BindingNavigator4)
         '[/inventory, employees, expenses: properties]
         '
         '[frame: resume]
@@ -131,6 +2501,36 @@ Partial Class Form1
         '[/customers, invoices: resume]
         '
         '[inventory, employees, expenses: resume]
+        CType(Me.DataGridView7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.GroupBox14.ResumeLayout(False)
+        Me.GroupBox14.PerformLayout()
+        Me.GroupBox13.ResumeLayout(False)
+        Me.GroupBox13.PerformLayout()
+        Me.GroupBox12.ResumeLayout(False)
+        Me.GroupBox12.PerformLayout()
+        Me.GroupBox11.ResumeLayout(False)
+        Me.GroupBox11.PerformLayout()
+        CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView3, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BindingNavigator3, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BindingNavigator3.ResumeLayout(False)
+        Me.BindingNavigator3.PerformLayout()
+        CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView4, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BindingNavigator5, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BindingNavigator5.ResumeLayout(False)
+        Me.BindingNavigator5.PerformLayout()
+        Me.GroupBox17.ResumeLayout(False)
+        Me.GroupBox17.PerformLayout()
+        Me.GroupBox16.ResumeLayout(False)
+        Me.GroupBox16.PerformLayout()
+        Me.GroupBox15.ResumeLayout(False)
+        Me.GroupBox15.PerformLayout()
+        CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DataGridView5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BindingNavigator4, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BindingNavigator4.ResumeLayout(False)
+        Me.BindingNavigator4.PerformLayout()
         '[/inventory, employees, expenses: resume]
         '
         '[frame: form]
