@@ -9,6 +9,10 @@ Public Class Form12
         Close()
     End Sub
 
+    Private Sub RibbonButton3_Click(sender As Object, e As EventArgs) Handles RibbonButton3.Click
+        PrintDocument1.Print()
+    End Sub
+
     Private Sub Button10_Click(sender As Object, e As EventArgs) Handles Button10.Click
         Dim FileToOpen As New OpenFileDialog()
         With FileToOpen
