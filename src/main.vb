@@ -4,8 +4,13 @@ Public Class main
         Me.Close()
     End Sub
 
+    Private Sub main_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        ' The hidden login window is the program's main form: closing it ends the program.
+        login.Close()
+    End Sub
+
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        Label2.Text = login.txtPassword.Text
+        Label2.Text = login.txtUsername.Text
     End Sub
 
     Private Sub ZoznamZákazníkovToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ZoznamZákazníkovToolStripMenuItem.Click

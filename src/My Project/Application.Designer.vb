@@ -31,7 +31,7 @@ Namespace My
 
         <Global.System.Diagnostics.DebuggerStepThroughAttribute()> _
         Protected Overrides Sub OnCreateMainForm()
-            Me.MainForm = Global.WindowsApplication5.main
+            Me.MainForm = Global.WindowsApplication5.login
         End Sub
     End Class
 End Namespace
