@@ -173,7 +173,7 @@ Namespace Global.System.Windows.Forms
             Next
         End Sub
 
-        Private Function HitTest(pt As Point) As Object
+        Private Function HitTest(pt As Drawing.Point) As Object
             Arrange()
             If OrbBounds.Contains(pt) Then Return OrbDropDown
             Dim tab = Tabs.FirstOrDefault(Function(t) t.Bounds.Contains(pt))
@@ -262,7 +262,7 @@ Namespace Global.System.Windows.Forms
                 OrbDropDown.Hide()
             ElseIf OrbDropDown.Enabled AndAlso Parent IsNot Nothing Then
                 If OrbDropDown.Parent IsNot Parent Then Parent.Controls.Add(OrbDropDown)
-                OrbDropDown.Location = New Point(Left + OrbBounds.Left, Top + OrbBounds.Bottom)
+                OrbDropDown.Location = New Drawing.Point(Left + OrbBounds.Left, Top + OrbBounds.Bottom)
                 OrbDropDown.Show()
                 OrbDropDown.BringToFront()
                 OrbDropDown.Arrange()
