@@ -1,0 +1,240 @@
+Imports System.Reflection
+
+' Form1's Inventory, Employees and Expenses pages (issue 9), worked through their own buttons on the
+' database beside the tests. Each test deletes the rows it adds.
+Public Class RecordPagesTests
+    Implements IDisposable
+
+    Private ReadOnly f As Form1
+
+    Public Sub New()
+        StartTests.LogIn("admin", "admin")
+        Forms.main.SkladToolStripMenuItem.PerformClick()
+        f = Forms.Form1
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            w.Close()
+        Next
+        Forms.login.Close()
+    End Sub
+
+    ' Raises a control's protected On<Event>, as a click or double-click of the mouse does.
+    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
+        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
+    ' The cells of the grid's row whose first cell is id (Nothing where the database holds none).
+    Private Shared Function Cells(g As DataGridView, id As String) As String()
+        Dim r = g.Rows.Cast(Of DataGridViewRow)().Single(Function(x) Not x.IsNewRow AndAlso CStr(x.Cells(0).Value) = id)
+        Return r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) If(IsDBNull(c.Value), Nothing, CStr(c.Value))).ToArray()
+    End Function
+
+    Private Shared Function Ids(g As DataGridView) As List(Of String)
+        Return g.Rows.Cast(Of DataGridViewRow)().Where(Function(x) Not x.IsNewRow).Select(Function(x) CStr(x.Cells(0).Value)).ToList()
+    End Function
+
+    ' Opens the page, loads its grid, and saves a new record through New and Save new; returns its id.
+    Private Function SaveNew(page As Integer, load As Button, [new] As Button, id As TextBox, field As TextBox, value As String, save As Button) As String
+        f.tabControl1.SelectedIndex = page
+        load.PerformClick()
+        [new].PerformClick()
+        field.Text = value
+        Assert.Equal({"Data Saved!"}, UI.Answering(Sub() save.PerformClick()))
+        Return id.Text
+    End Function
+
+    Private Sub Delete(id As TextBox, value As String, delete As Button)
+        id.Text = value
+        Assert.Equal({"Record is deleted"}, UI.Answering(Sub() delete.PerformClick()))
+    End Sub
+
+    <Fact>
+    Public Sub InventoryNewSaveNewUpdateDelete()
+        f.tabControl1.SelectedIndex = 3
+        f.Button63.PerformClick()
+        f.Button55.PerformClick()
+        Dim id = f.TextBox25.Text
+        Assert.Equal(CStr(f.DataGridView3.RowCount), id)
+        f.TextBox24.Text = "Drill"
+        f.TextBox23.Text = "cordless"
+        Assert.Equal({"Data Saved!"}, UI.Answering(Sub() f.Button40.PerformClick()))
+        Dim saved = Cells(f.DataGridView3, id)
+        Assert.Equal({"Drill", "cordless", "0", "0"}, saved.Skip(1).Take(4))
+        Assert.Equal("admin", saved(19))
+
+        f.TextBox24.Text = "Hammer"
+        f.TextBox23.Clear()
+        Assert.Equal({"Updated Successfully!"}, UI.Answering(Sub() f.Button41.PerformClick()))
+        Assert.Equal({"Hammer", "a", "0"}, Cells(f.DataGridView3, id).Skip(1).Take(3))
+
+        Delete(f.TextBox25, id, f.Button54)
+        Assert.DoesNotContain(id, Ids(f.DataGridView3))
+    End Sub
+
+    <Fact>
+    Public Sub EmployeesNewSaveNewUpdateDelete()
+        f.tabControl1.SelectedIndex = 5
+        f.Button65.PerformClick()
+        f.Button57.PerformClick()
+        Dim id = f.TextBox93.Text
+        Assert.Equal(CStr(f.DataGridView4.RowCount), id)
+        f.TextBox92.Text = "Eva"
+        f.TextBox91.Text = "Maria"
+        Assert.Equal({"Data Saved!"}, UI.Answering(Sub() f.Button42.PerformClick()))
+        Assert.Equal({"Eva", "Maria", "0", "0"}, Cells(f.DataGridView4, id).Skip(1).Take(4))
+
+        f.TextBox92.Text = "Ida"
+        f.TextBox91.Clear()
+        Assert.Equal({"Updated Successfully!"}, UI.Answering(Sub() f.Button43.PerformClick()))
+        Assert.Equal({"Ida", "a", "a"}, Cells(f.DataGridView4, id).Skip(1).Take(3))
+
+        Delete(f.TextBox93, id, f.Button56)
+        Assert.DoesNotContain(id, Ids(f.DataGridView4))
+    End Sub
+
+    <Fact>
+    Public Sub ExpensesNewSaveNewUpdateDelete()
+        f.tabControl1.SelectedIndex = 8
+        f.Button66.PerformClick()
+        f.Button27.PerformClick()
+        Dim id = f.TextBox34.Text
+        Assert.Equal(CStr(f.DataGridView5.RowCount), id)
+        f.TextBox29.Text = "Rent"
+        f.TextBox33.Text = "12"
+        Assert.Equal({"Data Saved!"}, UI.Answering(Sub() f.Button44.PerformClick()))
+        Assert.Equal({"Rent", "12", "0"}, Cells(f.DataGridView5, id).Skip(1).Take(3))
+
+        f.TextBox29.Text = "Power"
+        f.TextBox33.Clear()
+        Assert.Equal({"Updated Successfully!"}, UI.Answering(Sub() f.Button45.PerformClick()))
+        Assert.Equal({"Power", "0", "0"}, Cells(f.DataGridView5, id).Skip(1).Take(3))
+
+        Delete(f.TextBox34, id, f.Button48)
+        Assert.DoesNotContain(id, Ids(f.DataGridView5))
+    End Sub
+
+    <Fact>
+    Public Sub InventoryRowIsFoundAndOpensForm10AndForm7()
+        Dim id = SaveNew(3, f.Button63, f.Button55, f.TextBox25, f.TextBox24, "Lathe", f.Button40)
+        Try
+            f.TextBox19.Text = "Lathe"
+            f.Button25.PerformClick()
+            Assert.Equal(id, CStr(f.DataGridView3.CurrentRow.Cells(0).Value))
+            Assert.Equal(Color.Yellow, f.DataGridView3.CurrentCell.Style.BackColor)
+
+            f.TextBox24.Clear()
+            Raise(f.DataGridView3, "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal("Lathe", f.TextBox24.Text)
+            Assert.True(Forms.Form10.Visible)
+            Assert.Equal({id, "Lathe", "admin"}, {Forms.Form10.TextBox25.Text, Forms.Form10.TextBox24.Text, Forms.Form10.TextBox18.Text})
+
+            ' DataGridView7's double-click fills Form7 from DataGridView3's current row.
+            Raise(f.DataGridView7, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
+            Assert.True(Forms.Form7.Visible)
+            Assert.Equal({id, "Lathe", "admin"}, {Forms.Form7.TextBox25.Text, Forms.Form7.TextBox24.Text, Forms.Form7.TextBox18.Text})
+
+            f.RibbonButton14.RaiseClick()
+            Assert.Equal(CStr(f.DataGridView3.RowCount), Forms.Form10.TextBox25.Text)
+        Finally
+            Delete(f.TextBox25, id, f.Button54)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub EmployeeRowIsFoundAndOpensForm11()
+        Dim id = SaveNew(5, f.Button65, f.Button57, f.TextBox93, f.TextBox92, "Olga", f.Button42)
+        Try
+            f.TextBox45.Text = "Olga"
+            f.Button64.PerformClick()
+            Assert.Equal(id, CStr(f.DataGridView4.CurrentRow.Cells(0).Value))
+
+            f.TextBox92.Clear()
+            Raise(f.DataGridView4, "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal("Olga", f.TextBox92.Text)
+            Assert.True(Forms.Form11.Visible)
+            Assert.Equal({id, "Olga", "0"}, {Forms.Form11.TextBox93.Text, Forms.Form11.TextBox92.Text, Forms.Form11.TextBox84.Text})
+
+            f.RibbonButton18.RaiseClick()
+            Assert.Equal(CStr(f.DataGridView4.RowCount), Forms.Form11.TextBox93.Text)
+        Finally
+            Delete(f.TextBox93, id, f.Button56)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ExpenseRowIsFoundAndOpensForm12()
+        Dim id = SaveNew(8, f.Button66, f.Button27, f.TextBox34, f.TextBox29, "Fuel", f.Button44)
+        Try
+            f.TextBox46.Text = "Fuel"
+            f.Button30.PerformClick()
+            Assert.Equal(id, CStr(f.DataGridView5.CurrentRow.Cells(0).Value))
+
+            f.TextBox29.Clear()
+            Raise(f.DataGridView5, "OnDoubleClick", EventArgs.Empty)
+            Assert.Equal("Fuel", f.TextBox29.Text)
+            Assert.True(Forms.Form12.Visible)
+            Assert.Equal({id, "Fuel", "0"}, {Forms.Form12.TextBox34.Text, Forms.Form12.TextBox29.Text, Forms.Form12.ComboBox9.Text})
+
+            f.RibbonButton22.RaiseClick()
+            Assert.Equal(CStr(f.DataGridView5.RowCount), Forms.Form12.TextBox34.Text)
+        Finally
+            Delete(f.TextBox34, id, f.Button48)
+        End Try
+    End Sub
+
+    ' The binding navigators' save buttons write the typed tables that Form1's Load filled.
+    <Fact>
+    Public Sub NavigatorsSaveTheirTables()
+        Dim pages = {(3, f.BindingNavigator3, f.ToolStripButton17, "nameinventory", f.Button63, f.DataGridView3, f.TextBox25, f.Button54),
+                     (5, f.BindingNavigator5, f.ToolStripButton45, "firstname", f.Button65, f.DataGridView4, f.TextBox93, f.Button56),
+                     (8, f.BindingNavigator4, f.ToolStripButton31, "expense", f.Button66, f.DataGridView5, f.TextBox34, f.Button48)}
+        For Each p In pages
+            f.tabControl1.SelectedIndex = p.Item1
+            p.Item2.AddNewItem.PerformClick()
+            Dim current = CType(p.Item2.BindingSource.Current, DataRowView)
+            current(0) = 900 + p.Item1
+            current(p.Item4) = "navigator"
+            Assert.Equal({"Data Saved"}, UI.Answering(Sub() p.Item3.PerformClick()))
+            p.Item5.PerformClick()
+            Assert.Equal("navigator", Cells(p.Item6, CStr(900 + p.Item1))(1))
+            Delete(p.Item7, CStr(900 + p.Item1), p.Item8)
+        Next
+    End Sub
+
+    ' Each picture button shows the chosen file and keeps its path; a click on the picture opens
+    ' the window that shows it.
+    <Fact>
+    Public Sub PictureButtonsShowTheFileAndOpenItsWindow()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "picture.bmp")
+        Using b As New Bitmap(8, 8)
+            b.Save(file, Imaging.ImageFormat.Bmp)
+        End Using
+        Dim pages = {(3, f.Button24, f.PictureBox3, f.TextBox81, GetType(Form3)),
+                     (5, f.Button12, f.PictureBox4, f.TextBox84, GetType(Form4)),
+                     (8, f.Button10, f.PictureBox6, f.TextBox39, GetType(Form5))}
+        For Each p In pages
+            f.tabControl1.SelectedIndex = p.Item1
+            UI.Answering(Sub() p.Item2.PerformClick(), file)
+            Assert.Equal(file, p.Item4.Text)
+            Assert.NotNull(p.Item3.Image)
+            Raise(p.Item3, "OnClick", EventArgs.Empty)
+            Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(w) w.GetType() Is p.Item5 AndAlso w.Visible)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ExpenseWithoutIdShowsTheOleDbErrorAndStillReloads()
+        f.tabControl1.SelectedIndex = 8
+        f.Button66.PerformClick()
+        Dim before = Ids(f.DataGridView5)
+        f.DataGridView5.DataSource = Nothing
+        f.Button27.PerformClick()
+        f.TextBox34.Clear()
+        Dim seen = UI.Answering(Sub() f.Button44.PerformClick())
+        Assert.Single(seen)
+        Assert.Contains("mismatch", seen(0))
+        Assert.Equal(before, Ids(f.DataGridView5))
+    End Sub
+End Class
