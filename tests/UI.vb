@@ -41,6 +41,30 @@ Friend Module UI
         Return seen
     End Function
 
+    ' Clicks a ribbon's tab, panel, button or orb menu item as the mouse does: a left press and
+    ' release at its middle (for an orb menu item, on the orb first, then in its drop-down).
+    Friend Sub ClickRibbon(ribbon As Ribbon, element As Object)
+        ribbon.Arrange()
+        If TypeOf element Is RibbonOrbMenuItem Then
+            Press(ribbon, ribbon.OrbBounds)
+            ribbon.OrbDropDown.Arrange()
+            Press(ribbon.OrbDropDown, CType(element, RibbonButton).Bounds)
+        ElseIf TypeOf element Is RibbonTab Then
+            Press(ribbon, CType(element, RibbonTab).Bounds)
+        ElseIf TypeOf element Is RibbonPanel Then
+            Press(ribbon, CType(element, RibbonPanel).Bounds)
+        Else
+            Press(ribbon, CType(element, RibbonButton).Bounds)
+        End If
+    End Sub
+
+    Private Sub Press(c As Control, r As Rectangle)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        Next
+    End Sub
+
     Friend Function Descendants(parent As Control) As List(Of Control)
         Dim all As New List(Of Control)
         For Each c As Control In parent.Controls
