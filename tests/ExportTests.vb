@@ -1,0 +1,34 @@
+' D3: a detail window's "Export to Excel" (Form8's RibbonButton5).
+Public Class ExportTests
+
+    <Fact>
+    Public Sub ExportSavesTheTitleAndTheFieldsToTheChosenFile()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "export-customer.xlsx")
+        IO.File.Delete(file)
+        Using f As New WindowsApplication5.Form8
+            f.Show()
+            f.TextBox6.Text = "Acme"
+            f.ComboBox11.Text = "Single"
+            f.TextBox62.Text = "Pays late"
+            Dim seen = UI.Answering(Sub() f.RibbonButton5.RaiseClick(), file)
+            Assert.Contains("File Saved Successfully.", seen)
+        End Using
+        Using stream = IO.File.OpenRead(file)
+            Dim sheet = NPOI.SS.UserModel.WorkbookFactory.Create(stream).GetSheetAt(0)
+            Assert.Equal("Customers - Customer Data", sheet.GetRow(0).GetCell(0).StringCellValue)
+            Assert.Equal("Acme", sheet.GetRow(2).GetCell(1).StringCellValue)
+            Assert.Equal("Single", sheet.GetRow(16).GetCell(1).StringCellValue)
+            Assert.Equal("Pays late", sheet.GetRow(20).GetCell(1).StringCellValue)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CancelledExportSavesNothingAndStillQuits()
+        Using f As New WindowsApplication5.Form8
+            f.Show()
+            Dim seen = UI.Answering(Sub() f.RibbonButton5.RaiseClick())
+            Assert.DoesNotContain("File Saved Successfully.", seen)
+        End Using
+        Assert.Empty(WindowsApplication5.Excel.Application.Running)
+    End Sub
+End Class
