@@ -137,6 +137,12 @@ Namespace Global.System.Windows.Forms
             SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
         End Sub
 
+        Protected Overrides ReadOnly Property DefaultSize As Drawing.Size
+            Get
+                Return New Drawing.Size(200, 165)
+            End Get
+        End Property
+
         Private ReadOnly Property ActiveTab As RibbonTab
             Get
                 If active Is Nothing OrElse Not Tabs.Contains(active) Then active = Tabs.FirstOrDefault()

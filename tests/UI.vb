@@ -42,7 +42,7 @@ Friend Module UI
     End Function
 
     ' Clicks a ribbon's tab, panel, button or orb menu item as the mouse does: a left press and
-    ' release at its middle (for an orb menu item, on the orb first, then in its drop-down).
+    ' release at its middle (a panel in its caption; an orb menu item after a click on the orb).
     Friend Sub ClickRibbon(ribbon As Ribbon, element As Object)
         ribbon.Arrange()
         If TypeOf element Is RibbonOrbMenuItem Then
@@ -52,7 +52,8 @@ Friend Module UI
         ElseIf TypeOf element Is RibbonTab Then
             Press(ribbon, CType(element, RibbonTab).Bounds)
         ElseIf TypeOf element Is RibbonPanel Then
-            Press(ribbon, CType(element, RibbonPanel).Bounds)
+            Dim b = CType(element, RibbonPanel).Bounds
+            Press(ribbon, New Rectangle(b.X + 1, b.Bottom - 4, 2, 2))
         Else
             Press(ribbon, CType(element, RibbonButton).Bounds)
         End If
