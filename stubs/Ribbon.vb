@@ -137,6 +137,12 @@ Namespace Global.System.Windows.Forms
             SetStyle(ControlStyles.OptimizedDoubleBuffer Or ControlStyles.AllPaintingInWmPaint Or ControlStyles.UserPaint Or ControlStyles.ResizeRedraw, True)
         End Sub
 
+        Protected Overrides ReadOnly Property DefaultSize As Drawing.Size
+            Get
+                Return New Drawing.Size(200, 165)
+            End Get
+        End Property
+
         Private ReadOnly Property ActiveTab As RibbonTab
             Get
                 If active Is Nothing OrElse Not Tabs.Contains(active) Then active = Tabs.FirstOrDefault()
@@ -173,7 +179,7 @@ Namespace Global.System.Windows.Forms
             Next
         End Sub
 
-        Private Function HitTest(pt As Point) As Object
+        Private Function HitTest(pt As Drawing.Point) As Object
             Arrange()
             If OrbBounds.Contains(pt) Then Return OrbDropDown
             Dim tab = Tabs.FirstOrDefault(Function(t) t.Bounds.Contains(pt))
@@ -262,7 +268,7 @@ Namespace Global.System.Windows.Forms
                 OrbDropDown.Hide()
             ElseIf OrbDropDown.Enabled AndAlso Parent IsNot Nothing Then
                 If OrbDropDown.Parent IsNot Parent Then Parent.Controls.Add(OrbDropDown)
-                OrbDropDown.Location = New Point(Left + OrbBounds.Left, Top + OrbBounds.Bottom)
+                OrbDropDown.Location = New Drawing.Point(Left + OrbBounds.Left, Top + OrbBounds.Bottom)
                 OrbDropDown.Show()
                 OrbDropDown.BringToFront()
                 OrbDropDown.Arrange()

@@ -41,6 +41,31 @@ Friend Module UI
         Return seen
     End Function
 
+    ' Clicks a ribbon's tab, panel, button or orb menu item as the mouse does: a left press and
+    ' release at its middle (a panel in its caption; an orb menu item after a click on the orb).
+    Friend Sub ClickRibbon(ribbon As Ribbon, element As Object)
+        ribbon.Arrange()
+        If TypeOf element Is RibbonOrbMenuItem Then
+            Press(ribbon, ribbon.OrbBounds)
+            ribbon.OrbDropDown.Arrange()
+            Press(ribbon.OrbDropDown, CType(element, RibbonButton).Bounds)
+        ElseIf TypeOf element Is RibbonTab Then
+            Press(ribbon, CType(element, RibbonTab).Bounds)
+        ElseIf TypeOf element Is RibbonPanel Then
+            Dim b = CType(element, RibbonPanel).Bounds
+            Press(ribbon, New Rectangle(b.X + 1, b.Bottom - 4, 2, 2))
+        Else
+            Press(ribbon, CType(element, RibbonButton).Bounds)
+        End If
+    End Sub
+
+    Private Sub Press(c As Control, r As Rectangle)
+        Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
+        For Each name In {"OnMouseDown", "OnMouseUp"}
+            GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
+        Next
+    End Sub
+
     Friend Function Descendants(parent As Control) As List(Of Control)
         Dim all As New List(Of Control)
         For Each c As Control In parent.Controls
