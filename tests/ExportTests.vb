@@ -10,7 +10,7 @@ Public Class ExportTests
             f.TextBox6.Text = "Acme"
             f.ComboBox11.Text = "Single"
             f.TextBox62.Text = "Pays late"
-            Dim seen = UI.Answering(Sub() f.RibbonButton5.RaiseClick(), file)
+            Dim seen = UI.Answering(Sub() UI.ClickRibbon(f.Ribbon1, f.RibbonButton5), file)
             Assert.Contains("File Saved Successfully.", seen)
         End Using
         Using stream = IO.File.OpenRead(file)
@@ -26,7 +26,7 @@ Public Class ExportTests
     Public Sub CancelledExportSavesNothingAndStillQuits()
         Using f As New WindowsApplication5.Form8
             f.Show()
-            Dim seen = UI.Answering(Sub() f.RibbonButton5.RaiseClick())
+            Dim seen = UI.Answering(Sub() UI.ClickRibbon(f.Ribbon1, f.RibbonButton5))
             Assert.DoesNotContain("File Saved Successfully.", seen)
         End Using
         Assert.Empty(WindowsApplication5.Excel.Application.Running)
