@@ -90,7 +90,7 @@ Namespace Excel
                 If pair.Value.Bold OrElse pair.Value.Size > 0 Then
                     Dim font = sheet.Workbook.CreateFont()
                     font.IsBold = pair.Value.Bold
-                    If pair.Value.Size > 0 Then font.FontHeight = pair.Value.Size * 20
+                    font.FontHeightInPoints = If(pair.Value.Size > 0, pair.Value.Size, sheet.Workbook.GetFontAt(0).FontHeightInPoints)
                     cell.CellStyle = sheet.Workbook.CreateCellStyle()
                     cell.CellStyle.SetFont(font)
                 End If
@@ -98,7 +98,7 @@ Namespace Excel
         End Sub
     End Class
 
-    ' What one cell holds; a Size of 0 keeps the default size.
+    ' What one cell holds; a Size of 0 keeps the workbook's default size.
     Friend Class Cell
         Friend Value As Object
         Friend Bold As Boolean
