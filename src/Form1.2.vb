@@ -236,7 +236,7 @@ Partial Public Class Form1
     ''' 8) is shared with the TreeView2, 3, 4, 5 and 7 handlers that carry Handles clauses. Keep
     ''' them in step when tab pages are added or reordered.
     ''' </summary>
-    Private Sub TreeView6_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView6.AfterSelect
+    Private Sub TreeView6_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView6.AfterSelect, TreeView1.AfterSelect, TreeView8.AfterSelect, TreeView9.AfterSelect
         ' Only mouse selections switch tabs. A node selected from code or by keyboard leaves the
         ' current page alone.
         If e.Action = TreeViewAction.ByMouse Then
@@ -286,6 +286,10 @@ Partial Public Class Form1
         End If
 
 
+    End Sub
+
+    Private Sub CheckedListBox6_SelectedIndexChanged(sender As Object, e As EventArgs) Handles CheckedListBox6.SelectedIndexChanged
+        TreeView6_AfterSelect(sender, New TreeViewEventArgs(New TreeNode(CheckedListBox6.Text), TreeViewAction.ByMouse))
     End Sub
 
 

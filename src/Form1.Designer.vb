@@ -98,6 +98,243 @@ Partial Class Form1
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
         '[frame: new]
+        Dim TreeNode1 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode2 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode3 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode4 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode5 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode6 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode7 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim TreeNode8 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode9 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode10 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode11 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode12 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode13 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode14 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim TreeNode15 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode16 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode17 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode18 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode19 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode20 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode21 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim TreeNode22 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode23 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode24 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode25 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode26 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode27 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode28 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim TreeNode29 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode30 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode31 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode32 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode33 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode34 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode35 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim TreeNode36 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode37 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode38 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode39 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode40 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode41 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode42 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim TreeNode43 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode44 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode45 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode46 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode47 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode48 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode49 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim TreeNode50 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode51 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode52 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode53 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode54 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode55 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode56 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim TreeNode57 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
+        Dim TreeNode58 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
+        Dim TreeNode59 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
+        Dim TreeNode60 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Inventory")
+        Dim TreeNode61 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
+        Dim TreeNode62 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
+        Dim TreeNode63 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
+        Dim ChartArea1 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Series1 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim ChartArea2 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Series2 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Dim ChartArea11 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
+        Dim Series11 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ShowSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.AdministratívnaZónaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ZoznamUžívateľovToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OProgrameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OProgrameToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Ribbon1 = New System.Windows.Forms.Ribbon()
+        Me.RibbonOrbMenuItem1 = New System.Windows.Forms.RibbonOrbMenuItem()
+        Me.RibbonTab8 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonTab1 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonPanel1 = New System.Windows.Forms.RibbonPanel()
+        Me.RibbonButton2 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton5 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonTab2 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonPanel3 = New System.Windows.Forms.RibbonPanel()
+        Me.RibbonButton10 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton13 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonTab3 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonPanel5 = New System.Windows.Forms.RibbonPanel()
+        Me.RibbonButton14 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton17 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonTab9 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonTab4 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonPanel6 = New System.Windows.Forms.RibbonPanel()
+        Me.RibbonButton18 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton21 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonTab10 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonTab6 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonTab5 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonPanel7 = New System.Windows.Forms.RibbonPanel()
+        Me.RibbonButton22 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton25 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonTab11 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonPanel2 = New System.Windows.Forms.RibbonPanel()
+        Me.RibbonButton26 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton27 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonTab7 = New System.Windows.Forms.RibbonTab()
+        Me.RibbonPanel9 = New System.Windows.Forms.RibbonPanel()
+        Me.RibbonButton39 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton40 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton41 = New System.Windows.Forms.RibbonButton()
+        Me.RibbonButton42 = New System.Windows.Forms.RibbonButton()
+        Me.tabControl1 = New System.Windows.Forms.TabControl()
+        Me.tabPage1 = New System.Windows.Forms.TabPage()
+        Me.NaviBar9 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand33 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup3 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView9 = New System.Windows.Forms.TreeView()
+        Me.NaviGroup4 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.CheckedListBox9 = New System.Windows.Forms.CheckedListBox()
+        Me.NaviBand34 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviBand35 = New Guifreaks.NavigationBar.NaviBand()
+        Me.Label147 = New System.Windows.Forms.Label()
+        Me.TextBox79 = New System.Windows.Forms.TextBox()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button29 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.PictureBox1 = New System.Windows.Forms.PictureBox()
+        Me.TextBox57 = New System.Windows.Forms.TextBox()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.PictureBox2 = New System.Windows.Forms.PictureBox()
+        Me.Button47 = New System.Windows.Forms.Button()
+        Me.TabPage2 = New System.Windows.Forms.TabPage()
+        Me.NaviBar2 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand5 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup5 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView1 = New System.Windows.Forms.TreeView()
+        Me.TabPage3 = New System.Windows.Forms.TabPage()
+        Me.NaviBar3 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand9 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup9 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView2 = New System.Windows.Forms.TreeView()
+        Me.TabPage4 = New System.Windows.Forms.TabPage()
+        Me.NaviBar4 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand13 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup11 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView3 = New System.Windows.Forms.TreeView()
+        Me.TabPage5 = New System.Windows.Forms.TabPage()
+        Me.NaviBar5 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand17 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup13 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView4 = New System.Windows.Forms.TreeView()
+        Me.Label131 = New System.Windows.Forms.Label()
+        Me.Chart1 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.Label132 = New System.Windows.Forms.Label()
+        Me.Chart2 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.Label133 = New System.Windows.Forms.Label()
+        Me.Chart11 = New System.Windows.Forms.DataVisualization.Charting.Chart()
+        Me.TabPage6 = New System.Windows.Forms.TabPage()
+        Me.NaviBar6 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand21 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup15 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView5 = New System.Windows.Forms.TreeView()
+        Me.NaviGroup16 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.CheckedListBox6 = New System.Windows.Forms.CheckedListBox()
+        Me.TabPage7 = New System.Windows.Forms.TabPage()
+        Me.NaviBar7 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand25 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup17 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView6 = New System.Windows.Forms.TreeView()
+        Me.BindingNavigator6 = New System.Windows.Forms.BindingNavigator(Me.components)
+        Me.ToolStripButton67 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton68 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator18 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripTextBox5 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripLabel5 = New System.Windows.Forms.ToolStripLabel()
+        Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton69 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton70 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripSeparator20 = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripButton57 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton58 = New System.Windows.Forms.ToolStripButton()
+        Me.ToolStripButton59 = New System.Windows.Forms.ToolStripButton()
+        Me.Button67 = New System.Windows.Forms.Button()
+        Me.TextBox87 = New System.Windows.Forms.TextBox()
+        Me.Button31 = New System.Windows.Forms.Button()
+        Me.DataGridView6 = New System.Windows.Forms.DataGridView()
+        Me.Label88 = New System.Windows.Forms.Label()
+        Me.TextBox63 = New System.Windows.Forms.TextBox()
+        Me.Label65 = New System.Windows.Forms.Label()
+        Me.TextBox49 = New System.Windows.Forms.TextBox()
+        Me.Label64 = New System.Windows.Forms.Label()
+        Me.TextBox48 = New System.Windows.Forms.TextBox()
+        Me.Label34 = New System.Windows.Forms.Label()
+        Me.TextBox47 = New System.Windows.Forms.TextBox()
+        Me.Label83 = New System.Windows.Forms.Label()
+        Me.TextBox44 = New System.Windows.Forms.TextBox()
+        Me.Label96 = New System.Windows.Forms.Label()
+        Me.ComboBox13 = New System.Windows.Forms.ComboBox()
+        Me.Label97 = New System.Windows.Forms.Label()
+        Me.TextBox66 = New System.Windows.Forms.TextBox()
+        Me.Label98 = New System.Windows.Forms.Label()
+        Me.TextBox67 = New System.Windows.Forms.TextBox()
+        Me.TabPage8 = New System.Windows.Forms.TabPage()
+        Me.NaviBar1 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand1 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup1 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView8 = New System.Windows.Forms.TreeView()
+        Me.Label148 = New System.Windows.Forms.Label()
+        Me.TextBox85 = New System.Windows.Forms.TextBox()
+        Me.Button58 = New System.Windows.Forms.Button()
+        Me.Label149 = New System.Windows.Forms.Label()
+        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.TabPage9 = New System.Windows.Forms.TabPage()
+        Me.NaviBar8 = New Guifreaks.NavigationBar.NaviBar()
+        Me.NaviBand29 = New Guifreaks.NavigationBar.NaviBand()
+        Me.NaviGroup19 = New Guifreaks.NavigationBar.NaviGroup()
+        Me.TreeView7 = New System.Windows.Forms.TreeView()
+        Me.TabPage10 = New System.Windows.Forms.TabPage()
+        Me.PictureBox7 = New System.Windows.Forms.PictureBox()
+        Me.Label150 = New System.Windows.Forms.Label()
+        Me.Label151 = New System.Windows.Forms.Label()
+        Me.DatabaseDataSet1 = New WindowsApplication5.DatabaseDataSet1()
+        Me.InvoicesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.InvoicesTableAdapter = New WindowsApplication5.DatabaseDataSet1TableAdapters.InvoicesTableAdapter()
+        Me.DatabaseDataSet2 = New WindowsApplication5.DatabaseDataSet2()
+        Me.CustomersBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.CustomersTableAdapter = New WindowsApplication5.DatabaseDataSet2TableAdapters.CustomersTableAdapter()
+        Me.DatabaseDataSet5 = New WindowsApplication5.DatabaseDataSet5()
+        Me.EmployeesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.EmployeesTableAdapter = New WindowsApplication5.DatabaseDataSet5TableAdapters.EmployeesTableAdapter()
+        Me.DatabaseDataSet6 = New WindowsApplication5.DatabaseDataSet6()
+        Me.ExpensesBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.ExpensesTableAdapter = New WindowsApplication5.DatabaseDataSet6TableAdapters.ExpensesTableAdapter()
+        Me.DatabaseDataSet7 = New WindowsApplication5.DatabaseDataSet7()
+        Me.InventoryBindingSource = New System.Windows.Forms.BindingSource(Me.components)
+        Me.InventoryTableAdapter = New WindowsApplication5.DatabaseDataSet7TableAdapters.InventoryTableAdapter()
         '[/frame: new]
         '
         '[customers, invoices: new]
@@ -107,6 +344,44 @@ Partial Class Form1
         '[/inventory, employees, expenses: new]
         '
         '[frame: suspend]
+        Me.MenuStrip1.SuspendLayout()
+        Me.tabControl1.SuspendLayout()
+        Me.tabPage1.SuspendLayout()
+        Me.NaviBar9.SuspendLayout()
+        Me.TabPage2.SuspendLayout()
+        Me.NaviBar2.SuspendLayout()
+        Me.TabPage3.SuspendLayout()
+        Me.NaviBar3.SuspendLayout()
+        Me.TabPage4.SuspendLayout()
+        Me.NaviBar4.SuspendLayout()
+        Me.TabPage5.SuspendLayout()
+        Me.NaviBar5.SuspendLayout()
+        Me.TabPage6.SuspendLayout()
+        Me.NaviBar6.SuspendLayout()
+        Me.TabPage7.SuspendLayout()
+        Me.NaviBar7.SuspendLayout()
+        Me.TabPage8.SuspendLayout()
+        Me.NaviBar1.SuspendLayout()
+        Me.TabPage9.SuspendLayout()
+        Me.NaviBar8.SuspendLayout()
+        Me.TabPage10.SuspendLayout()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.BindingNavigator6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DataGridView6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.BindingNavigator6.SuspendLayout()
+        CType(Me.DatabaseDataSet1, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.InvoicesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DatabaseDataSet2, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.CustomersBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DatabaseDataSet5, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.EmployeesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DatabaseDataSet6, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.ExpensesBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.DatabaseDataSet7, System.ComponentModel.ISupportInitialize).BeginInit()
+        CType(Me.InventoryBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
+        Me.SuspendLayout()
         '[/frame: suspend]
         '
         '[customers, invoices: suspend]
@@ -116,6 +391,1316 @@ Partial Class Form1
         '[/inventory, employees, expenses: suspend]
         '
         '[frame: properties]
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.AdministratívnaZónaToolStripMenuItem, Me.OProgrameToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(1280, 24)
+        Me.MenuStrip1.TabIndex = 0
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'FileToolStripMenuItem
+        '
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ShowSettingsToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Text = "File"
+        '
+        'ShowSettingsToolStripMenuItem
+        '
+        Me.ShowSettingsToolStripMenuItem.Name = "ShowSettingsToolStripMenuItem"
+        Me.ShowSettingsToolStripMenuItem.Text = "Show settings"
+        '
+        'AdministratívnaZónaToolStripMenuItem
+        '
+        Me.AdministratívnaZónaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ZoznamUžívateľovToolStripMenuItem})
+        Me.AdministratívnaZónaToolStripMenuItem.Name = "AdministratívnaZónaToolStripMenuItem"
+        Me.AdministratívnaZónaToolStripMenuItem.Text = "Administratívna zóna"
+        '
+        'ZoznamUžívateľovToolStripMenuItem
+        '
+        Me.ZoznamUžívateľovToolStripMenuItem.Name = "ZoznamUžívateľovToolStripMenuItem"
+        Me.ZoznamUžívateľovToolStripMenuItem.Text = "Zoznam užívateľov"
+        '
+        'OProgrameToolStripMenuItem
+        '
+        Me.OProgrameToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OProgrameToolStripMenuItem1})
+        Me.OProgrameToolStripMenuItem.Name = "OProgrameToolStripMenuItem"
+        Me.OProgrameToolStripMenuItem.Text = "Nápoveda"
+        '
+        'OProgrameToolStripMenuItem1
+        '
+        Me.OProgrameToolStripMenuItem1.Name = "OProgrameToolStripMenuItem1"
+        Me.OProgrameToolStripMenuItem1.Text = "O programe"
+        '
+        'tabControl1
+        '
+        Me.tabControl1.Controls.Add(Me.tabPage1)
+        Me.tabControl1.Controls.Add(Me.TabPage2)
+        Me.tabControl1.Controls.Add(Me.TabPage3)
+        Me.tabControl1.Controls.Add(Me.TabPage4)
+        Me.tabControl1.Controls.Add(Me.TabPage5)
+        Me.tabControl1.Controls.Add(Me.TabPage6)
+        Me.tabControl1.Controls.Add(Me.TabPage7)
+        Me.tabControl1.Controls.Add(Me.TabPage8)
+        Me.tabControl1.Controls.Add(Me.TabPage9)
+        Me.tabControl1.Controls.Add(Me.TabPage10)
+        Me.tabControl1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.tabControl1.Location = New System.Drawing.Point(0, 174)
+        Me.tabControl1.Name = "tabControl1"
+        Me.tabControl1.SelectedIndex = 0
+        Me.tabControl1.Size = New System.Drawing.Size(1280, 726)
+        Me.tabControl1.TabIndex = 2
+        '
+        'tabPage1
+        '
+        Me.tabPage1.AutoScroll = True
+        Me.tabPage1.Controls.Add(Me.Label147)
+        Me.tabPage1.Controls.Add(Me.TextBox79)
+        Me.tabPage1.Controls.Add(Me.Button2)
+        Me.tabPage1.Controls.Add(Me.Button29)
+        Me.tabPage1.Controls.Add(Me.Button1)
+        Me.tabPage1.Controls.Add(Me.PictureBox1)
+        Me.tabPage1.Controls.Add(Me.TextBox57)
+        Me.tabPage1.Controls.Add(Me.Button11)
+        Me.tabPage1.Controls.Add(Me.PictureBox2)
+        Me.tabPage1.Controls.Add(Me.Button47)
+        Me.tabPage1.Controls.Add(Me.NaviBar9)
+        Me.tabPage1.Location = New System.Drawing.Point(4, 22)
+        Me.tabPage1.Name = "tabPage1"
+        Me.tabPage1.Padding = New System.Windows.Forms.Padding(3)
+        Me.tabPage1.Size = New System.Drawing.Size(1272, 700)
+        Me.tabPage1.TabIndex = 0
+        Me.tabPage1.Text = "Main"
+        Me.tabPage1.UseVisualStyleBackColor = True
+        '
+        'NaviBar9
+        '
+        Me.NaviBar9.ActiveBand = Me.NaviBand33
+        Me.NaviBar9.Controls.Add(Me.NaviBand33)
+        Me.NaviBar9.Controls.Add(Me.NaviBand34)
+        Me.NaviBar9.Controls.Add(Me.NaviBand35)
+        Me.NaviBar9.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar9.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar9.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar9.Name = "NaviBar9"
+        Me.NaviBar9.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar9.TabIndex = 0
+        '
+        'NaviBand33
+        '
+        Me.NaviBand33.ClientArea.Controls.Add(Me.NaviGroup4)
+        Me.NaviBand33.ClientArea.Controls.Add(Me.NaviGroup3)
+        Me.NaviBand33.Name = "NaviBand33"
+        Me.NaviBand33.Text = "Navigation"
+        '
+        'NaviGroup3
+        '
+        Me.NaviGroup3.Controls.Add(Me.TreeView9)
+        Me.NaviGroup3.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup3.Name = "NaviGroup3"
+        Me.NaviGroup3.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup3.Text = "Sections"
+        '
+        'TreeView9
+        '
+        Me.TreeView9.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView9.Name = "TreeView9"
+        Me.TreeView9.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode1, TreeNode2, TreeNode3, TreeNode4, TreeNode5, TreeNode6, TreeNode7})
+        Me.TreeView9.TabIndex = 0
+        '
+        'NaviGroup4
+        '
+        Me.NaviGroup4.Controls.Add(Me.CheckedListBox9)
+        Me.NaviGroup4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.NaviGroup4.Name = "NaviGroup4"
+        Me.NaviGroup4.Text = "Personal tasks"
+        '
+        'CheckedListBox9
+        '
+        Me.CheckedListBox9.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CheckedListBox9.FormattingEnabled = True
+        Me.CheckedListBox9.Name = "CheckedListBox9"
+        Me.CheckedListBox9.TabIndex = 1
+        '
+        'NaviBand34
+        '
+        Me.NaviBand34.Name = "NaviBand34"
+        Me.NaviBand34.Text = "Expenses"
+        '
+        'NaviBand35
+        '
+        Me.NaviBand35.Name = "NaviBand35"
+        Me.NaviBand35.Text = "Tasks"
+        '
+        'Label147
+        '
+        Me.Label147.AutoSize = True
+        Me.Label147.Location = New System.Drawing.Point(220, 23)
+        Me.Label147.Name = "Label147"
+        Me.Label147.Size = New System.Drawing.Size(130, 13)
+        Me.Label147.TabIndex = 1
+        Me.Label147.Text = "New task:"
+        '
+        'TextBox79
+        '
+        Me.TextBox79.Location = New System.Drawing.Point(300, 20)
+        Me.TextBox79.Name = "TextBox79"
+        Me.TextBox79.Size = New System.Drawing.Size(300, 20)
+        Me.TextBox79.TabIndex = 2
+        '
+        'Button2
+        '
+        Me.Button2.Location = New System.Drawing.Point(610, 18)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(100, 24)
+        Me.Button2.TabIndex = 3
+        Me.Button2.Text = "Add task"
+        Me.Button2.UseVisualStyleBackColor = True
+        '
+        'Button29
+        '
+        Me.Button29.Location = New System.Drawing.Point(720, 18)
+        Me.Button29.Name = "Button29"
+        Me.Button29.Size = New System.Drawing.Size(100, 24)
+        Me.Button29.TabIndex = 4
+        Me.Button29.Text = "Remove task"
+        Me.Button29.UseVisualStyleBackColor = True
+        '
+        'Button1
+        '
+        Me.Button1.Location = New System.Drawing.Point(830, 18)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(100, 24)
+        Me.Button1.TabIndex = 5
+        Me.Button1.Text = "Save tasks"
+        Me.Button1.UseVisualStyleBackColor = True
+        '
+        'PictureBox1
+        '
+        Me.PictureBox1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox1.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBox1.TabStop = False
+        Me.PictureBox1.Location = New System.Drawing.Point(220, 60)
+        Me.PictureBox1.Name = "PictureBox1"
+        Me.PictureBox1.Size = New System.Drawing.Size(300, 200)
+        Me.PictureBox1.TabIndex = 6
+        '
+        'TextBox57
+        '
+        Me.TextBox57.Location = New System.Drawing.Point(220, 270)
+        Me.TextBox57.Name = "TextBox57"
+        Me.TextBox57.Size = New System.Drawing.Size(300, 20)
+        Me.TextBox57.TabIndex = 7
+        '
+        'Button11
+        '
+        Me.Button11.Location = New System.Drawing.Point(530, 268)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(100, 24)
+        Me.Button11.TabIndex = 8
+        Me.Button11.Text = "Load picture"
+        Me.Button11.UseVisualStyleBackColor = True
+        '
+        'PictureBox2
+        '
+        Me.PictureBox2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox2.SizeMode = System.Windows.Forms.PictureBoxSizeMode.Zoom
+        Me.PictureBox2.TabStop = False
+        Me.PictureBox2.Location = New System.Drawing.Point(560, 60)
+        Me.PictureBox2.Name = "PictureBox2"
+        Me.PictureBox2.Size = New System.Drawing.Size(200, 200)
+        Me.PictureBox2.TabIndex = 9
+        '
+        'Button47
+        '
+        Me.Button47.Location = New System.Drawing.Point(220, 310)
+        Me.Button47.Name = "Button47"
+        Me.Button47.Size = New System.Drawing.Size(100, 24)
+        Me.Button47.TabIndex = 10
+        Me.Button47.Text = "More functions"
+        Me.Button47.UseVisualStyleBackColor = True
+        '
+        'TabPage2
+        '
+        Me.TabPage2.AutoScroll = True
+        Me.TabPage2.Controls.Add(Me.NaviBar2)
+        Me.TabPage2.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage2.Name = "TabPage2"
+        Me.TabPage2.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage2.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage2.TabIndex = 1
+        Me.TabPage2.Text = "Customers"
+        Me.TabPage2.UseVisualStyleBackColor = True
+        '
+        'NaviBar2
+        '
+        Me.NaviBar2.ActiveBand = Me.NaviBand5
+        Me.NaviBar2.Controls.Add(Me.NaviBand5)
+        Me.NaviBar2.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar2.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar2.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar2.Name = "NaviBar2"
+        Me.NaviBar2.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar2.TabIndex = 0
+        '
+        'NaviBand5
+        '
+        Me.NaviBand5.ClientArea.Controls.Add(Me.NaviGroup5)
+        Me.NaviBand5.Name = "NaviBand5"
+        Me.NaviBand5.Text = "Navigation"
+        '
+        'NaviGroup5
+        '
+        Me.NaviGroup5.Controls.Add(Me.TreeView1)
+        Me.NaviGroup5.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup5.Name = "NaviGroup5"
+        Me.NaviGroup5.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup5.Text = "Sections"
+        '
+        'TreeView1
+        '
+        Me.TreeView1.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView1.Name = "TreeView1"
+        Me.TreeView1.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode8, TreeNode9, TreeNode10, TreeNode11, TreeNode12, TreeNode13, TreeNode14})
+        Me.TreeView1.TabIndex = 0
+        '
+        'TabPage3
+        '
+        Me.TabPage3.AutoScroll = True
+        Me.TabPage3.Controls.Add(Me.NaviBar3)
+        Me.TabPage3.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage3.Name = "TabPage3"
+        Me.TabPage3.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage3.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage3.TabIndex = 2
+        Me.TabPage3.Text = "Invoices"
+        Me.TabPage3.UseVisualStyleBackColor = True
+        '
+        'NaviBar3
+        '
+        Me.NaviBar3.ActiveBand = Me.NaviBand9
+        Me.NaviBar3.Controls.Add(Me.NaviBand9)
+        Me.NaviBar3.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar3.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar3.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar3.Name = "NaviBar3"
+        Me.NaviBar3.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar3.TabIndex = 0
+        '
+        'NaviBand9
+        '
+        Me.NaviBand9.ClientArea.Controls.Add(Me.NaviGroup9)
+        Me.NaviBand9.Name = "NaviBand9"
+        Me.NaviBand9.Text = "Navigation"
+        '
+        'NaviGroup9
+        '
+        Me.NaviGroup9.Controls.Add(Me.TreeView2)
+        Me.NaviGroup9.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup9.Name = "NaviGroup9"
+        Me.NaviGroup9.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup9.Text = "Sections"
+        '
+        'TreeView2
+        '
+        Me.TreeView2.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView2.Name = "TreeView2"
+        Me.TreeView2.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode15, TreeNode16, TreeNode17, TreeNode18, TreeNode19, TreeNode20, TreeNode21})
+        Me.TreeView2.TabIndex = 0
+        '
+        'TabPage4
+        '
+        Me.TabPage4.AutoScroll = True
+        Me.TabPage4.Controls.Add(Me.NaviBar4)
+        Me.TabPage4.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage4.Name = "TabPage4"
+        Me.TabPage4.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage4.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage4.TabIndex = 3
+        Me.TabPage4.Text = "Inventory"
+        Me.TabPage4.UseVisualStyleBackColor = True
+        '
+        'NaviBar4
+        '
+        Me.NaviBar4.ActiveBand = Me.NaviBand13
+        Me.NaviBar4.Controls.Add(Me.NaviBand13)
+        Me.NaviBar4.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar4.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar4.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar4.Name = "NaviBar4"
+        Me.NaviBar4.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar4.TabIndex = 0
+        '
+        'NaviBand13
+        '
+        Me.NaviBand13.ClientArea.Controls.Add(Me.NaviGroup11)
+        Me.NaviBand13.Name = "NaviBand13"
+        Me.NaviBand13.Text = "Navigation"
+        '
+        'NaviGroup11
+        '
+        Me.NaviGroup11.Controls.Add(Me.TreeView3)
+        Me.NaviGroup11.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup11.Name = "NaviGroup11"
+        Me.NaviGroup11.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup11.Text = "Sections"
+        '
+        'TreeView3
+        '
+        Me.TreeView3.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView3.Name = "TreeView3"
+        Me.TreeView3.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode22, TreeNode23, TreeNode24, TreeNode25, TreeNode26, TreeNode27, TreeNode28})
+        Me.TreeView3.TabIndex = 0
+        '
+        'TabPage5
+        '
+        Me.TabPage5.AutoScroll = True
+        Me.TabPage5.Controls.Add(Me.Label131)
+        Me.TabPage5.Controls.Add(Me.Chart1)
+        Me.TabPage5.Controls.Add(Me.Label132)
+        Me.TabPage5.Controls.Add(Me.Chart2)
+        Me.TabPage5.Controls.Add(Me.Label133)
+        Me.TabPage5.Controls.Add(Me.Chart11)
+        Me.TabPage5.Controls.Add(Me.NaviBar5)
+        Me.TabPage5.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage5.Name = "TabPage5"
+        Me.TabPage5.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage5.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage5.TabIndex = 4
+        Me.TabPage5.Text = "Graphs"
+        Me.TabPage5.UseVisualStyleBackColor = True
+        '
+        'NaviBar5
+        '
+        Me.NaviBar5.ActiveBand = Me.NaviBand17
+        Me.NaviBar5.Controls.Add(Me.NaviBand17)
+        Me.NaviBar5.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar5.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar5.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar5.Name = "NaviBar5"
+        Me.NaviBar5.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar5.TabIndex = 0
+        '
+        'NaviBand17
+        '
+        Me.NaviBand17.ClientArea.Controls.Add(Me.NaviGroup13)
+        Me.NaviBand17.Name = "NaviBand17"
+        Me.NaviBand17.Text = "Navigation"
+        '
+        'NaviGroup13
+        '
+        Me.NaviGroup13.Controls.Add(Me.TreeView4)
+        Me.NaviGroup13.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup13.Name = "NaviGroup13"
+        Me.NaviGroup13.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup13.Text = "Sections"
+        '
+        'TreeView4
+        '
+        Me.TreeView4.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView4.Name = "TreeView4"
+        Me.TreeView4.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode29, TreeNode30, TreeNode31, TreeNode32, TreeNode33, TreeNode34, TreeNode35})
+        Me.TreeView4.TabIndex = 0
+        '
+        'Label131
+        '
+        Me.Label131.AutoSize = True
+        Me.Label131.Location = New System.Drawing.Point(220, 20)
+        Me.Label131.Name = "Label131"
+        Me.Label131.Size = New System.Drawing.Size(130, 13)
+        Me.Label131.TabIndex = 0
+        Me.Label131.Text = "Invoices: total amounts"
+        '
+        'Chart1
+        '
+        ChartArea1.Name = "ChartArea1"
+        Me.Chart1.ChartAreas.Add(ChartArea1)
+        Me.Chart1.DataSource = Me.InvoicesBindingSource
+        Me.Chart1.Location = New System.Drawing.Point(220, 40)
+        Me.Chart1.Name = "Chart1"
+        Series1.ChartArea = "ChartArea1"
+        Series1.Name = "Totals"
+        Series1.XValueMember = "invoicenumber"
+        Series1.YValueMembers = "totalammount"
+        Me.Chart1.Series.Add(Series1)
+        Me.Chart1.Size = New System.Drawing.Size(500, 300)
+        Me.Chart1.TabIndex = 1
+        Me.Chart1.Text = "Chart1"
+        '
+        'Label132
+        '
+        Me.Label132.AutoSize = True
+        Me.Label132.Location = New System.Drawing.Point(750, 20)
+        Me.Label132.Name = "Label132"
+        Me.Label132.Size = New System.Drawing.Size(130, 13)
+        Me.Label132.TabIndex = 0
+        Me.Label132.Text = "Expenses: amounts"
+        '
+        'Chart2
+        '
+        ChartArea2.Name = "ChartArea1"
+        Me.Chart2.ChartAreas.Add(ChartArea2)
+        Me.Chart2.DataSource = Me.ExpensesBindingSource
+        Me.Chart2.Location = New System.Drawing.Point(750, 40)
+        Me.Chart2.Name = "Chart2"
+        Series2.ChartArea = "ChartArea1"
+        Series2.Name = "Amounts"
+        Series2.XValueMember = "expense"
+        Series2.YValueMembers = "ammount"
+        Me.Chart2.Series.Add(Series2)
+        Me.Chart2.Size = New System.Drawing.Size(500, 300)
+        Me.Chart2.TabIndex = 1
+        Me.Chart2.Text = "Chart2"
+        '
+        'Label133
+        '
+        Me.Label133.AutoSize = True
+        Me.Label133.Location = New System.Drawing.Point(220, 360)
+        Me.Label133.Name = "Label133"
+        Me.Label133.Size = New System.Drawing.Size(130, 13)
+        Me.Label133.TabIndex = 0
+        Me.Label133.Text = "Inventory: quantities"
+        '
+        'Chart11
+        '
+        ChartArea11.Name = "ChartArea1"
+        Me.Chart11.ChartAreas.Add(ChartArea11)
+        Me.Chart11.DataSource = Me.InventoryBindingSource
+        Me.Chart11.Location = New System.Drawing.Point(220, 380)
+        Me.Chart11.Name = "Chart11"
+        Series11.ChartArea = "ChartArea1"
+        Series11.Name = "Quantity"
+        Series11.XValueMember = "nameinventory"
+        Series11.YValueMembers = "quantity"
+        Me.Chart11.Series.Add(Series11)
+        Me.Chart11.Size = New System.Drawing.Size(500, 300)
+        Me.Chart11.TabIndex = 1
+        Me.Chart11.Text = "Chart11"
+        '
+        'TabPage6
+        '
+        Me.TabPage6.AutoScroll = True
+        Me.TabPage6.Controls.Add(Me.NaviBar6)
+        Me.TabPage6.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage6.Name = "TabPage6"
+        Me.TabPage6.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage6.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage6.TabIndex = 5
+        Me.TabPage6.Text = "Employees"
+        Me.TabPage6.UseVisualStyleBackColor = True
+        '
+        'NaviBar6
+        '
+        Me.NaviBar6.ActiveBand = Me.NaviBand21
+        Me.NaviBar6.Controls.Add(Me.NaviBand21)
+        Me.NaviBar6.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar6.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar6.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar6.Name = "NaviBar6"
+        Me.NaviBar6.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar6.TabIndex = 0
+        '
+        'NaviBand21
+        '
+        Me.NaviBand21.ClientArea.Controls.Add(Me.NaviGroup16)
+        Me.NaviBand21.ClientArea.Controls.Add(Me.NaviGroup15)
+        Me.NaviBand21.Name = "NaviBand21"
+        Me.NaviBand21.Text = "Navigation"
+        '
+        'NaviGroup15
+        '
+        Me.NaviGroup15.Controls.Add(Me.TreeView5)
+        Me.NaviGroup15.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup15.Name = "NaviGroup15"
+        Me.NaviGroup15.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup15.Text = "Sections"
+        '
+        'TreeView5
+        '
+        Me.TreeView5.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView5.Name = "TreeView5"
+        Me.TreeView5.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode36, TreeNode37, TreeNode38, TreeNode39, TreeNode40, TreeNode41, TreeNode42})
+        Me.TreeView5.TabIndex = 0
+        '
+        'NaviGroup16
+        '
+        Me.NaviGroup16.Controls.Add(Me.CheckedListBox6)
+        Me.NaviGroup16.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.NaviGroup16.Name = "NaviGroup16"
+        Me.NaviGroup16.Text = "Go to"
+        '
+        'CheckedListBox6
+        '
+        Me.CheckedListBox6.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.CheckedListBox6.FormattingEnabled = True
+        Me.CheckedListBox6.Items.AddRange(New Object() {"Main", "Customers", "Invoices", "Inventory", "Graphs", "Employees", "Expenses"})
+        Me.CheckedListBox6.Name = "CheckedListBox6"
+        Me.CheckedListBox6.TabIndex = 1
+        '
+        'TabPage7
+        '
+        Me.TabPage7.AutoScroll = True
+        Me.TabPage7.Controls.Add(Me.BindingNavigator6)
+        Me.TabPage7.Controls.Add(Me.Button67)
+        Me.TabPage7.Controls.Add(Me.TextBox87)
+        Me.TabPage7.Controls.Add(Me.Button31)
+        Me.TabPage7.Controls.Add(Me.DataGridView6)
+        Me.TabPage7.Controls.Add(Me.Label88)
+        Me.TabPage7.Controls.Add(Me.TextBox63)
+        Me.TabPage7.Controls.Add(Me.Label65)
+        Me.TabPage7.Controls.Add(Me.TextBox49)
+        Me.TabPage7.Controls.Add(Me.Label64)
+        Me.TabPage7.Controls.Add(Me.TextBox48)
+        Me.TabPage7.Controls.Add(Me.Label34)
+        Me.TabPage7.Controls.Add(Me.TextBox47)
+        Me.TabPage7.Controls.Add(Me.Label83)
+        Me.TabPage7.Controls.Add(Me.TextBox44)
+        Me.TabPage7.Controls.Add(Me.Label96)
+        Me.TabPage7.Controls.Add(Me.ComboBox13)
+        Me.TabPage7.Controls.Add(Me.Label97)
+        Me.TabPage7.Controls.Add(Me.TextBox66)
+        Me.TabPage7.Controls.Add(Me.Label98)
+        Me.TabPage7.Controls.Add(Me.TextBox67)
+        Me.TabPage7.Controls.Add(Me.NaviBar7)
+        Me.TabPage7.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage7.Name = "TabPage7"
+        Me.TabPage7.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage7.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage7.TabIndex = 6
+        Me.TabPage7.Text = "Admin zone"
+        Me.TabPage7.UseVisualStyleBackColor = True
+        '
+        'NaviBar7
+        '
+        Me.NaviBar7.ActiveBand = Me.NaviBand25
+        Me.NaviBar7.Controls.Add(Me.NaviBand25)
+        Me.NaviBar7.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar7.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar7.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar7.Name = "NaviBar7"
+        Me.NaviBar7.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar7.TabIndex = 0
+        '
+        'NaviBand25
+        '
+        Me.NaviBand25.ClientArea.Controls.Add(Me.NaviGroup17)
+        Me.NaviBand25.Name = "NaviBand25"
+        Me.NaviBand25.Text = "Navigation"
+        '
+        'NaviGroup17
+        '
+        Me.NaviGroup17.Controls.Add(Me.TreeView6)
+        Me.NaviGroup17.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup17.Name = "NaviGroup17"
+        Me.NaviGroup17.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup17.Text = "Sections"
+        '
+        'TreeView6
+        '
+        Me.TreeView6.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView6.Name = "TreeView6"
+        Me.TreeView6.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode43, TreeNode44, TreeNode45, TreeNode46, TreeNode47, TreeNode48, TreeNode49})
+        Me.TreeView6.TabIndex = 0
+        '
+        'BindingNavigator6
+        '
+        Me.BindingNavigator6.AddNewItem = Me.ToolStripButton57
+        Me.BindingNavigator6.BindingSource = Me.EmployeesBindingSource
+        Me.BindingNavigator6.CountItem = Me.ToolStripLabel5
+        Me.BindingNavigator6.DeleteItem = Me.ToolStripButton58
+        Me.BindingNavigator6.Dock = System.Windows.Forms.DockStyle.None
+        Me.BindingNavigator6.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripButton67, Me.ToolStripButton68, Me.ToolStripSeparator18, Me.ToolStripTextBox5, Me.ToolStripLabel5, Me.ToolStripSeparator19, Me.ToolStripButton69, Me.ToolStripButton70, Me.ToolStripSeparator20, Me.ToolStripButton57, Me.ToolStripButton58, Me.ToolStripButton59})
+        Me.BindingNavigator6.Location = New System.Drawing.Point(210, 3)
+        Me.BindingNavigator6.MoveFirstItem = Me.ToolStripButton67
+        Me.BindingNavigator6.MoveLastItem = Me.ToolStripButton70
+        Me.BindingNavigator6.MoveNextItem = Me.ToolStripButton69
+        Me.BindingNavigator6.MovePreviousItem = Me.ToolStripButton68
+        Me.BindingNavigator6.Name = "BindingNavigator6"
+        Me.BindingNavigator6.PositionItem = Me.ToolStripTextBox5
+        Me.BindingNavigator6.Size = New System.Drawing.Size(420, 25)
+        Me.BindingNavigator6.TabIndex = 1
+        Me.BindingNavigator6.Text = "BindingNavigator6"
+        '
+        'ToolStripButton67
+        '
+        Me.ToolStripButton67.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton67.Name = "ToolStripButton67"
+        Me.ToolStripButton67.Text = "First"
+        '
+        'ToolStripButton68
+        '
+        Me.ToolStripButton68.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton68.Name = "ToolStripButton68"
+        Me.ToolStripButton68.Text = "Previous"
+        '
+        'ToolStripSeparator18
+        '
+        Me.ToolStripSeparator18.Name = "ToolStripSeparator18"
+        '
+        'ToolStripTextBox5
+        '
+        Me.ToolStripTextBox5.Name = "ToolStripTextBox5"
+        Me.ToolStripTextBox5.AccessibleName = "Position"
+        Me.ToolStripTextBox5.Size = New System.Drawing.Size(50, 25)
+        Me.ToolStripTextBox5.Text = "0"
+        '
+        'ToolStripLabel5
+        '
+        Me.ToolStripLabel5.Name = "ToolStripLabel5"
+        Me.ToolStripLabel5.Text = "of {0}"
+        '
+        'ToolStripSeparator19
+        '
+        Me.ToolStripSeparator19.Name = "ToolStripSeparator19"
+        '
+        'ToolStripButton69
+        '
+        Me.ToolStripButton69.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton69.Name = "ToolStripButton69"
+        Me.ToolStripButton69.Text = "Next"
+        '
+        'ToolStripButton70
+        '
+        Me.ToolStripButton70.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton70.Name = "ToolStripButton70"
+        Me.ToolStripButton70.Text = "Last"
+        '
+        'ToolStripSeparator20
+        '
+        Me.ToolStripSeparator20.Name = "ToolStripSeparator20"
+        '
+        'ToolStripButton57
+        '
+        Me.ToolStripButton57.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton57.Name = "ToolStripButton57"
+        Me.ToolStripButton57.Text = "Add"
+        '
+        'ToolStripButton58
+        '
+        Me.ToolStripButton58.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton58.Name = "ToolStripButton58"
+        Me.ToolStripButton58.Text = "Delete"
+        '
+        'ToolStripButton59
+        '
+        Me.ToolStripButton59.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
+        Me.ToolStripButton59.Name = "ToolStripButton59"
+        Me.ToolStripButton59.Text = "Save"
+        '
+        'Button67
+        '
+        Me.Button67.Location = New System.Drawing.Point(650, 3)
+        Me.Button67.Name = "Button67"
+        Me.Button67.Size = New System.Drawing.Size(120, 24)
+        Me.Button67.TabIndex = 2
+        Me.Button67.Text = "Load employees"
+        Me.Button67.UseVisualStyleBackColor = True
+        '
+        'TextBox87
+        '
+        Me.TextBox87.Location = New System.Drawing.Point(800, 5)
+        Me.TextBox87.Name = "TextBox87"
+        Me.TextBox87.Size = New System.Drawing.Size(200, 20)
+        Me.TextBox87.TabIndex = 3
+        '
+        'Button31
+        '
+        Me.Button31.Location = New System.Drawing.Point(1010, 3)
+        Me.Button31.Name = "Button31"
+        Me.Button31.Size = New System.Drawing.Size(100, 24)
+        Me.Button31.TabIndex = 4
+        Me.Button31.Text = "Search"
+        Me.Button31.UseVisualStyleBackColor = True
+        '
+        'DataGridView6
+        '
+        Me.DataGridView6.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
+        Me.DataGridView6.Location = New System.Drawing.Point(210, 40)
+        Me.DataGridView6.Name = "DataGridView6"
+        Me.DataGridView6.Size = New System.Drawing.Size(1040, 300)
+        Me.DataGridView6.TabIndex = 5
+        '
+        'Label88
+        '
+        Me.Label88.AutoSize = True
+        Me.Label88.Location = New System.Drawing.Point(220, 363)
+        Me.Label88.Name = "Label88"
+        Me.Label88.Size = New System.Drawing.Size(130, 13)
+        Me.Label88.TabIndex = 10
+        Me.Label88.Text = "Employee ID:"
+        '
+        'TextBox63
+        '
+        Me.TextBox63.Location = New System.Drawing.Point(330, 360)
+        Me.TextBox63.Name = "TextBox63"
+        Me.TextBox63.Size = New System.Drawing.Size(250, 20)
+        Me.TextBox63.TabIndex = 11
+        '
+        'Label65
+        '
+        Me.Label65.AutoSize = True
+        Me.Label65.Location = New System.Drawing.Point(220, 393)
+        Me.Label65.Name = "Label65"
+        Me.Label65.Size = New System.Drawing.Size(130, 13)
+        Me.Label65.TabIndex = 12
+        Me.Label65.Text = "First name:"
+        '
+        'TextBox49
+        '
+        Me.TextBox49.Location = New System.Drawing.Point(330, 390)
+        Me.TextBox49.Name = "TextBox49"
+        Me.TextBox49.Size = New System.Drawing.Size(250, 20)
+        Me.TextBox49.TabIndex = 13
+        '
+        'Label64
+        '
+        Me.Label64.AutoSize = True
+        Me.Label64.Location = New System.Drawing.Point(220, 423)
+        Me.Label64.Name = "Label64"
+        Me.Label64.Size = New System.Drawing.Size(130, 13)
+        Me.Label64.TabIndex = 14
+        Me.Label64.Text = "Middle name:"
+        '
+        'TextBox48
+        '
+        Me.TextBox48.Location = New System.Drawing.Point(330, 420)
+        Me.TextBox48.Name = "TextBox48"
+        Me.TextBox48.Size = New System.Drawing.Size(250, 20)
+        Me.TextBox48.TabIndex = 15
+        '
+        'Label34
+        '
+        Me.Label34.AutoSize = True
+        Me.Label34.Location = New System.Drawing.Point(220, 453)
+        Me.Label34.Name = "Label34"
+        Me.Label34.Size = New System.Drawing.Size(130, 13)
+        Me.Label34.TabIndex = 16
+        Me.Label34.Text = "Surname:"
+        '
+        'TextBox47
+        '
+        Me.TextBox47.Location = New System.Drawing.Point(330, 450)
+        Me.TextBox47.Name = "TextBox47"
+        Me.TextBox47.Size = New System.Drawing.Size(250, 20)
+        Me.TextBox47.TabIndex = 17
+        '
+        'Label83
+        '
+        Me.Label83.AutoSize = True
+        Me.Label83.Location = New System.Drawing.Point(220, 483)
+        Me.Label83.Name = "Label83"
+        Me.Label83.Size = New System.Drawing.Size(130, 13)
+        Me.Label83.TabIndex = 18
+        Me.Label83.Text = "Job position:"
+        '
+        'TextBox44
+        '
+        Me.TextBox44.Location = New System.Drawing.Point(330, 480)
+        Me.TextBox44.Name = "TextBox44"
+        Me.TextBox44.Size = New System.Drawing.Size(250, 20)
+        Me.TextBox44.TabIndex = 19
+        '
+        'Label96
+        '
+        Me.Label96.AutoSize = True
+        Me.Label96.Location = New System.Drawing.Point(640, 363)
+        Me.Label96.Name = "Label96"
+        Me.Label96.Size = New System.Drawing.Size(130, 13)
+        Me.Label96.TabIndex = 20
+        Me.Label96.Text = "Access rights:"
+        '
+        'ComboBox13
+        '
+        Me.ComboBox13.Location = New System.Drawing.Point(750, 360)
+        Me.ComboBox13.Name = "ComboBox13"
+        Me.ComboBox13.Size = New System.Drawing.Size(250, 20)
+        Me.ComboBox13.TabIndex = 21
+        '
+        'Label97
+        '
+        Me.Label97.AutoSize = True
+        Me.Label97.Location = New System.Drawing.Point(640, 393)
+        Me.Label97.Name = "Label97"
+        Me.Label97.Size = New System.Drawing.Size(130, 13)
+        Me.Label97.TabIndex = 22
+        Me.Label97.Text = "User name:"
+        '
+        'TextBox66
+        '
+        Me.TextBox66.Location = New System.Drawing.Point(750, 390)
+        Me.TextBox66.Name = "TextBox66"
+        Me.TextBox66.Size = New System.Drawing.Size(250, 20)
+        Me.TextBox66.TabIndex = 23
+        '
+        'Label98
+        '
+        Me.Label98.AutoSize = True
+        Me.Label98.Location = New System.Drawing.Point(640, 423)
+        Me.Label98.Name = "Label98"
+        Me.Label98.Size = New System.Drawing.Size(130, 13)
+        Me.Label98.TabIndex = 24
+        Me.Label98.Text = "Password:"
+        '
+        'TextBox67
+        '
+        Me.TextBox67.Location = New System.Drawing.Point(750, 420)
+        Me.TextBox67.Name = "TextBox67"
+        Me.TextBox67.Size = New System.Drawing.Size(250, 20)
+        Me.TextBox67.TabIndex = 25
+        '
+        'TabPage8
+        '
+        Me.TabPage8.AutoScroll = True
+        Me.TabPage8.Controls.Add(Me.Label148)
+        Me.TabPage8.Controls.Add(Me.TextBox85)
+        Me.TabPage8.Controls.Add(Me.Button58)
+        Me.TabPage8.Controls.Add(Me.Label149)
+        Me.TabPage8.Controls.Add(Me.ComboBox1)
+        Me.TabPage8.Controls.Add(Me.NaviBar1)
+        Me.TabPage8.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage8.Name = "TabPage8"
+        Me.TabPage8.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage8.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage8.TabIndex = 7
+        Me.TabPage8.Text = "Settings"
+        Me.TabPage8.UseVisualStyleBackColor = True
+        '
+        'NaviBar1
+        '
+        Me.NaviBar1.ActiveBand = Me.NaviBand1
+        Me.NaviBar1.Controls.Add(Me.NaviBand1)
+        Me.NaviBar1.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar1.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar1.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar1.Name = "NaviBar1"
+        Me.NaviBar1.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar1.TabIndex = 0
+        '
+        'NaviBand1
+        '
+        Me.NaviBand1.ClientArea.Controls.Add(Me.NaviGroup1)
+        Me.NaviBand1.Name = "NaviBand1"
+        Me.NaviBand1.Text = "Navigation"
+        '
+        'NaviGroup1
+        '
+        Me.NaviGroup1.Controls.Add(Me.TreeView8)
+        Me.NaviGroup1.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup1.Name = "NaviGroup1"
+        Me.NaviGroup1.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup1.Text = "Sections"
+        '
+        'TreeView8
+        '
+        Me.TreeView8.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView8.Name = "TreeView8"
+        Me.TreeView8.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode50, TreeNode51, TreeNode52, TreeNode53, TreeNode54, TreeNode55, TreeNode56})
+        Me.TreeView8.TabIndex = 0
+        '
+        'Label148
+        '
+        Me.Label148.AutoSize = True
+        Me.Label148.Location = New System.Drawing.Point(220, 23)
+        Me.Label148.Name = "Label148"
+        Me.Label148.Size = New System.Drawing.Size(130, 13)
+        Me.Label148.TabIndex = 1
+        Me.Label148.Text = "Database file:"
+        '
+        'TextBox85
+        '
+        Me.TextBox85.Location = New System.Drawing.Point(350, 20)
+        Me.TextBox85.Name = "TextBox85"
+        Me.TextBox85.Size = New System.Drawing.Size(500, 20)
+        Me.TextBox85.TabIndex = 2
+        Me.TextBox85.Text = "|DataDirectory|\Database.accdb"
+        '
+        'Button58
+        '
+        Me.Button58.Location = New System.Drawing.Point(860, 18)
+        Me.Button58.Name = "Button58"
+        Me.Button58.Size = New System.Drawing.Size(100, 24)
+        Me.Button58.TabIndex = 3
+        Me.Button58.Text = "Browse..."
+        Me.Button58.UseVisualStyleBackColor = True
+        '
+        'Label149
+        '
+        Me.Label149.AutoSize = True
+        Me.Label149.Location = New System.Drawing.Point(220, 63)
+        Me.Label149.Name = "Label149"
+        Me.Label149.Size = New System.Drawing.Size(130, 13)
+        Me.Label149.TabIndex = 4
+        Me.Label149.Text = "Navigation bar style:"
+        '
+        'ComboBox1
+        '
+        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox1.FormattingEnabled = True
+        Me.ComboBox1.Items.AddRange(New Object() {"Office 2003 Blue", "Office 2003 Green", "Office 2003 Silver", "Office 2007 Blue", "Office 2007 Black", "Office 2007 Silver", "Office 2010", "Office Guifreaks"})
+        Me.ComboBox1.Location = New System.Drawing.Point(350, 60)
+        Me.ComboBox1.Name = "ComboBox1"
+        Me.ComboBox1.Size = New System.Drawing.Size(200, 21)
+        Me.ComboBox1.TabIndex = 5
+        '
+        'TabPage9
+        '
+        Me.TabPage9.AutoScroll = True
+        Me.TabPage9.Controls.Add(Me.NaviBar8)
+        Me.TabPage9.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage9.Name = "TabPage9"
+        Me.TabPage9.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage9.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage9.TabIndex = 8
+        Me.TabPage9.Text = "Expenses"
+        Me.TabPage9.UseVisualStyleBackColor = True
+        '
+        'NaviBar8
+        '
+        Me.NaviBar8.ActiveBand = Me.NaviBand29
+        Me.NaviBar8.Controls.Add(Me.NaviBand29)
+        Me.NaviBar8.Dock = System.Windows.Forms.DockStyle.Left
+        Me.NaviBar8.LayoutStyle = Guifreaks.NavigationBar.NaviLayoutStyle.Office2007Blue
+        Me.NaviBar8.Location = New System.Drawing.Point(3, 3)
+        Me.NaviBar8.Name = "NaviBar8"
+        Me.NaviBar8.Size = New System.Drawing.Size(200, 694)
+        Me.NaviBar8.TabIndex = 0
+        '
+        'NaviBand29
+        '
+        Me.NaviBand29.ClientArea.Controls.Add(Me.NaviGroup19)
+        Me.NaviBand29.Name = "NaviBand29"
+        Me.NaviBand29.Text = "Navigation"
+        '
+        'NaviGroup19
+        '
+        Me.NaviGroup19.Controls.Add(Me.TreeView7)
+        Me.NaviGroup19.Dock = System.Windows.Forms.DockStyle.Top
+        Me.NaviGroup19.Name = "NaviGroup19"
+        Me.NaviGroup19.Size = New System.Drawing.Size(196, 170)
+        Me.NaviGroup19.Text = "Sections"
+        '
+        'TreeView7
+        '
+        Me.TreeView7.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.TreeView7.Name = "TreeView7"
+        Me.TreeView7.Nodes.AddRange(New System.Windows.Forms.TreeNode() {TreeNode57, TreeNode58, TreeNode59, TreeNode60, TreeNode61, TreeNode62, TreeNode63})
+        Me.TreeView7.TabIndex = 0
+        '
+        'TabPage10
+        '
+        Me.TabPage10.AutoScroll = True
+        Me.TabPage10.Controls.Add(Me.PictureBox7)
+        Me.TabPage10.Controls.Add(Me.Label150)
+        Me.TabPage10.Controls.Add(Me.Label151)
+        Me.TabPage10.Location = New System.Drawing.Point(4, 22)
+        Me.TabPage10.Name = "TabPage10"
+        Me.TabPage10.Padding = New System.Windows.Forms.Padding(3)
+        Me.TabPage10.Size = New System.Drawing.Size(1272, 700)
+        Me.TabPage10.TabIndex = 9
+        Me.TabPage10.Text = "Help"
+        Me.TabPage10.UseVisualStyleBackColor = True
+        '
+        'PictureBox7
+        '
+        Me.PictureBox7.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PictureBox7.TabStop = False
+        Me.PictureBox7.Location = New System.Drawing.Point(20, 20)
+        Me.PictureBox7.Name = "PictureBox7"
+        Me.PictureBox7.Size = New System.Drawing.Size(200, 200)
+        Me.PictureBox7.TabIndex = 0
+        '
+        'Label150
+        '
+        Me.Label150.AutoSize = True
+        Me.Label150.Location = New System.Drawing.Point(240, 20)
+        Me.Label150.Name = "Label150"
+        Me.Label150.Size = New System.Drawing.Size(130, 13)
+        Me.Label150.TabIndex = 1
+        Me.Label150.Text = "Help and support are on the vendor's web site:"
+        '
+        'Label151
+        '
+        Me.Label151.AutoSize = True
+        Me.Label151.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Label151.ForeColor = System.Drawing.Color.Blue
+        Me.Label151.Location = New System.Drawing.Point(240, 45)
+        Me.Label151.Name = "Label151"
+        Me.Label151.Size = New System.Drawing.Size(130, 13)
+        Me.Label151.TabIndex = 2
+        Me.Label151.Text = "http://www.vendor.example"
+        '
+        'DatabaseDataSet1
+        '
+        Me.DatabaseDataSet1.DataSetName = "DatabaseDataSet1"
+        Me.DatabaseDataSet1.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'InvoicesBindingSource
+        '
+        Me.InvoicesBindingSource.DataMember = "Invoices"
+        Me.InvoicesBindingSource.DataSource = Me.DatabaseDataSet1
+        '
+        'InvoicesTableAdapter
+        '
+        Me.InvoicesTableAdapter.ClearBeforeFill = True
+        '
+        'DatabaseDataSet2
+        '
+        Me.DatabaseDataSet2.DataSetName = "DatabaseDataSet2"
+        Me.DatabaseDataSet2.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'CustomersBindingSource
+        '
+        Me.CustomersBindingSource.DataMember = "Customers"
+        Me.CustomersBindingSource.DataSource = Me.DatabaseDataSet2
+        '
+        'CustomersTableAdapter
+        '
+        Me.CustomersTableAdapter.ClearBeforeFill = True
+        '
+        'DatabaseDataSet5
+        '
+        Me.DatabaseDataSet5.DataSetName = "DatabaseDataSet5"
+        Me.DatabaseDataSet5.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'EmployeesBindingSource
+        '
+        Me.EmployeesBindingSource.DataMember = "Employees"
+        Me.EmployeesBindingSource.DataSource = Me.DatabaseDataSet5
+        '
+        'EmployeesTableAdapter
+        '
+        Me.EmployeesTableAdapter.ClearBeforeFill = True
+        '
+        'DatabaseDataSet6
+        '
+        Me.DatabaseDataSet6.DataSetName = "DatabaseDataSet6"
+        Me.DatabaseDataSet6.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'ExpensesBindingSource
+        '
+        Me.ExpensesBindingSource.DataMember = "Expenses"
+        Me.ExpensesBindingSource.DataSource = Me.DatabaseDataSet6
+        '
+        'ExpensesTableAdapter
+        '
+        Me.ExpensesTableAdapter.ClearBeforeFill = True
+        '
+        'DatabaseDataSet7
+        '
+        Me.DatabaseDataSet7.DataSetName = "DatabaseDataSet7"
+        Me.DatabaseDataSet7.SchemaSerializationMode = System.Data.SchemaSerializationMode.IncludeSchema
+        '
+        'InventoryBindingSource
+        '
+        Me.InventoryBindingSource.DataMember = "Inventory"
+        Me.InventoryBindingSource.DataSource = Me.DatabaseDataSet7
+        '
+        'InventoryTableAdapter
+        '
+        Me.InventoryTableAdapter.ClearBeforeFill = True
+        '
+        'Ribbon1
+        '
+        Me.Ribbon1.Font = New System.Drawing.Font("Segoe UI", 9.0!)
+        Me.Ribbon1.Location = New System.Drawing.Point(0, 24)
+        Me.Ribbon1.Minimized = False
+        Me.Ribbon1.Name = "Ribbon1"
+        Me.Ribbon1.OrbDropDown.MenuItems.Add(Me.RibbonOrbMenuItem1)
+        Me.Ribbon1.OrbStyle = System.Windows.Forms.RibbonOrbStyle.Office_2010
+        Me.Ribbon1.OrbVisible = True
+        Me.Ribbon1.QuickAcessToolbar.DropDownButtonVisible = False
+        Me.Ribbon1.RibbonTabFont = New System.Drawing.Font("Trebuchet MS", 9.0!)
+        Me.Ribbon1.Size = New System.Drawing.Size(1280, 150)
+        Me.Ribbon1.TabIndex = 1
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab8)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab1)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab2)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab3)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab9)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab4)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab10)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab6)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab5)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab11)
+        Me.Ribbon1.Tabs.Add(Me.RibbonTab7)
+        Me.Ribbon1.TabsMargin = New System.Windows.Forms.Padding(12, 26, 20, 0)
+        Me.Ribbon1.Text = "Ribbon1"
+        Me.Ribbon1.ThemeColor = System.Windows.Forms.RibbonTheme.Blue
+        '
+        'RibbonOrbMenuItem1
+        '
+        Me.RibbonOrbMenuItem1.Text = "Exit"
+        '
+        'RibbonTab8
+        '
+        Me.RibbonTab8.Text = "Main"
+        '
+        'RibbonTab1
+        '
+        Me.RibbonTab1.Panels.Add(Me.RibbonPanel1)
+        Me.RibbonTab1.Text = "Customers"
+        '
+        'RibbonPanel1
+        '
+        Me.RibbonPanel1.Items.Add(Me.RibbonButton2)
+        Me.RibbonPanel1.Items.Add(Me.RibbonButton5)
+        Me.RibbonPanel1.Text = "Customers"
+        '
+        'RibbonButton2
+        '
+        Me.RibbonButton2.Image = My.Resources.Resources.prepare32
+        Me.RibbonButton2.Text = "New customer"
+        '
+        'RibbonButton5
+        '
+        Me.RibbonButton5.Image = My.Resources.Resources.close32
+        Me.RibbonButton5.Text = "Delete customer"
+        '
+        'RibbonTab2
+        '
+        Me.RibbonTab2.Panels.Add(Me.RibbonPanel3)
+        Me.RibbonTab2.Text = "Invoices"
+        '
+        'RibbonPanel3
+        '
+        Me.RibbonPanel3.Items.Add(Me.RibbonButton10)
+        Me.RibbonPanel3.Items.Add(Me.RibbonButton13)
+        Me.RibbonPanel3.Text = "Invoices"
+        '
+        'RibbonButton10
+        '
+        Me.RibbonButton10.Image = My.Resources.Resources.prepare32
+        Me.RibbonButton10.Text = "New invoice"
+        '
+        'RibbonButton13
+        '
+        Me.RibbonButton13.Image = My.Resources.Resources.close32
+        Me.RibbonButton13.Text = "Delete invoice"
+        '
+        'RibbonTab3
+        '
+        Me.RibbonTab3.Panels.Add(Me.RibbonPanel5)
+        Me.RibbonTab3.Text = "Inventory"
+        '
+        'RibbonPanel5
+        '
+        Me.RibbonPanel5.Items.Add(Me.RibbonButton14)
+        Me.RibbonPanel5.Items.Add(Me.RibbonButton17)
+        Me.RibbonPanel5.Text = "Inventory"
+        '
+        'RibbonButton14
+        '
+        Me.RibbonButton14.Image = My.Resources.Resources.prepare32
+        Me.RibbonButton14.Text = "New item"
+        '
+        'RibbonButton17
+        '
+        Me.RibbonButton17.Image = My.Resources.Resources.close32
+        Me.RibbonButton17.Text = "Delete item"
+        '
+        'RibbonTab9
+        '
+        Me.RibbonTab9.Text = "Graphs"
+        '
+        'RibbonTab4
+        '
+        Me.RibbonTab4.Panels.Add(Me.RibbonPanel6)
+        Me.RibbonTab4.Text = "Employees"
+        '
+        'RibbonPanel6
+        '
+        Me.RibbonPanel6.Items.Add(Me.RibbonButton18)
+        Me.RibbonPanel6.Items.Add(Me.RibbonButton21)
+        Me.RibbonPanel6.Text = "Employees"
+        '
+        'RibbonButton18
+        '
+        Me.RibbonButton18.Image = My.Resources.Resources.prepare32
+        Me.RibbonButton18.Text = "New employee"
+        '
+        'RibbonButton21
+        '
+        Me.RibbonButton21.Image = My.Resources.Resources.close32
+        Me.RibbonButton21.Text = "Delete employee"
+        '
+        'RibbonTab10
+        '
+        Me.RibbonTab10.Text = "Admin zone"
+        '
+        'RibbonTab6
+        '
+        Me.RibbonTab6.Text = "Settings"
+        '
+        'RibbonTab5
+        '
+        Me.RibbonTab5.Panels.Add(Me.RibbonPanel7)
+        Me.RibbonTab5.Text = "Expenses"
+        '
+        'RibbonPanel7
+        '
+        Me.RibbonPanel7.Items.Add(Me.RibbonButton22)
+        Me.RibbonPanel7.Items.Add(Me.RibbonButton25)
+        Me.RibbonPanel7.Text = "Expenses"
+        '
+        'RibbonButton22
+        '
+        Me.RibbonButton22.Image = My.Resources.Resources.prepare32
+        Me.RibbonButton22.Text = "New expense"
+        '
+        'RibbonButton25
+        '
+        Me.RibbonButton25.Image = My.Resources.Resources.close32
+        Me.RibbonButton25.Text = "Delete expense"
+        '
+        'RibbonTab11
+        '
+        Me.RibbonTab11.Panels.Add(Me.RibbonPanel2)
+        Me.RibbonTab11.Text = "Help"
+        '
+        'RibbonPanel2
+        '
+        Me.RibbonPanel2.Items.Add(Me.RibbonButton26)
+        Me.RibbonPanel2.Items.Add(Me.RibbonButton27)
+        Me.RibbonPanel2.Text = "Help"
+        '
+        'RibbonButton26
+        '
+        Me.RibbonButton26.Text = "Support"
+        '
+        'RibbonButton27
+        '
+        Me.RibbonButton27.Text = "About"
+        '
+        'RibbonTab7
+        '
+        Me.RibbonTab7.Panels.Add(Me.RibbonPanel9)
+        Me.RibbonTab7.Text = "Buy"
+        '
+        'RibbonPanel9
+        '
+        Me.RibbonPanel9.Items.Add(Me.RibbonButton39)
+        Me.RibbonPanel9.Items.Add(Me.RibbonButton40)
+        Me.RibbonPanel9.Items.Add(Me.RibbonButton41)
+        Me.RibbonPanel9.Items.Add(Me.RibbonButton42)
+        Me.RibbonPanel9.Text = "Buy"
+        '
+        'RibbonButton39
+        '
+        Me.RibbonButton39.Text = "Buy now"
+        '
+        'RibbonButton40
+        '
+        Me.RibbonButton40.Text = "Order"
+        '
+        'RibbonButton41
+        '
+        Me.RibbonButton41.Text = "Prices"
+        '
+        'RibbonButton42
+        '
+        Me.RibbonButton42.Text = "Licences"
         '[/frame: properties]
         '
         '[customers, invoices: properties]
@@ -125,6 +1710,55 @@ Partial Class Form1
         '[/inventory, employees, expenses: properties]
         '
         '[frame: resume]
+        CType(Me.DatabaseDataSet1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.InvoicesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DatabaseDataSet2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.CustomersBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DatabaseDataSet5, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.EmployeesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DatabaseDataSet6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.ExpensesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.DatabaseDataSet7, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.InventoryBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox1, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.BindingNavigator6, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.BindingNavigator6.ResumeLayout(False)
+        Me.BindingNavigator6.PerformLayout()
+        CType(Me.DataGridView6, System.ComponentModel.ISupportInitialize).EndInit()
+        CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.NaviBar9.ResumeLayout(False)
+        Me.tabPage1.ResumeLayout(False)
+        Me.tabPage1.PerformLayout()
+        Me.NaviBar2.ResumeLayout(False)
+        Me.TabPage2.ResumeLayout(False)
+        Me.TabPage2.PerformLayout()
+        Me.NaviBar3.ResumeLayout(False)
+        Me.TabPage3.ResumeLayout(False)
+        Me.TabPage3.PerformLayout()
+        Me.NaviBar4.ResumeLayout(False)
+        Me.TabPage4.ResumeLayout(False)
+        Me.TabPage4.PerformLayout()
+        Me.NaviBar5.ResumeLayout(False)
+        Me.TabPage5.ResumeLayout(False)
+        Me.TabPage5.PerformLayout()
+        Me.NaviBar6.ResumeLayout(False)
+        Me.TabPage6.ResumeLayout(False)
+        Me.TabPage6.PerformLayout()
+        Me.NaviBar7.ResumeLayout(False)
+        Me.TabPage7.ResumeLayout(False)
+        Me.TabPage7.PerformLayout()
+        Me.NaviBar1.ResumeLayout(False)
+        Me.TabPage8.ResumeLayout(False)
+        Me.TabPage8.PerformLayout()
+        Me.NaviBar8.ResumeLayout(False)
+        Me.TabPage9.ResumeLayout(False)
+        Me.TabPage9.PerformLayout()
+        Me.TabPage10.ResumeLayout(False)
+        Me.TabPage10.PerformLayout()
+        Me.tabControl1.ResumeLayout(False)
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
         '[/frame: resume]
         '
         '[customers, invoices: resume]
@@ -134,6 +1768,20 @@ Partial Class Form1
         '[/inventory, employees, expenses: resume]
         '
         '[frame: form]
+        '
+        'Form1
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.ClientSize = New System.Drawing.Size(1280, 900)
+        Me.Controls.Add(Me.tabControl1)
+        Me.Controls.Add(Me.Ribbon1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "Form1"
+        Me.Text = "Management"
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
         '[/frame: form]
     End Sub
 

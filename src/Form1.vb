@@ -376,4 +376,12 @@ Partial Public Class Form1
     ''' its fields through the default version throws DeletedRowInaccessibleException.
     ''' </summary>
     Dim LastDataRow As DataRow
+
+    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.CustomersTableAdapter.Fill(Me.DatabaseDataSet2.Customers)
+        Me.InvoicesTableAdapter.Fill(Me.DatabaseDataSet1.Invoices)
+        Me.InventoryTableAdapter.Fill(Me.DatabaseDataSet7.Inventory)
+        Me.EmployeesTableAdapter.Fill(Me.DatabaseDataSet5.Employees)
+        Me.ExpensesTableAdapter.Fill(Me.DatabaseDataSet6.Expenses)
+    End Sub
 End Class
