@@ -161,12 +161,6 @@ Partial Class Form1
         Dim TreeNode61 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Graphs")
         Dim TreeNode62 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Employees")
         Dim TreeNode63 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Expenses")
-        Dim ChartArea1 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
-        Dim Series1 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
-        Dim ChartArea2 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
-        Dim Series2 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
-        Dim ChartArea11 As System.Windows.Forms.DataVisualization.Charting.ChartArea = New System.Windows.Forms.DataVisualization.Charting.ChartArea()
-        Dim Series11 As System.Windows.Forms.DataVisualization.Charting.Series = New System.Windows.Forms.DataVisualization.Charting.Series()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ShowSettingsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -490,8 +484,8 @@ Partial Class Form1
         '
         'NaviBand33
         '
-        Me.NaviBand33.ClientArea.Controls.Add(Me.NaviGroup4)
-        Me.NaviBand33.ClientArea.Controls.Add(Me.NaviGroup3)
+        Me.NaviBand33.Controls.Add(Me.NaviGroup4)
+        Me.NaviBand33.Controls.Add(Me.NaviGroup3)
         Me.NaviBand33.Name = "NaviBand33"
         Me.NaviBand33.Text = "Navigation"
         '
@@ -647,7 +641,7 @@ Partial Class Form1
         '
         'NaviBand5
         '
-        Me.NaviBand5.ClientArea.Controls.Add(Me.NaviGroup5)
+        Me.NaviBand5.Controls.Add(Me.NaviGroup5)
         Me.NaviBand5.Name = "NaviBand5"
         Me.NaviBand5.Text = "Navigation"
         '
@@ -691,7 +685,7 @@ Partial Class Form1
         '
         'NaviBand9
         '
-        Me.NaviBand9.ClientArea.Controls.Add(Me.NaviGroup9)
+        Me.NaviBand9.Controls.Add(Me.NaviGroup9)
         Me.NaviBand9.Name = "NaviBand9"
         Me.NaviBand9.Text = "Navigation"
         '
@@ -735,7 +729,7 @@ Partial Class Form1
         '
         'NaviBand13
         '
-        Me.NaviBand13.ClientArea.Controls.Add(Me.NaviGroup11)
+        Me.NaviBand13.Controls.Add(Me.NaviGroup11)
         Me.NaviBand13.Name = "NaviBand13"
         Me.NaviBand13.Text = "Navigation"
         '
@@ -785,7 +779,7 @@ Partial Class Form1
         '
         'NaviBand17
         '
-        Me.NaviBand17.ClientArea.Controls.Add(Me.NaviGroup13)
+        Me.NaviBand17.Controls.Add(Me.NaviGroup13)
         Me.NaviBand17.Name = "NaviBand17"
         Me.NaviBand17.Text = "Navigation"
         '
@@ -815,16 +809,9 @@ Partial Class Form1
         '
         'Chart1
         '
-        ChartArea1.Name = "ChartArea1"
-        Me.Chart1.ChartAreas.Add(ChartArea1)
         Me.Chart1.DataSource = Me.InvoicesBindingSource
         Me.Chart1.Location = New System.Drawing.Point(220, 40)
         Me.Chart1.Name = "Chart1"
-        Series1.ChartArea = "ChartArea1"
-        Series1.Name = "Totals"
-        Series1.XValueMember = "invoicenumber"
-        Series1.YValueMembers = "totalammount"
-        Me.Chart1.Series.Add(Series1)
         Me.Chart1.Size = New System.Drawing.Size(500, 300)
         Me.Chart1.TabIndex = 1
         Me.Chart1.Text = "Chart1"
@@ -840,16 +827,9 @@ Partial Class Form1
         '
         'Chart2
         '
-        ChartArea2.Name = "ChartArea1"
-        Me.Chart2.ChartAreas.Add(ChartArea2)
         Me.Chart2.DataSource = Me.ExpensesBindingSource
         Me.Chart2.Location = New System.Drawing.Point(750, 40)
         Me.Chart2.Name = "Chart2"
-        Series2.ChartArea = "ChartArea1"
-        Series2.Name = "Amounts"
-        Series2.XValueMember = "expense"
-        Series2.YValueMembers = "ammount"
-        Me.Chart2.Series.Add(Series2)
         Me.Chart2.Size = New System.Drawing.Size(500, 300)
         Me.Chart2.TabIndex = 1
         Me.Chart2.Text = "Chart2"
@@ -865,16 +845,9 @@ Partial Class Form1
         '
         'Chart11
         '
-        ChartArea11.Name = "ChartArea1"
-        Me.Chart11.ChartAreas.Add(ChartArea11)
         Me.Chart11.DataSource = Me.InventoryBindingSource
         Me.Chart11.Location = New System.Drawing.Point(220, 380)
         Me.Chart11.Name = "Chart11"
-        Series11.ChartArea = "ChartArea1"
-        Series11.Name = "Quantity"
-        Series11.XValueMember = "nameinventory"
-        Series11.YValueMembers = "quantity"
-        Me.Chart11.Series.Add(Series11)
         Me.Chart11.Size = New System.Drawing.Size(500, 300)
         Me.Chart11.TabIndex = 1
         Me.Chart11.Text = "Chart11"
@@ -904,8 +877,8 @@ Partial Class Form1
         '
         'NaviBand21
         '
-        Me.NaviBand21.ClientArea.Controls.Add(Me.NaviGroup16)
-        Me.NaviBand21.ClientArea.Controls.Add(Me.NaviGroup15)
+        Me.NaviBand21.Controls.Add(Me.NaviGroup16)
+        Me.NaviBand21.Controls.Add(Me.NaviGroup15)
         Me.NaviBand21.Name = "NaviBand21"
         Me.NaviBand21.Text = "Navigation"
         '
@@ -985,7 +958,7 @@ Partial Class Form1
         '
         'NaviBand25
         '
-        Me.NaviBand25.ClientArea.Controls.Add(Me.NaviGroup17)
+        Me.NaviBand25.Controls.Add(Me.NaviGroup17)
         Me.NaviBand25.Name = "NaviBand25"
         Me.NaviBand25.Text = "Navigation"
         '
@@ -1091,7 +1064,7 @@ Partial Class Form1
         '
         'Button67
         '
-        Me.Button67.Location = New System.Drawing.Point(650, 3)
+        Me.Button67.Location = New System.Drawing.Point(700, 3)
         Me.Button67.Name = "Button67"
         Me.Button67.Size = New System.Drawing.Size(120, 24)
         Me.Button67.TabIndex = 2
@@ -1100,14 +1073,14 @@ Partial Class Form1
         '
         'TextBox87
         '
-        Me.TextBox87.Location = New System.Drawing.Point(800, 5)
+        Me.TextBox87.Location = New System.Drawing.Point(840, 5)
         Me.TextBox87.Name = "TextBox87"
         Me.TextBox87.Size = New System.Drawing.Size(200, 20)
         Me.TextBox87.TabIndex = 3
         '
         'Button31
         '
-        Me.Button31.Location = New System.Drawing.Point(1010, 3)
+        Me.Button31.Location = New System.Drawing.Point(1050, 3)
         Me.Button31.Name = "Button31"
         Me.Button31.Size = New System.Drawing.Size(100, 24)
         Me.Button31.TabIndex = 4
@@ -1280,7 +1253,7 @@ Partial Class Form1
         '
         'NaviBand1
         '
-        Me.NaviBand1.ClientArea.Controls.Add(Me.NaviGroup1)
+        Me.NaviBand1.Controls.Add(Me.NaviGroup1)
         Me.NaviBand1.Name = "NaviBand1"
         Me.NaviBand1.Text = "Navigation"
         '
@@ -1369,7 +1342,7 @@ Partial Class Form1
         '
         'NaviBand29
         '
-        Me.NaviBand29.ClientArea.Controls.Add(Me.NaviGroup19)
+        Me.NaviBand29.Controls.Add(Me.NaviGroup19)
         Me.NaviBand29.Name = "NaviBand29"
         Me.NaviBand29.Text = "Navigation"
         '
@@ -1771,8 +1744,7 @@ Partial Class Form1
         '
         'Form1
         '
-        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1280, 900)
         Me.Controls.Add(Me.tabControl1)
         Me.Controls.Add(Me.Ribbon1)
