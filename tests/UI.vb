@@ -59,7 +59,7 @@ Friend Module UI
         End If
     End Sub
 
-    Private Sub Press(c As Control, r As Rectangle)
+    Friend Sub Press(c As Control, r As Rectangle)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
         For Each name In {"OnMouseDown", "OnMouseUp"}
             GetType(Control).GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
