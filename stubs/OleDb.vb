@@ -26,8 +26,9 @@ Namespace Global.System.Data.OleDb
             End Get
         End Property
 
-        ' |DataDirectory| is the program's folder, and a backslash separates folders. A file that is
-        ' not there is an error, as with ACE, where SQLite would make a new empty database.
+        ' |DataDirectory| is the folder the application domain's "DataDirectory" names, else the
+        ' program's folder, and a backslash separates folders. A file that is not there is an
+        ' error, as with ACE, where SQLite would make a new empty database.
         Public Sub Open()
             Dim builder As New Common.DbConnectionStringBuilder With {.ConnectionString = ConnectionString}
             Dim path As String = If(builder.ContainsKey("Data Source"), CStr(builder("Data Source")), "")
