@@ -1414,10 +1414,6 @@ Partial Class Form1
         Me.InvoicesBindingSource.DataMember = "Invoices"
         Me.InvoicesBindingSource.DataSource = Me.DatabaseDataSet1
         '
-        'InvoicesTableAdapter
-        '
-        Me.InvoicesTableAdapter.ClearBeforeFill = True
-        '
         'DatabaseDataSet2
         '
         Me.DatabaseDataSet2.DataSetName = "DatabaseDataSet2"
@@ -1427,10 +1423,6 @@ Partial Class Form1
         '
         Me.CustomersBindingSource.DataMember = "Customers"
         Me.CustomersBindingSource.DataSource = Me.DatabaseDataSet2
-        '
-        'CustomersTableAdapter
-        '
-        Me.CustomersTableAdapter.ClearBeforeFill = True
         '
         'DatabaseDataSet5
         '
@@ -1442,10 +1434,6 @@ Partial Class Form1
         Me.EmployeesBindingSource.DataMember = "Employees"
         Me.EmployeesBindingSource.DataSource = Me.DatabaseDataSet5
         '
-        'EmployeesTableAdapter
-        '
-        Me.EmployeesTableAdapter.ClearBeforeFill = True
-        '
         'DatabaseDataSet6
         '
         Me.DatabaseDataSet6.DataSetName = "DatabaseDataSet6"
@@ -1456,10 +1444,6 @@ Partial Class Form1
         Me.ExpensesBindingSource.DataMember = "Expenses"
         Me.ExpensesBindingSource.DataSource = Me.DatabaseDataSet6
         '
-        'ExpensesTableAdapter
-        '
-        Me.ExpensesTableAdapter.ClearBeforeFill = True
-        '
         'DatabaseDataSet7
         '
         Me.DatabaseDataSet7.DataSetName = "DatabaseDataSet7"
@@ -1469,10 +1453,6 @@ Partial Class Form1
         '
         Me.InventoryBindingSource.DataMember = "Inventory"
         Me.InventoryBindingSource.DataSource = Me.DatabaseDataSet7
-        '
-        'InventoryTableAdapter
-        '
-        Me.InventoryTableAdapter.ClearBeforeFill = True
         '
         'Ribbon1
         '

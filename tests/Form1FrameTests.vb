@@ -7,19 +7,46 @@ Imports WindowsApplication5
 Public Class Form1FrameTests
     Implements IDisposable
 
+    Private ReadOnly forms As WindowsApplication5.My.MyProject.MyForms = WindowsApplication5.My.MyProject.Forms
     Private ReadOnly f As Form1
+    Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "form1-" & Guid.NewGuid().ToString("N"))).FullName
+    Private ReadOnly database As String = Path.Combine(folder, "Database.accdb")
 
+    ' A copy of the database as |DataDirectory|, with a record in each of the five tables; then the
+    ' login, and Sklad in main's menu.
     Public Sub New()
-        f = New Form1()
-        f.Show()
-        Application.DoEvents()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database.accdb"), database)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        Sql("INSERT INTO Customers (companyid, companyname) VALUES (3, 'Alfa Trade');" &
+            "INSERT INTO Invoices (customerid, invoicenumber) VALUES (4, 'INV-4');" &
+            "INSERT INTO Inventory (itemid, nameinventory) VALUES (5, 'Desk');" &
+            "INSERT INTO Employees (employeeid, firstname, middlename, surname, jobposition) VALUES (6, 'Eva', 'Maria', 'Novak', 'Clerk');" &
+            "INSERT INTO Expenses (expenseID, expense) VALUES (7, 'Rent');")
+        StartTests.LogIn("admin", "admin")
+        Forms.main.SkladToolStripMenuItem.PerformClick()
+        f = Forms.Form1
+        System.Windows.Forms.Application.DoEvents()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        For Each w As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
             w.Close()
         Next
+        Forms.login.Close()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        Directory.Delete(folder, True)
     End Sub
+
+    ' Runs SQL on the copy through the sqlite3 tool; returns what it prints.
+    Private Function Sql(statements As String) As String
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & database & """") With {
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        p.StandardInput.Write(statements)
+        p.StandardInput.Close()
+        Dim output = p.StandardOutput.ReadToEnd().Trim()
+        p.WaitForExit()
+        Return output
+    End Function
 
     Private Function Find(Of T As Control)(name As String) As T
         Return DirectCast(f.Controls.Find(name, True).Single(), T)
@@ -28,7 +55,7 @@ Public Class Form1FrameTests
     ' Shows the page that holds the control, so that the mouse can reach it.
     Private Sub Reach(page As Integer)
         f.tabControl1.SelectedIndex = page
-        Application.DoEvents()
+        System.Windows.Forms.Application.DoEvents()
     End Sub
 
     <Fact>
@@ -88,7 +115,6 @@ Public Class Form1FrameTests
 
     <Fact>
     Public Sub TasksSavedHoldWhatRemains()
-        Dim folder = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "tasks" & Environment.TickCount)).FullName
         Dim before = Environment.CurrentDirectory
         Environment.CurrentDirectory = folder
         Try
@@ -107,7 +133,33 @@ Public Class Form1FrameTests
             End Using
         Finally
             Environment.CurrentDirectory = before
-            Directory.Delete(folder, True)
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub Button58CancelledStoresTheShownPathInDbpath()
+        Reach(7)
+        Dim seen = Answering(Sub() Find(Of Button)("Button58").PerformClick())
+        Assert.Equal("Updated Successfully!", seen.Last())
+        Assert.Equal("|DataDirectory|\Database.accdb", Sql("SELECT path1 FROM Dbpath WHERE dbid = '1';"))
+    End Sub
+
+    <Fact>
+    Public Sub Button67LoadsTheEmployeesAndACellClickFillsTheAdminFields()
+        Reach(6)
+        f.Button67.PerformClick()
+        Dim grid = f.DataGridView6
+        Assert.Equal("Novak", grid.Item(3, 0).Value)
+        Press(grid, grid.GetCellDisplayRectangle(2, 0, False))
+        Assert.Equal({"6", "Eva", "Maria", "Novak", "Clerk"}, {f.TextBox63.Text, f.TextBox49.Text, f.TextBox48.Text, f.TextBox47.Text, f.TextBox44.Text})
+    End Sub
+
+    <Fact>
+    Public Sub LoadFillsTheTypedTablesFromTheDatabase()
+        Assert.Equal("Alfa Trade", f.DatabaseDataSet2.Customers.Rows(0)("companyname"))
+        Assert.Equal("INV-4", f.DatabaseDataSet1.Invoices.Rows(0)("invoicenumber"))
+        Assert.Equal("Desk", f.DatabaseDataSet7.Inventory.Rows(0)("nameinventory"))
+        Assert.Equal("Novak", f.DatabaseDataSet5.Employees.Rows(0)("surname"))
+        Assert.Equal("Rent", f.DatabaseDataSet6.Expenses.Rows(0)("expense"))
     End Sub
 End Class
