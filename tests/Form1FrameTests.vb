@@ -1,0 +1,165 @@
+Imports System.IO
+Imports Guifreaks.NavigationBar
+Imports WindowsApplication5
+
+' Form1's frame (issue 7), through Form1 as main's Sklad opens it: the ways to its pages, the
+' main page's personal tasks, the settings and admin zone pages, and its Load.
+Public Class Form1FrameTests
+    Implements IDisposable
+
+    Private ReadOnly forms As WindowsApplication5.My.MyProject.MyForms = WindowsApplication5.My.MyProject.Forms
+    Private ReadOnly f As Form1
+    Private ReadOnly folder As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), "form1-" & Guid.NewGuid().ToString("N"))).FullName
+    Private ReadOnly database As String = Path.Combine(folder, "Database.accdb")
+
+    ' A copy of the database as |DataDirectory|, with a record in each of the five tables; then the
+    ' login, and Sklad in main's menu.
+    Public Sub New()
+        File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database.accdb"), database)
+        AppDomain.CurrentDomain.SetData("DataDirectory", folder)
+        Sql("INSERT INTO Customers (companyid, companyname) VALUES (3, 'Alfa Trade');" &
+            "INSERT INTO Invoices (customerid, invoicenumber) VALUES (4, 'INV-4');" &
+            "INSERT INTO Inventory (itemid, nameinventory) VALUES (5, 'Desk');" &
+            "INSERT INTO Employees (employeeid, firstname, middlename, surname, jobposition) VALUES (6, 'Eva', 'Maria', 'Novak', 'Clerk');" &
+            "INSERT INTO Expenses (expenseID, expense) VALUES (7, 'Rent');")
+        StartTests.LogIn("admin", "admin")
+        Forms.main.SkladToolStripMenuItem.PerformClick()
+        f = Forms.Form1
+        System.Windows.Forms.Application.DoEvents()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        For Each w As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+            w.Close()
+        Next
+        Forms.login.Close()
+        AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
+        Directory.Delete(folder, True)
+    End Sub
+
+    ' Runs SQL on the copy through the sqlite3 tool; returns what it prints.
+    Private Function Sql(statements As String) As String
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & database & """") With {
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        p.StandardInput.Write(statements)
+        p.StandardInput.Close()
+        Dim output = p.StandardOutput.ReadToEnd().Trim()
+        p.WaitForExit()
+        Return output
+    End Function
+
+    Private Function Find(Of T As Control)(name As String) As T
+        Return DirectCast(f.Controls.Find(name, True).Single(), T)
+    End Function
+
+    ' Shows the page that holds the control, so that the mouse can reach it.
+    Private Sub Reach(page As Integer)
+        f.tabControl1.SelectedIndex = page
+        System.Windows.Forms.Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub TreeNodeClickedOpensItsPage()
+        For Each c In {("TreeView9", 0, "Expenses", 8), ("TreeView1", 1, "Graphs", 4), ("TreeView8", 7, "Customers", 1), ("TreeView2", 2, "Inventory", 3)}
+            Reach(c.Item2)
+            Dim tree = Find(Of TreeView)(c.Item1)
+            Press(tree, tree.Nodes.Cast(Of TreeNode)().Single(Function(n) n.Text = c.Item3).Bounds)
+            Assert.Equal(c.Item4, f.tabControl1.SelectedIndex)
+        Next
+        ' A node chosen from code, not by the mouse, leaves the page alone.
+        f.TreeView6.SelectedNode = f.TreeView6.Nodes(0)
+        Assert.Equal(3, f.tabControl1.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub RibbonTabChosenOpensItsPage()
+        For Each c In {(f.RibbonTab9, 4), (f.RibbonTab10, 6), (f.RibbonTab5, 8), (f.RibbonTab8, 0)}
+            ClickRibbon(f.Ribbon1, c.Item1)
+            Assert.Equal(c.Item2, f.tabControl1.SelectedIndex)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub NaviBand34OpensTheExpensesPage()
+        Dim bar = Find(Of NaviBar)("NaviBar9")
+        bar.Controls.OfType(Of Button)().Single(Function(b) b.Text = "Expenses").PerformClick()
+        Assert.Equal(8, f.tabControl1.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub CheckedListBox6SelectionOpensItsPage()
+        Reach(5)
+        Dim list = Find(Of CheckedListBox)("CheckedListBox6")
+        Press(list, list.GetItemRectangle(list.Items.IndexOf("Inventory")))
+        Assert.Equal(3, f.tabControl1.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub MenuItemsOpenTheUsersAndSettingsPages()
+        f.ShowSettingsToolStripMenuItem.PerformClick()
+        Assert.Equal(7, f.tabControl1.SelectedIndex)
+        f.ZoznamUžívateľovToolStripMenuItem.PerformClick()
+        Assert.Equal(6, f.tabControl1.SelectedIndex)
+    End Sub
+
+    <Fact>
+    Public Sub ComboBox1SetsTheMainBarsStyle()
+        Dim bar = Find(Of NaviBar)("NaviBar9")
+        Dim combo = Find(Of ComboBox)("ComboBox1")
+        combo.SelectedItem = "Office 2003 Green"
+        Assert.Equal(NaviLayoutStyle.Office2003Green, bar.LayoutStyle)
+        ' The styles without a case leave the bar as it is.
+        combo.SelectedItem = "Office 2010"
+        Assert.Equal(NaviLayoutStyle.Office2003Green, bar.LayoutStyle)
+    End Sub
+
+    <Fact>
+    Public Sub TasksSavedHoldWhatRemains()
+        Dim before = Environment.CurrentDirectory
+        Environment.CurrentDirectory = folder
+        Try
+            Dim text = Find(Of TextBox)("TextBox79"), tasks = Find(Of CheckedListBox)("CheckedListBox9")
+            For Each task In {"Call the bank", "Order paper"}
+                text.Text = task
+                f.Button2.PerformClick()
+            Next
+            tasks.SelectedIndex = 0
+            f.Button29.PerformClick()
+            Assert.Equal({"Personal Tasks saved"}, Answering(Sub() f.Button1.PerformClick()))
+            Using r As New BinaryReader(File.OpenRead("C:\ch.txt"))
+                Assert.Equal("Order paper", r.ReadString())
+                Assert.False(r.ReadBoolean())
+                Assert.Equal(r.BaseStream.Length, r.BaseStream.Position)
+            End Using
+        Finally
+            Environment.CurrentDirectory = before
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Button58CancelledStoresTheShownPathInDbpath()
+        Reach(7)
+        Dim seen = Answering(Sub() Find(Of Button)("Button58").PerformClick())
+        Assert.Equal("Updated Successfully!", seen.Last())
+        Assert.Equal("|DataDirectory|\Database.accdb", Sql("SELECT path1 FROM Dbpath WHERE dbid = '1';"))
+    End Sub
+
+    <Fact>
+    Public Sub Button67LoadsTheEmployeesAndACellClickFillsTheAdminFields()
+        Reach(6)
+        f.Button67.PerformClick()
+        Dim grid = f.DataGridView6
+        Assert.Equal("Novak", grid.Item(3, 0).Value)
+        Press(grid, grid.GetCellDisplayRectangle(2, 0, False))
+        Assert.Equal({"6", "Eva", "Maria", "Novak", "Clerk"}, {f.TextBox63.Text, f.TextBox49.Text, f.TextBox48.Text, f.TextBox47.Text, f.TextBox44.Text})
+    End Sub
+
+    <Fact>
+    Public Sub LoadFillsTheTypedTablesFromTheDatabase()
+        Assert.Equal("Alfa Trade", f.DatabaseDataSet2.Customers.Rows(0)("companyname"))
+        Assert.Equal("INV-4", f.DatabaseDataSet1.Invoices.Rows(0)("invoicenumber"))
+        Assert.Equal("Desk", f.DatabaseDataSet7.Inventory.Rows(0)("nameinventory"))
+        Assert.Equal("Novak", f.DatabaseDataSet5.Employees.Rows(0)("surname"))
+        Assert.Equal("Rent", f.DatabaseDataSet6.Expenses.Rows(0)("expense"))
+    End Sub
+End Class
