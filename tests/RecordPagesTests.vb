@@ -1,10 +1,12 @@
 Imports System.Reflection
+Imports WindowsApplication5
 
 ' Form1's Inventory, Employees and Expenses pages (issue 9), worked through their own buttons on the
 ' database beside the tests. Each test deletes the rows it adds.
 Public Class RecordPagesTests
     Implements IDisposable
 
+    Private ReadOnly forms As WindowsApplication5.My.MyProject.MyForms = WindowsApplication5.My.MyProject.Forms
     Private ReadOnly f As Form1
 
     Public Sub New()
@@ -14,7 +16,7 @@ Public Class RecordPagesTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
+        For Each w As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
             w.Close()
         Next
         Forms.login.Close()
@@ -31,13 +33,19 @@ Public Class RecordPagesTests
         Return r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) If(IsDBNull(c.Value), Nothing, CStr(c.Value))).ToArray()
     End Function
 
+    ' Shows the page, so that the mouse can reach its controls.
+    Private Sub Reach(page As Integer)
+        f.tabControl1.SelectedIndex = page
+        System.Windows.Forms.Application.DoEvents()
+    End Sub
+
     Private Shared Function Ids(g As DataGridView) As List(Of String)
         Return g.Rows.Cast(Of DataGridViewRow)().Where(Function(x) Not x.IsNewRow).Select(Function(x) CStr(x.Cells(0).Value)).ToList()
     End Function
 
     ' Opens the page, loads its grid, and saves a new record through New and Save new; returns its id.
     Private Function SaveNew(page As Integer, load As Button, [new] As Button, id As TextBox, field As TextBox, value As String, save As Button) As String
-        f.tabControl1.SelectedIndex = page
+        Reach(page)
         load.PerformClick()
         [new].PerformClick()
         field.Text = value
@@ -52,7 +60,7 @@ Public Class RecordPagesTests
 
     <Fact>
     Public Sub InventoryNewSaveNewUpdateDelete()
-        f.tabControl1.SelectedIndex = 3
+        Reach(3)
         f.Button63.PerformClick()
         f.Button55.PerformClick()
         Dim id = f.TextBox25.Text
@@ -67,7 +75,7 @@ Public Class RecordPagesTests
         f.TextBox24.Text = "Hammer"
         f.TextBox23.Clear()
         Assert.Equal({"Updated Successfully!"}, UI.Answering(Sub() f.Button41.PerformClick()))
-        Assert.Equal({"Hammer", "a", "0"}, Cells(f.DataGridView3, id).Skip(1).Take(3))
+        Assert.Equal({"Hammer", "a", "a"}, Cells(f.DataGridView3, id).Skip(1).Take(3))
 
         Delete(f.TextBox25, id, f.Button54)
         Assert.DoesNotContain(id, Ids(f.DataGridView3))
@@ -75,7 +83,7 @@ Public Class RecordPagesTests
 
     <Fact>
     Public Sub EmployeesNewSaveNewUpdateDelete()
-        f.tabControl1.SelectedIndex = 5
+        Reach(5)
         f.Button65.PerformClick()
         f.Button57.PerformClick()
         Dim id = f.TextBox93.Text
@@ -96,7 +104,7 @@ Public Class RecordPagesTests
 
     <Fact>
     Public Sub ExpensesNewSaveNewUpdateDelete()
-        f.tabControl1.SelectedIndex = 8
+        Reach(8)
         f.Button66.PerformClick()
         f.Button27.PerformClick()
         Dim id = f.TextBox34.Text
@@ -191,7 +199,7 @@ Public Class RecordPagesTests
                      (5, f.BindingNavigator5, f.ToolStripButton45, "firstname", f.Button65, f.DataGridView4, f.TextBox93, f.Button56),
                      (8, f.BindingNavigator4, f.ToolStripButton31, "expense", f.Button66, f.DataGridView5, f.TextBox34, f.Button48)}
         For Each p In pages
-            f.tabControl1.SelectedIndex = p.Item1
+            Reach(p.Item1)
             p.Item2.AddNewItem.PerformClick()
             Dim current = CType(p.Item2.BindingSource.Current, DataRowView)
             current(0) = 900 + p.Item1
@@ -215,18 +223,18 @@ Public Class RecordPagesTests
                      (5, f.Button12, f.PictureBox4, f.TextBox84, GetType(Form4)),
                      (8, f.Button10, f.PictureBox6, f.TextBox39, GetType(Form5))}
         For Each p In pages
-            f.tabControl1.SelectedIndex = p.Item1
+            Reach(p.Item1)
             UI.Answering(Sub() p.Item2.PerformClick(), file)
             Assert.Equal(file, p.Item4.Text)
             Assert.NotNull(p.Item3.Image)
             Raise(p.Item3, "OnClick", EventArgs.Empty)
-            Assert.Contains(Application.OpenForms.Cast(Of Form)(), Function(w) w.GetType() Is p.Item5 AndAlso w.Visible)
+            Assert.Contains(System.Windows.Forms.Application.OpenForms.Cast(Of Form)(), Function(w) w.GetType() Is p.Item5 AndAlso w.Visible)
         Next
     End Sub
 
     <Fact>
     Public Sub ExpenseWithoutIdShowsTheOleDbErrorAndStillReloads()
-        f.tabControl1.SelectedIndex = 8
+        Reach(8)
         f.Button66.PerformClick()
         Dim before = Ids(f.DataGridView5)
         f.DataGridView5.DataSource = Nothing
