@@ -2543,6 +2543,7 @@ Partial Class Form1
         '
         'DataGridView7
         '
+        Me.DataGridView7.AllowUserToAddRows = False
         Me.DataGridView7.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView7.AutoGenerateColumns = False
         Me.DataGridView7.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.ItemidDataGridViewTextBoxColumn, Me.NameinventoryDataGridViewTextBoxColumn, Me.InternaldescriptionDataGridViewTextBoxColumn, Me.CodeDataGridViewTextBoxColumn, Me.ManufacturerDataGridViewTextBoxColumn, Me.CategoryDataGridViewTextBoxColumn, Me.PurchaseunitpriceDataGridViewTextBoxColumn, Me.MarginDataGridViewTextBoxColumn, Me.SellingpriceDataGridViewTextBoxColumn, Me.ProfitmarginDataGridViewTextBoxColumn, Me.TaxDataGridViewTextBoxColumn, Me.CurrencyDataGridViewTextBoxColumn, Me.QuantityDataGridViewTextBoxColumn1, Me.DatemodifiedDataGridViewTextBoxColumn, Me.SellingPriceDataGridViewTextBoxColumn1, Me.SearchtheinventoryDataGridViewTextBoxColumn, Me.EndofwarrantyDataGridViewTextBoxColumn, Me.CountryoforiginDataGridViewTextBoxColumn, Me.WarehouseDataGridViewTextBoxColumn, Me.SubmitedbyDataGridViewTextBoxColumn})

@@ -7,19 +7,19 @@ Public Class RecordPagesTests
     Implements IDisposable
 
     Private ReadOnly forms As WindowsApplication5.My.MyProject.MyForms = WindowsApplication5.My.MyProject.Forms
-    Private ReadOnly f As Form1
+    Private f As Form1
 
     Public Sub New()
         StartTests.LogIn("admin", "admin")
-        Forms.main.SkladToolStripMenuItem.PerformClick()
-        f = Forms.Form1
+        forms.main.SkladToolStripMenuItem.PerformClick()
+        f = forms.Form1
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each w As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
             w.Close()
         Next
-        Forms.login.Close()
+        forms.login.Close()
     End Sub
 
     ' Raises a control's protected On<Event>, as a click or double-click of the mouse does.
@@ -135,16 +135,25 @@ Public Class RecordPagesTests
             f.TextBox24.Clear()
             Raise(f.DataGridView3, "OnDoubleClick", EventArgs.Empty)
             Assert.Equal("Lathe", f.TextBox24.Text)
-            Assert.True(Forms.Form10.Visible)
-            Assert.Equal({id, "Lathe", "admin"}, {Forms.Form10.TextBox25.Text, Forms.Form10.TextBox24.Text, Forms.Form10.TextBox18.Text})
+            Assert.True(forms.Form10.Visible)
+            Assert.Equal({id, "Lathe", "admin"}, {forms.Form10.TextBox25.Text, forms.Form10.TextBox24.Text, forms.Form10.TextBox18.Text})
 
-            ' DataGridView7's double-click fills Form7 from DataGridView3's current row.
-            Raise(f.DataGridView7, "OnCellDoubleClick", New DataGridViewCellEventArgs(0, 0))
-            Assert.True(Forms.Form7.Visible)
-            Assert.Equal({id, "Lathe", "admin"}, {Forms.Form7.TextBox25.Text, Forms.Form7.TextBox24.Text, Forms.Form7.TextBox18.Text})
+            UI.ClickRibbon(f.Ribbon1, f.RibbonTab3)
+            UI.ClickRibbon(f.Ribbon1, f.RibbonButton14)
+            Assert.Equal(CStr(f.DataGridView3.RowCount), forms.Form10.TextBox25.Text)
 
-            f.RibbonButton14.RaiseClick()
-            Assert.Equal(CStr(f.DataGridView3.RowCount), Forms.Form10.TextBox25.Text)
+            ' Reopened, Form1 shows the item in DataGridView7, whose double-click fills Form7 from
+            ' DataGridView3's current row.
+            f.Close()
+            forms.main.SkladToolStripMenuItem.PerformClick()
+            f = forms.Form1
+            Reach(3)
+            f.Button63.PerformClick()
+            f.TextBox19.Text = "Lathe"
+            f.Button25.PerformClick()
+            Raise(f.DataGridView7, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+            Assert.True(forms.Form7.Visible)
+            Assert.Equal({id, "Lathe", "admin"}, {forms.Form7.TextBox25.Text, forms.Form7.TextBox24.Text, forms.Form7.TextBox18.Text})
         Finally
             Delete(f.TextBox25, id, f.Button54)
         End Try
@@ -161,11 +170,12 @@ Public Class RecordPagesTests
             f.TextBox92.Clear()
             Raise(f.DataGridView4, "OnDoubleClick", EventArgs.Empty)
             Assert.Equal("Olga", f.TextBox92.Text)
-            Assert.True(Forms.Form11.Visible)
-            Assert.Equal({id, "Olga", "0"}, {Forms.Form11.TextBox93.Text, Forms.Form11.TextBox92.Text, Forms.Form11.TextBox84.Text})
+            Assert.True(forms.Form11.Visible)
+            Assert.Equal({id, "Olga", "0"}, {forms.Form11.TextBox93.Text, forms.Form11.TextBox92.Text, forms.Form11.TextBox84.Text})
 
-            f.RibbonButton18.RaiseClick()
-            Assert.Equal(CStr(f.DataGridView4.RowCount), Forms.Form11.TextBox93.Text)
+            UI.ClickRibbon(f.Ribbon1, f.RibbonTab4)
+            UI.ClickRibbon(f.Ribbon1, f.RibbonButton18)
+            Assert.Equal(CStr(f.DataGridView4.RowCount), forms.Form11.TextBox93.Text)
         Finally
             Delete(f.TextBox93, id, f.Button56)
         End Try
@@ -182,11 +192,12 @@ Public Class RecordPagesTests
             f.TextBox29.Clear()
             Raise(f.DataGridView5, "OnDoubleClick", EventArgs.Empty)
             Assert.Equal("Fuel", f.TextBox29.Text)
-            Assert.True(Forms.Form12.Visible)
-            Assert.Equal({id, "Fuel", "0"}, {Forms.Form12.TextBox34.Text, Forms.Form12.TextBox29.Text, Forms.Form12.ComboBox9.Text})
+            Assert.True(forms.Form12.Visible)
+            Assert.Equal({id, "Fuel", "0"}, {forms.Form12.TextBox34.Text, forms.Form12.TextBox29.Text, forms.Form12.ComboBox9.Text})
 
-            f.RibbonButton22.RaiseClick()
-            Assert.Equal(CStr(f.DataGridView5.RowCount), Forms.Form12.TextBox34.Text)
+            UI.ClickRibbon(f.Ribbon1, f.RibbonTab5)
+            UI.ClickRibbon(f.Ribbon1, f.RibbonButton22)
+            Assert.Equal(CStr(f.DataGridView5.RowCount), forms.Form12.TextBox34.Text)
         Finally
             Delete(f.TextBox34, id, f.Button48)
         End Try
@@ -201,13 +212,11 @@ Public Class RecordPagesTests
         For Each p In pages
             Reach(p.Item1)
             p.Item2.AddNewItem.PerformClick()
-            Dim current = CType(p.Item2.BindingSource.Current, DataRowView)
-            current(0) = 900 + p.Item1
-            current(p.Item4) = "navigator"
+            CType(p.Item2.BindingSource.Current, DataRowView)(p.Item4) = "navigator"
             Assert.Equal({"Data Saved"}, UI.Answering(Sub() p.Item3.PerformClick()))
             p.Item5.PerformClick()
-            Assert.Equal("navigator", Cells(p.Item6, CStr(900 + p.Item1))(1))
-            Delete(p.Item7, CStr(900 + p.Item1), p.Item8)
+            Dim saved = p.Item6.Rows.Cast(Of DataGridViewRow)().Single(Function(r) CStr(r.Cells(1).Value) = "navigator")
+            Delete(p.Item7, CStr(saved.Cells(0).Value), p.Item8)
         Next
     End Sub
 
