@@ -439,9 +439,7 @@ Partial Public Class Form1
             Form7.TextBox104.Text = DataGridView3.Item(17, i).Value
             Form7.TextBox105.Text = DataGridView3.Item(18, i).Value
             Form7.TextBox18.Text = DataGridView3.Item(19, i).Value
-            ' The image path is read from TextBox81 on this form, not from Form7.TextBox81, which
-            ' was filled just above.
-            Form7.PictureBox3.Image = Image.FromFile(TextBox81.Text)
+            Form7.PictureBox3.Image = Image.FromFile(Form7.TextBox81.Text)
         Catch ex As Exception
 
         End Try

@@ -33,6 +33,15 @@ Public Class RecordPagesTests
         Return r.Cells.Cast(Of DataGridViewCell)().Select(Function(c) If(IsDBNull(c.Value), Nothing, CStr(c.Value))).ToArray()
     End Function
 
+    ' A small picture file, as the picture buttons pick.
+    Private Shared Function Picture() As String
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "picture.bmp")
+        Using b As New Bitmap(8, 8)
+            b.Save(file, Imaging.ImageFormat.Bmp)
+        End Using
+        Return file
+    End Function
+
     ' Shows the page, so that the mouse can reach its controls.
     Private Sub Reach(page As Integer)
         f.tabControl1.SelectedIndex = page
@@ -142,8 +151,10 @@ Public Class RecordPagesTests
             UI.ClickRibbon(f.Ribbon1, f.RibbonButton14)
             Assert.Equal(CStr(f.DataGridView3.RowCount), forms.Form10.TextBox25.Text)
 
-            ' Reopened, Form1 shows the item in DataGridView7, whose double-click fills Form7 from
-            ' DataGridView3's current row.
+            ' With its picture stored, and Form1 reopened, the item stands in DataGridView7, whose
+            ' double-click fills Form7 from DataGridView3's current row, the picture too.
+            f.TextBox81.Text = Picture()
+            UI.Answering(Sub() f.Button41.PerformClick())
             f.Close()
             forms.main.SkladToolStripMenuItem.PerformClick()
             f = forms.Form1
@@ -154,6 +165,7 @@ Public Class RecordPagesTests
             Raise(f.DataGridView7, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
             Assert.True(forms.Form7.Visible)
             Assert.Equal({id, "Lathe", "admin"}, {forms.Form7.TextBox25.Text, forms.Form7.TextBox24.Text, forms.Form7.TextBox18.Text})
+            Assert.NotNull(forms.Form7.PictureBox3.Image)
         Finally
             Delete(f.TextBox25, id, f.Button54)
         End Try
@@ -224,10 +236,7 @@ Public Class RecordPagesTests
     ' the window that shows it.
     <Fact>
     Public Sub PictureButtonsShowTheFileAndOpenItsWindow()
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "picture.bmp")
-        Using b As New Bitmap(8, 8)
-            b.Save(file, Imaging.ImageFormat.Bmp)
-        End Using
+        Dim file = Picture()
         Dim pages = {(3, f.Button24, f.PictureBox3, f.TextBox81, GetType(Form3)),
                      (5, f.Button12, f.PictureBox4, f.TextBox84, GetType(Form4)),
                      (8, f.Button10, f.PictureBox6, f.TextBox39, GetType(Form5))}
