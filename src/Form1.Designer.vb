@@ -880,7 +880,7 @@ Partial Class Form1
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.Location = New System.Drawing.Point(222, 387)
         Me.DataGridView1.Name = "DataGridView1"
-        Me.DataGridView1.Size = New System.Drawing.Size(1040, 300)
+        Me.DataGridView1.Size = New System.Drawing.Size(1030, 300)
         Me.DataGridView1.TabIndex = 314
         '
         'TabPage2
@@ -1650,7 +1650,7 @@ Partial Class Form1
         '
         'Button14
         '
-        Me.Button14.Location = New System.Drawing.Point(640, 516)
+        Me.Button14.Location = New System.Drawing.Point(760, 516)
         Me.Button14.Name = "Button14"
         Me.Button14.Size = New System.Drawing.Size(90, 25)
         Me.Button14.TabIndex = 310
@@ -1659,7 +1659,7 @@ Partial Class Form1
         '
         'Button13
         '
-        Me.Button13.Location = New System.Drawing.Point(736, 516)
+        Me.Button13.Location = New System.Drawing.Point(856, 516)
         Me.Button13.Name = "Button13"
         Me.Button13.Size = New System.Drawing.Size(90, 25)
         Me.Button13.TabIndex = 311
@@ -1671,7 +1671,7 @@ Partial Class Form1
         Me.DataGridView2.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView2.Location = New System.Drawing.Point(222, 548)
         Me.DataGridView2.Name = "DataGridView2"
-        Me.DataGridView2.Size = New System.Drawing.Size(1040, 250)
+        Me.DataGridView2.Size = New System.Drawing.Size(1030, 250)
         Me.DataGridView2.TabIndex = 315
         '
         'TabPage3
