@@ -1576,10 +1576,6 @@ Partial Class Form1
         Me.InvoicesBindingSource.DataMember = "Invoices"
         Me.InvoicesBindingSource.DataSource = Me.DatabaseDataSet1
         '
-        'InvoicesTableAdapter
-        '
-        Me.InvoicesTableAdapter.ClearBeforeFill = True
-        '
         'DatabaseDataSet2
         '
         Me.DatabaseDataSet2.DataSetName = "DatabaseDataSet2"
@@ -1589,10 +1585,6 @@ Partial Class Form1
         '
         Me.CustomersBindingSource.DataMember = "Customers"
         Me.CustomersBindingSource.DataSource = Me.DatabaseDataSet2
-        '
-        'CustomersTableAdapter
-        '
-        Me.CustomersTableAdapter.ClearBeforeFill = True
         '
         'DatabaseDataSet5
         '
@@ -1604,10 +1596,6 @@ Partial Class Form1
         Me.EmployeesBindingSource.DataMember = "Employees"
         Me.EmployeesBindingSource.DataSource = Me.DatabaseDataSet5
         '
-        'EmployeesTableAdapter
-        '
-        Me.EmployeesTableAdapter.ClearBeforeFill = True
-        '
         'DatabaseDataSet6
         '
         Me.DatabaseDataSet6.DataSetName = "DatabaseDataSet6"
@@ -1618,10 +1606,6 @@ Partial Class Form1
         Me.ExpensesBindingSource.DataMember = "Expenses"
         Me.ExpensesBindingSource.DataSource = Me.DatabaseDataSet6
         '
-        'ExpensesTableAdapter
-        '
-        Me.ExpensesTableAdapter.ClearBeforeFill = True
-        '
         'DatabaseDataSet7
         '
         Me.DatabaseDataSet7.DataSetName = "DatabaseDataSet7"
@@ -1631,10 +1615,6 @@ Partial Class Form1
         '
         Me.InventoryBindingSource.DataMember = "Inventory"
         Me.InventoryBindingSource.DataSource = Me.DatabaseDataSet7
-        '
-        'InventoryTableAdapter
-        '
-        Me.InventoryTableAdapter.ClearBeforeFill = True
         '
         'Ribbon1
         '
