@@ -353,6 +353,7 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SaveToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripButton.Click
+        CustomersBindingSource.EndEdit()
         ' Update writes only the Customers rows whose state is Added, Modified or Deleted.
         CustomersTableAdapter.Update(Me.DatabaseDataSet2.Customers)
 
