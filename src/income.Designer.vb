@@ -34,6 +34,7 @@ Partial Class income
         '
         'DataGridView1
         '
+        Me.DataGridView1.AllowUserToAddRows = False
         Me.DataGridView1.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.DataGridView1.DataSource = Me.InvoicesBindingSource
         Me.DataGridView1.Dock = System.Windows.Forms.DockStyle.Fill
