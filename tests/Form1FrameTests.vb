@@ -25,11 +25,11 @@ Public Class Form1FrameTests
         StartTests.LogIn("admin", "admin")
         Forms.main.SkladToolStripMenuItem.PerformClick()
         f = Forms.Form1
-        System.Windows.Forms.Application.DoEvents()
+        Application.DoEvents()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each w As Form In System.Windows.Forms.Application.OpenForms.Cast(Of Form)().ToList()
+        For Each w As Form In Application.OpenForms.Cast(Of Form)().ToList()
             w.Close()
         Next
         Forms.login.Close()
@@ -55,7 +55,7 @@ Public Class Form1FrameTests
     ' Shows the page that holds the control, so that the mouse can reach it.
     Private Sub Reach(page As Integer)
         f.tabControl1.SelectedIndex = page
-        System.Windows.Forms.Application.DoEvents()
+        Application.DoEvents()
     End Sub
 
     <Fact>
