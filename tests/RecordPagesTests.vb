@@ -175,6 +175,9 @@ Public Class RecordPagesTests
     Public Sub EmployeeRowIsFoundAndOpensForm11()
         Dim id = SaveNew(5, f.Button65, f.Button57, f.TextBox93, f.TextBox92, "Olga", f.Button42)
         Try
+            ' Load fills the emptied grid from the database; Search selects the saved row.
+            f.DataGridView4.DataSource = Nothing
+            f.Button65.PerformClick()
             f.TextBox45.Text = "Olga"
             f.Button64.PerformClick()
             Assert.Equal(id, CStr(f.DataGridView4.CurrentRow.Cells(0).Value))
@@ -197,6 +200,9 @@ Public Class RecordPagesTests
     Public Sub ExpenseRowIsFoundAndOpensForm12()
         Dim id = SaveNew(8, f.Button66, f.Button27, f.TextBox34, f.TextBox29, "Fuel", f.Button44)
         Try
+            ' Load fills the emptied grid from the database; Search selects the saved row.
+            f.DataGridView5.DataSource = Nothing
+            f.Button66.PerformClick()
             f.TextBox46.Text = "Fuel"
             f.Button30.PerformClick()
             Assert.Equal(id, CStr(f.DataGridView5.CurrentRow.Cells(0).Value))
