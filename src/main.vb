@@ -5,8 +5,10 @@ Public Class main
     End Sub
 
     Private Sub main_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
-        ' The hidden login window is the program's main form: closing it ends the program.
-        login.Close()
+        ' Closes the other open windows, the hidden login (the program's main form) too: the program ends.
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToArray()
+            If f IsNot Me Then f.Close()
+        Next
     End Sub
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load

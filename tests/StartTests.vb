@@ -77,8 +77,12 @@ Public Class StartTests
     Public Sub ExitClosesMainAndEndsTheProgram()
         LogIn("admin", "admin")
         Dim m = Forms.main, l = Forms.login
+        m.SkladToolStripMenuItem.PerformClick()
+        Dim f1 = Forms.Form1
         m.ExitToolStripMenuItem.PerformClick()
         Assert.True(m.IsDisposed)
         Assert.True(l.IsDisposed)
+        ' An open Form1 is closed too, not left to a finalizer after the display is gone.
+        Assert.True(f1.IsDisposed)
     End Sub
 End Class
