@@ -97,7 +97,6 @@ Partial Class Form1
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.components = New System.ComponentModel.Container()
-        '[frame: new]
         Dim TreeNode1 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Main")
         Dim TreeNode2 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Customers")
         Dim TreeNode3 As System.Windows.Forms.TreeNode = New System.Windows.Forms.TreeNode("Invoices")
@@ -329,9 +328,6 @@ Partial Class Form1
         Me.DatabaseDataSet7 = New WindowsApplication5.DatabaseDataSet7()
         Me.InventoryBindingSource = New System.Windows.Forms.BindingSource(Me.components)
         Me.InventoryTableAdapter = New WindowsApplication5.DatabaseDataSet7TableAdapters.InventoryTableAdapter()
-        '[/frame: new]
-        '
-        '[customers, invoices: new]
         Me.GroupBox8 = New System.Windows.Forms.GroupBox()
         Me.TextBox20 = New System.Windows.Forms.TextBox()
         Me.Label32 = New System.Windows.Forms.Label()
@@ -477,9 +473,6 @@ Partial Class Form1
         Me.Button14 = New System.Windows.Forms.Button()
         Me.Button13 = New System.Windows.Forms.Button()
         Me.DataGridView2 = New System.Windows.Forms.DataGridView()
-        '[/customers, invoices: new]
-        '
-        '[inventory, employees, expenses: new]
         Me.GroupBox14 = New System.Windows.Forms.GroupBox()
         Me.TextBox107 = New System.Windows.Forms.TextBox()
         Me.Label126 = New System.Windows.Forms.Label()
@@ -706,9 +699,6 @@ Partial Class Form1
         Me.ToolStripTextBox3 = New System.Windows.Forms.ToolStripTextBox()
         Me.ToolStripSeparator12 = New System.Windows.Forms.ToolStripSeparator()
         Me.ToolStripSeparator13 = New System.Windows.Forms.ToolStripSeparator()
-        '[/inventory, employees, expenses: new]
-        '
-        '[frame: suspend]
         Me.MenuStrip1.SuspendLayout()
         Me.tabControl1.SuspendLayout()
         Me.tabPage1.SuspendLayout()
@@ -747,9 +737,6 @@ Partial Class Form1
         CType(Me.DatabaseDataSet7, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.InventoryBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.SuspendLayout()
-        '[/frame: suspend]
-        '
-        '[customers, invoices: suspend]
         Me.GroupBox8.SuspendLayout()
         Me.GroupBox10.SuspendLayout()
         Me.GroupBox9.SuspendLayout()
@@ -767,9 +754,6 @@ Partial Class Form1
         CType(Me.BindingNavigator2, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.BindingNavigator2.SuspendLayout()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).BeginInit()
-        '[/customers, invoices: suspend]
-        '
-        '[inventory, employees, expenses: suspend]
         Me.GroupBox14.SuspendLayout()
         Me.GroupBox13.SuspendLayout()
         Me.GroupBox12.SuspendLayout()
@@ -790,9 +774,6 @@ Partial Class Form1
         CType(Me.DataGridView5, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.BindingNavigator4, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.BindingNavigator4.SuspendLayout()
-        '[/inventory, employees, expenses: suspend]
-        '
-        '[frame: properties]
         '
         'MenuStrip1
         '
@@ -2062,9 +2043,6 @@ Partial Class Form1
         'RibbonButton42
         '
         Me.RibbonButton42.Text = "Licences"
-        '[/frame: properties]
-        '
-        '[customers, invoices: properties]
         '
         'GroupBox8
         '
@@ -3479,9 +3457,6 @@ Partial Class Form1
         Me.TabPage3.Controls.Add(Me.GroupBox4)
         Me.TabPage3.Controls.Add(Me.GroupBox5)
         Me.TabPage3.Controls.Add(Me.GroupBox7)
-        '[/customers, invoices: properties]
-        '
-        '[inventory, employees, expenses: properties]
         '
         'GroupBox14
         '
@@ -5607,9 +5582,6 @@ Partial Class Form1
         Me.TabPage9.Controls.Add(Me.Button48)
         Me.TabPage9.Controls.Add(Me.DataGridView5)
         Me.TabPage9.Controls.Add(Me.BindingNavigator4)
-        '[/inventory, employees, expenses: properties]
-        '
-        '[frame: resume]
         CType(Me.DatabaseDataSet1, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.InvoicesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.DatabaseDataSet2, System.ComponentModel.ISupportInitialize).EndInit()
@@ -5659,9 +5631,6 @@ Partial Class Form1
         Me.tabControl1.ResumeLayout(False)
         Me.MenuStrip1.ResumeLayout(False)
         Me.MenuStrip1.PerformLayout()
-        '[/frame: resume]
-        '
-        '[customers, invoices: resume]
         Me.GroupBox8.ResumeLayout(False)
         Me.GroupBox8.PerformLayout()
         Me.GroupBox10.ResumeLayout(False)
@@ -5691,9 +5660,6 @@ Partial Class Form1
         Me.BindingNavigator2.ResumeLayout(False)
         Me.BindingNavigator2.PerformLayout()
         CType(Me.DataGridView2, System.ComponentModel.ISupportInitialize).EndInit()
-        '[/customers, invoices: resume]
-        '
-        '[inventory, employees, expenses: resume]
         CType(Me.DataGridView7, System.ComponentModel.ISupportInitialize).EndInit()
         Me.GroupBox14.ResumeLayout(False)
         Me.GroupBox14.PerformLayout()
@@ -5724,9 +5690,6 @@ Partial Class Form1
         CType(Me.BindingNavigator4, System.ComponentModel.ISupportInitialize).EndInit()
         Me.BindingNavigator4.ResumeLayout(False)
         Me.BindingNavigator4.PerformLayout()
-        '[/inventory, employees, expenses: resume]
-        '
-        '[frame: form]
         '
         'Form1
         '
@@ -5740,7 +5703,6 @@ Partial Class Form1
         Me.Text = "Management"
         Me.ResumeLayout(False)
         Me.PerformLayout()
-        '[/frame: form]
     End Sub
 
 End Class

@@ -1,6 +1,3 @@
-Imports System.IO
-Imports WindowsApplication5
-
 ' The detail windows' jobs (Form7-Form12), each through the window's own ribbon buttons.
 Public Class DetailWindowTests
 

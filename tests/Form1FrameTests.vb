@@ -1,7 +1,3 @@
-Imports System.IO
-Imports Guifreaks.NavigationBar
-Imports WindowsApplication5
-
 ' Form1's frame (issue 7), through Form1 as main's Sklad opens it: the ways to its pages, the
 ' main page's personal tasks, the settings and admin zone pages, and its Load.
 Public Class Form1FrameTests

@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports WindowsApplication5
-
 ' Form1's Inventory, Employees and Expenses pages (issue 9), worked through their own buttons on the
 ' database beside the tests. Each test deletes the rows it adds.
 Public Class RecordPagesTests

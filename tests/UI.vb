@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ' Test helper: runs a click that opens modal windows (message boxes, file dialogs, print
 ' previews) and answers each as it appears, as ../shared/MONO.md tells.
 Friend Module UI

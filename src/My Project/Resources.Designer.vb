@@ -7,11 +7,6 @@
 ' </auto-generated>
 '------------------------------------------------------------------------------
 
-Option Strict On
-Option Explicit On
-
-Imports System
-
 Namespace My.Resources
 
     'A strongly-typed resource class, for looking up localized strings, etc.
