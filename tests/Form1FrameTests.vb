@@ -13,7 +13,7 @@ Public Class Form1FrameTests
     Public Sub New()
         File.Copy(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database.accdb"), database)
         AppDomain.CurrentDomain.SetData("DataDirectory", folder)
-        Sql("INSERT INTO Customers (companyid, companyname) VALUES (3, 'Alfa Trade');" &
+        UI.Sql(database, "INSERT INTO Customers (companyid, companyname) VALUES (3, 'Alfa Trade');" &
             "INSERT INTO Invoices (customerid, invoicenumber) VALUES (4, 'INV-4');" &
             "INSERT INTO Inventory (itemid, nameinventory) VALUES (5, 'Desk');" &
             "INSERT INTO Employees (employeeid, firstname, middlename, surname, jobposition) VALUES (6, 'Eva', 'Maria', 'Novak', 'Clerk');" &
@@ -32,17 +32,6 @@ Public Class Form1FrameTests
         AppDomain.CurrentDomain.SetData("DataDirectory", Nothing)
         Directory.Delete(folder, True)
     End Sub
-
-    ' Runs SQL on the copy through the sqlite3 tool; returns what it prints.
-    Private Function Sql(statements As String) As String
-        Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & database & """") With {
-            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
-        p.StandardInput.Write(statements)
-        p.StandardInput.Close()
-        Dim output = p.StandardOutput.ReadToEnd().Trim()
-        p.WaitForExit()
-        Return output
-    End Function
 
     Private Function Find(Of T As Control)(name As String) As T
         Return DirectCast(f.Controls.Find(name, True).Single(), T)
@@ -137,7 +126,7 @@ Public Class Form1FrameTests
         Reach(7)
         Dim seen = Answering(Sub() Find(Of Button)("Button58").PerformClick())
         Assert.Equal("Updated Successfully!", seen.Last())
-        Assert.Equal("|DataDirectory|\Database.accdb", Sql("SELECT path1 FROM Dbpath WHERE dbid = '1';"))
+        Assert.Equal("|DataDirectory|\Database.accdb", UI.Sql(database, "SELECT path1 FROM Dbpath WHERE dbid = '1';"))
     End Sub
 
     <Fact>

@@ -72,4 +72,15 @@ Friend Module UI
         Next
         Return all
     End Function
+
+    ' Runs SQL on a database file through the sqlite3 tool; returns what it prints.
+    Friend Function Sql(database As String, statements As String) As String
+        Dim p = Process.Start(New ProcessStartInfo("sqlite3", """" & database & """") With {
+            .UseShellExecute = False, .RedirectStandardInput = True, .RedirectStandardOutput = True})
+        p.StandardInput.Write(statements)
+        p.StandardInput.Close()
+        Dim output = p.StandardOutput.ReadToEnd().Trim()
+        p.WaitForExit()
+        Return output
+    End Function
 End Module
