@@ -31,6 +31,7 @@ CREATE TABLE Inventory (
     countryoforigin TEXT, warehouse TEXT, location TEXT, submitedby TEXT
 );
 
+-- The Admin zone's cell click reads the last three columns, 26 to 28.
 CREATE TABLE Employees (
     employeeid INTEGER PRIMARY KEY AUTOINCREMENT,
     firstname TEXT, middlename TEXT, surname TEXT, jobposition TEXT, email TEXT, country TEXT,
@@ -38,7 +39,7 @@ CREATE TABLE Employees (
     contractofindefiniteduration TEXT, endofcontract TEXT, bruttoincome TEXT, costpermonth TEXT,
     managersname TEXT, location TEXT, department TEXT, fulltimeparttime TEXT, maritalstatus TEXT,
     sex TEXT, bankaccountnumber TEXT, socialsecuritynumber TEXT, pernamentaddress TEXT,
-    correspondenceaddress TEXT, picture TEXT
+    correspondenceaddress TEXT, picture TEXT, accessright TEXT, username TEXT, password TEXT
 );
 
 CREATE TABLE Expenses (

@@ -89,6 +89,14 @@ Namespace Global.System.Windows.Forms
             Next
         End Sub
 
+        ' Grows to show every visible item as Arrange lays them out: one 38-pixel row each, as wide
+        ' as the widest text beside its 40-pixel image column.
+        Friend Sub FitItems()
+            Dim shown = MenuItems.Where(Function(i) i.Visible).ToList()
+            Dim textWidth = shown.Select(Function(i) TextRenderer.MeasureText(i.Text, Font).Width).DefaultIfEmpty(0).Max()
+            Size = New Drawing.Size(Math.Max(Width, Math.Max(160, textWidth + 56)), Math.Max(Height, 38 * shown.Count + 6))
+        End Sub
+
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             Arrange()
             e.Graphics.Clear(Color.White)
@@ -269,6 +277,7 @@ Namespace Global.System.Windows.Forms
             ElseIf OrbDropDown.Enabled AndAlso Parent IsNot Nothing Then
                 If OrbDropDown.Parent IsNot Parent Then Parent.Controls.Add(OrbDropDown)
                 OrbDropDown.Location = New Drawing.Point(Left + OrbBounds.Left, Top + OrbBounds.Bottom)
+                OrbDropDown.FitItems()
                 OrbDropDown.Show()
                 OrbDropDown.BringToFront()
                 OrbDropDown.Arrange()

@@ -131,12 +131,29 @@ Public Class Form1FrameTests
 
     <Fact>
     Public Sub Button67LoadsTheEmployeesAndACellClickFillsTheAdminFields()
+        UI.Sql(database, "UPDATE Employees SET accessright = 'Administrator', username = 'eva', password = 'secret' WHERE employeeid = 6;")
         Reach(6)
         f.Button67.PerformClick()
         Dim grid = f.DataGridView6
         Assert.Equal("Novak", grid.Item(3, 0).Value)
         Press(grid, grid.GetCellDisplayRectangle(2, 0, False))
         Assert.Equal({"6", "Eva", "Maria", "Novak", "Clerk"}, {f.TextBox63.Text, f.TextBox49.Text, f.TextBox48.Text, f.TextBox47.Text, f.TextBox44.Text})
+        Assert.Equal({"Administrator", "eva", "secret"}, {f.ComboBox13.Text, f.TextBox66.Text, f.TextBox67.Text})
+    End Sub
+
+    ' The orb's Exit, reached by the mouse, closes every window. Mono's Application.Exit also
+    ' leaves a quit that ends the next message loop: DoEvents takes it here, so that later modal
+    ' dialogs still run.
+    <Fact>
+    Public Sub OrbMenuExitClosesEveryWindow()
+        Dim m = Forms.main, l = Forms.login
+        ClickRibbon(f.Ribbon1, f.RibbonOrbMenuItem1)
+        Assert.True(f.IsDisposed)
+        Assert.True(m.IsDisposed)
+        Assert.True(l.IsDisposed)
+        Assert.Empty(Application.OpenForms)
+        Application.DoEvents()
+        Assert.Equal({"Personal Tasks saved"}, Answering(Sub() MsgBox("Personal Tasks saved")))
     End Sub
 
     <Fact>
