@@ -21,13 +21,11 @@ CREATE TABLE Invoices (
     scanpreview TEXT, status TEXT
 );
 
--- Button40's INSERT leaves picture out: its empty default keeps such a row readable by the
--- double-click handlers, which stop at the first Null cell.
 CREATE TABLE Inventory (
     itemid INTEGER PRIMARY KEY AUTOINCREMENT,
     nameinventory TEXT, internaldescription TEXT, code TEXT, manufacturer TEXT, category TEXT,
     purchaseunitprice TEXT, margin TEXT, sellingprice TEXT, profitmargin TEXT, tax TEXT,
-    currency1 TEXT, quantity TEXT, picture TEXT DEFAULT '', datemodified TEXT, endofwarranty TEXT,
+    currency1 TEXT, quantity TEXT, picture TEXT, datemodified TEXT, endofwarranty TEXT,
     countryoforigin TEXT, warehouse TEXT, location TEXT, submitedby TEXT
 );
 

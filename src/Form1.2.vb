@@ -353,11 +353,15 @@ Partial Public Class Form1
     End Sub
 
     Private Sub SaveToolStripButton_Click(sender As System.Object, e As System.EventArgs) Handles SaveToolStripButton.Click
-        CustomersBindingSource.EndEdit()
-        ' Update writes only the Customers rows whose state is Added, Modified or Deleted.
-        CustomersTableAdapter.Update(Me.DatabaseDataSet2.Customers)
+        Try
+            CustomersBindingSource.EndEdit()
+            ' Update writes only the Customers rows whose state is Added, Modified or Deleted.
+            CustomersTableAdapter.Update(Me.DatabaseDataSet2.Customers)
 
-        MsgBox("Data Saved")
+            MsgBox("Data Saved")
+        Catch ex As Exception
+            MsgBox("Error occured")
+        End Try
     End Sub
 
 
@@ -832,21 +836,25 @@ Partial Public Class Form1
     Private Sub Button1_Click_2(sender As System.Object, e As System.EventArgs) Handles Button1.Click
         ' This uses the same fixed path and pair format as Button1_Click_1. FileMode.Create
         ' truncates the file, so after this it holds only CheckedListBox9's items. The content is
-        ' binary despite the .txt name.
-        Dim F As New FileStream("C:\ch.txt", FileMode.Create)
-        Dim BW As New BinaryWriter(F)
+        ' binary despite the .txt name. A file that can't be written is reported.
+        Try
+            Dim F As New FileStream("C:\ch.txt", FileMode.Create)
+            Dim BW As New BinaryWriter(F)
 
 
-        For I = 0 To CheckedListBox9.Items.Count - 1
-            BW.Write(CStr(CheckedListBox9.Items(I)))
-            BW.Write(CheckedListBox9.GetItemChecked(I))
+            For I = 0 To CheckedListBox9.Items.Count - 1
+                BW.Write(CStr(CheckedListBox9.Items(I)))
+                BW.Write(CheckedListBox9.GetItemChecked(I))
 
-        Next
+            Next
 
-        BW.Close()
-        F.Dispose()
+            BW.Close()
+            F.Dispose()
 
-        MsgBox("Personal Tasks saved")
+            MsgBox("Personal Tasks saved")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+        End Try
 
     End Sub
 
@@ -895,9 +903,11 @@ Partial Public Class Form1
                     path = openFileDialog1.FileName
 
                     ' Image.FromFile keeps the file open for as long as the image exists, so the
-                    ' file stays locked while it is shown. A file that is not a valid image makes
-                    ' it throw, which the Catch below reports.
+                    ' file stays locked while it is shown, and the picture it replaces is disposed.
+                    ' A file that is not a valid image makes it throw, which the Catch below reports.
+                    Dim old As Image = PictureBox1.Image
                     PictureBox1.Image = Image.FromFile(path)
+                    If old IsNot Nothing Then old.Dispose()
 
                     TextBox57.Text = (openFileDialog1.FileName)
 
@@ -936,10 +946,14 @@ Partial Public Class Form1
             If (.ShowDialog = System.Windows.Forms.DialogResult.OK) Then
 
                 ' The file stays locked while this image is in PictureBox5, because Image.FromFile
-                ' keeps it open.
-                PictureBox5.Image = Image.FromFile(.FileName)
-                ' TextBox61 keeps the path so that Button5 can reload the same picture.
-                TextBox61.Text = (openFileDialog1.FileName)
+                ' keeps it open. A file that is not a valid image is reported.
+                Try
+                    PictureBox5.Image = Image.FromFile(.FileName)
+                    ' TextBox61 keeps the path so that Button5 can reload the same picture.
+                    TextBox61.Text = (openFileDialog1.FileName)
+                Catch Ex As Exception
+                    MessageBox.Show("Cannot read file from disk. Original error: " & Ex.Message)
+                End Try
 
             End If
         End With
@@ -948,8 +962,12 @@ Partial Public Class Form1
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
 
         ' TextBox61 must hold the path of an existing image file. An empty or missing path makes
-        ' Image.FromFile throw.
-        PictureBox5.Image = Image.FromFile(TextBox61.Text)
+        ' Image.FromFile throw, which is reported.
+        Try
+            PictureBox5.Image = Image.FromFile(TextBox61.Text)
+        Catch Ex As Exception
+            MessageBox.Show("Cannot read file from disk. Original error: " & Ex.Message)
+        End Try
     End Sub
 
 

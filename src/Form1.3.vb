@@ -45,8 +45,12 @@ Partial Public Class Form1
             If .ShowDialog() = DialogResult.OK Then
                 ' Image.FromFile keeps the file open until the image is disposed, so the chosen
                 ' file stays locked while it is shown. The path is kept in TextBox81.
-                PictureBox3.Image = Image.FromFile(.FileName)
-                TextBox81.Text = OpenFileDialog1.FileName
+                Try
+                    PictureBox3.Image = Image.FromFile(.FileName)
+                    TextBox81.Text = OpenFileDialog1.FileName
+                Catch Ex As Exception
+                    MessageBox.Show("Cannot read file from disk. Original error: " & Ex.Message)
+                End Try
             End If
         End With
     End Sub
@@ -71,8 +75,12 @@ Partial Public Class Form1
 
             If .ShowDialog() = DialogResult.OK Then
                 ' The file stays locked while PictureBox4 shows it. The path is kept in TextBox84.
-                PictureBox4.Image = Image.FromFile(.FileName)
-                TextBox84.Text = OpenFileDialog1.FileName
+                Try
+                    PictureBox4.Image = Image.FromFile(.FileName)
+                    TextBox84.Text = OpenFileDialog1.FileName
+                Catch Ex As Exception
+                    MessageBox.Show("Cannot read file from disk. Original error: " & Ex.Message)
+                End Try
             End If
         End With
     End Sub
@@ -97,8 +105,12 @@ Partial Public Class Form1
             If .ShowDialog() = DialogResult.OK Then
                 ' The file stays locked while PictureBox6 shows it. TextBox39 receives the path,
                 ' and BindingNavigator4_RefreshItems checks that box.
-                PictureBox6.Image = Image.FromFile(.FileName)
-                TextBox39.Text = OpenFileDialog1.FileName
+                Try
+                    PictureBox6.Image = Image.FromFile(.FileName)
+                    TextBox39.Text = OpenFileDialog1.FileName
+                Catch Ex As Exception
+                    MessageBox.Show("Cannot read file from disk. Original error: " & Ex.Message)
+                End Try
             End If
         End With
     End Sub
@@ -203,104 +215,115 @@ Partial Public Class Form1
         ' TextBox85 holds the path of the Access database file. The Microsoft.ACE.OLEDB.12.0
         ' provider must be installed for Open to succeed.
         con.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & TextBox85.Text
-        con.Open()
-        ' Empty boxes are filled with "a" before the UPDATE, so a blank field overwrites the
-        ' stored value with "a", not with an empty string. This also applies to TextBox20, the
-        ' companyid used in the WHERE clause, so an empty id matches only a row whose companyid is
-        ' "a".
-        If TextBox20.Text = "" Then
-            TextBox20.Text = "a"
-        End If
-        If TextBox6.Text = "" Then
-            TextBox6.Text = "a"
-        End If
-        If TextBox95.Text = "" Then
-            TextBox95.Text = "a"
-        End If
-        If TextBox2.Text = "" Then
-            TextBox2.Text = "a"
-        End If
-        If TextBox3.Text = "" Then
-            TextBox3.Text = "a"
-        End If
-        If TextBox4.Text = "" Then
-            TextBox4.Text = "a"
-        End If
-        If TextBox5.Text = "" Then
-            TextBox5.Text = "a"
-        End If
-        If TextBox26.Text = "" Then
-            TextBox26.Text = "a"
-        End If
-        If TextBox99.Text = "" Then
-            TextBox99.Text = "a"
-        End If
-        If TextBox98.Text = "" Then
-            TextBox98.Text = "a"
-        End If
-        If TextBox97.Text = "" Then
-            TextBox97.Text = "a"
-        End If
-        If TextBox96.Text = "" Then
-            TextBox96.Text = "a"
-        End If
-        If TextBox94.Text = "" Then
-            TextBox94.Text = "a"
-        End If
-        If ComboBox12.Text = "" Then
-            ComboBox12.Text = "a"
-        End If
-        If ComboBox11.Text = "" Then
-            ComboBox11.Text = "a"
-        End If
-        If TextBox65.Text = "" Then
-            TextBox65.Text = "a"
-        End If
-        If TextBox64.Text = "" Then
-            TextBox64.Text = "a"
-        End If
-        If TextBox62.Text = "" Then
-            TextBox62.Text = "a"
-        End If
+        Try
+            con.Open()
+            ' Empty boxes are filled with "a" before the UPDATE, so a blank field overwrites the
+            ' stored value with "a", not with an empty string. This also applies to TextBox20, the
+            ' companyid used in the WHERE clause, so an empty id matches only a row whose companyid is
+            ' "a".
+            If TextBox20.Text = "" Then
+                TextBox20.Text = "a"
+            End If
+            If TextBox6.Text = "" Then
+                TextBox6.Text = "a"
+            End If
+            If TextBox95.Text = "" Then
+                TextBox95.Text = "a"
+            End If
+            If TextBox2.Text = "" Then
+                TextBox2.Text = "a"
+            End If
+            If TextBox3.Text = "" Then
+                TextBox3.Text = "a"
+            End If
+            If TextBox4.Text = "" Then
+                TextBox4.Text = "a"
+            End If
+            If TextBox5.Text = "" Then
+                TextBox5.Text = "a"
+            End If
+            If TextBox26.Text = "" Then
+                TextBox26.Text = "a"
+            End If
+            If TextBox99.Text = "" Then
+                TextBox99.Text = "a"
+            End If
+            If TextBox98.Text = "" Then
+                TextBox98.Text = "a"
+            End If
+            If TextBox97.Text = "" Then
+                TextBox97.Text = "a"
+            End If
+            If TextBox96.Text = "" Then
+                TextBox96.Text = "a"
+            End If
+            If TextBox94.Text = "" Then
+                TextBox94.Text = "a"
+            End If
+            If ComboBox12.Text = "" Then
+                ComboBox12.Text = "a"
+            End If
+            If ComboBox11.Text = "" Then
+                ComboBox11.Text = "a"
+            End If
+            If TextBox65.Text = "" Then
+                TextBox65.Text = "a"
+            End If
+            If TextBox64.Text = "" Then
+                TextBox64.Text = "a"
+            End If
+            If TextBox62.Text = "" Then
+                TextBox62.Text = "a"
+            End If
 
-        Dim strsql As String = "UPDATE Customers SET companyname = @companyname, title = @title, firstname = @firstname, middlename = @middlename, surname = @surname, street = @street, city = @city, zipcode = @zipcode, country = @country, telephone = @telephone, mobile = @mobile, website = @website, billingaccount = @billingaccount, gender = @gender, maritalstatus = @maritalstatus, noofemployees = @noofemployees, orders = @orders, details = @details where companyid=@companyid"
+            Dim strsql As String = "UPDATE Customers SET companyname = @companyname, title = @title, firstname = @firstname, middlename = @middlename, surname = @surname, street = @street, city = @city, zipcode = @zipcode, country = @country, telephone = @telephone, mobile = @mobile, website = @website, billingaccount = @billingaccount, gender = @gender, maritalstatus = @maritalstatus, noofemployees = @noofemployees, orders = @orders, details = @details where companyid=@companyid"
 
-        ' OLE DB binds parameters by position, not by name, so these AddWithValue calls must
-        ' follow the order of the placeholders in strsql: the eighteen SET values first, then
-        ' companyid for the WHERE clause last.
-        Dim cmd As OleDbCommand = New OleDbCommand(strsql, con)
-        cmd.Parameters.AddWithValue("@companyname", TextBox6.Text)
-        cmd.Parameters.AddWithValue("@title", TextBox95.Text)
-        cmd.Parameters.AddWithValue("@firstname", TextBox2.Text)
-        cmd.Parameters.AddWithValue("@middlename", TextBox3.Text)
-        cmd.Parameters.AddWithValue("@surname", TextBox4.Text)
-        cmd.Parameters.AddWithValue("@street", TextBox5.Text)
-        cmd.Parameters.AddWithValue("@city", TextBox26.Text)
-        cmd.Parameters.AddWithValue("@zipcode", TextBox99.Text)
-        cmd.Parameters.AddWithValue("@country", TextBox98.Text)
-        cmd.Parameters.AddWithValue("@telephone", TextBox97.Text)
-        cmd.Parameters.AddWithValue("@mobile", TextBox96.Text)
-        cmd.Parameters.AddWithValue("@website", TextBox94.Text)
-        ' TextBox69 has no "a" default above, so an empty billing account is written as an empty
-        ' string.
-        cmd.Parameters.AddWithValue("@billingaccount", TextBox69.Text)
-        cmd.Parameters.AddWithValue("@gender", ComboBox12.Text)
-        cmd.Parameters.AddWithValue("@maritalstatus", ComboBox11.Text)
-        cmd.Parameters.AddWithValue("@noofemployees", TextBox65.Text)
-        cmd.Parameters.AddWithValue("@orders", TextBox64.Text)
-        cmd.Parameters.AddWithValue("@details", TextBox62.Text)
-        cmd.Parameters.AddWithValue("@companyid", TextBox20.Text)
-        ' ExecuteNonQuery succeeds even when no row has a matching companyid, so the success
-        ' message appears even if nothing was updated.
-        cmd.ExecuteNonQuery()
-        MessageBox.Show("Updated Successfully!", "Register", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            ' OLE DB binds parameters by position, not by name, so these AddWithValue calls must
+            ' follow the order of the placeholders in strsql: the eighteen SET values first, then
+            ' companyid for the WHERE clause last.
+            Dim cmd As OleDbCommand = New OleDbCommand(strsql, con)
+            cmd.Parameters.AddWithValue("@companyname", TextBox6.Text)
+            cmd.Parameters.AddWithValue("@title", TextBox95.Text)
+            cmd.Parameters.AddWithValue("@firstname", TextBox2.Text)
+            cmd.Parameters.AddWithValue("@middlename", TextBox3.Text)
+            cmd.Parameters.AddWithValue("@surname", TextBox4.Text)
+            cmd.Parameters.AddWithValue("@street", TextBox5.Text)
+            cmd.Parameters.AddWithValue("@city", TextBox26.Text)
+            cmd.Parameters.AddWithValue("@zipcode", TextBox99.Text)
+            cmd.Parameters.AddWithValue("@country", TextBox98.Text)
+            cmd.Parameters.AddWithValue("@telephone", TextBox97.Text)
+            cmd.Parameters.AddWithValue("@mobile", TextBox96.Text)
+            cmd.Parameters.AddWithValue("@website", TextBox94.Text)
+            ' TextBox69 has no "a" default above, so an empty billing account is written as an empty
+            ' string.
+            cmd.Parameters.AddWithValue("@billingaccount", TextBox69.Text)
+            cmd.Parameters.AddWithValue("@gender", ComboBox12.Text)
+            cmd.Parameters.AddWithValue("@maritalstatus", ComboBox11.Text)
+            cmd.Parameters.AddWithValue("@noofemployees", TextBox65.Text)
+            cmd.Parameters.AddWithValue("@orders", TextBox64.Text)
+            cmd.Parameters.AddWithValue("@details", TextBox62.Text)
+            cmd.Parameters.AddWithValue("@companyid", TextBox20.Text)
+            ' ExecuteNonQuery returns the number of rows changed: none when no row has this companyid.
+            If cmd.ExecuteNonQuery() = 0 Then
+                MessageBox.Show("No record has this ID.", "Register", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Else
+                MessageBox.Show("Updated Successfully!", "Register", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
 
-        ' con is still open here, and Fill leaves a connection that is already open as it is.
-        Dim selectsql As String = "select * from Customers"
-        Dim dt As DataTable = New DataTable
-        Dim da As OleDbDataAdapter = New OleDbDataAdapter(selectsql, con)
-        da.Fill(dt)
-        DataGridView1.DataSource = dt
+            ' con is still open here, and Fill leaves a connection that is already open as it is;
+            ' Finally closes it.
+            Dim selectsql As String = "select * from Customers"
+            Dim dt As DataTable = New DataTable
+            Dim da As OleDbDataAdapter = New OleDbDataAdapter(selectsql, con)
+            da.Fill(dt)
+            DataGridView1.DataSource = dt
+        Catch ex As OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            con.Close()
+        End Try
 
 
     End Sub
@@ -424,8 +447,8 @@ Partial Public Class Form1
             cmd.Parameters.AddWithValue("@orders", orders)
             cmd.Parameters.AddWithValue("@details", details)
 
-            ' The connection is closed only on this success path. A failure jumps to the Catch
-            ' blocks with con still in whatever state it reached.
+            ' The connection is closed here on the success path. A failure jumps to the Catch
+            ' blocks with con still in whatever state it reached, and the reload below closes it.
             cmd.ExecuteNonQuery()
             cmd.Dispose()
             con.Close()
@@ -441,15 +464,21 @@ Partial Public Class Form1
 
         ' This runs after the Try block whether or not the insert succeeded. After a successful
         ' insert con is closed, and Fill opens a closed connection itself and closes it again when
-        ' done.
+        ' done. A database that can't be read is reported here too.
         Dim selectsql As String = "select * from Customers"
        
 
         Dim dt As DataTable = New DataTable
        
         Dim da As OleDbDataAdapter = New OleDbDataAdapter(selectsql, con)
-        da.Fill(dt)
-        DataGridView1.DataSource = dt
+        Try
+            da.Fill(dt)
+            DataGridView1.DataSource = dt
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            con.Close()
+        End Try
 
 
     End Sub
@@ -624,12 +653,18 @@ Partial Public Class Form1
 
 
         ' This runs whether or not the insert succeeded. Fill opens the closed connection itself
-        ' and closes it afterwards.
+        ' and closes it afterwards; one left open by a failed insert is closed by Finally.
         Dim selectsql As String = "select * from Invoices"
         Dim dt As DataTable = New DataTable
         Dim da As OleDbDataAdapter = New OleDbDataAdapter(selectsql, con)
-        da.Fill(dt)
-        DataGridView2.DataSource = dt
+        Try
+            da.Fill(dt)
+            DataGridView2.DataSource = dt
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            con.Close()
+        End Try
     End Sub
 
 

@@ -15,72 +15,82 @@ Partial Public Class Form1
         ' With EditOnEnter, a grid cell goes into edit mode as soon as it is selected.
         DataGridView2.EditMode = DataGridViewEditMode.EditOnEnter
         objcon2.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & TextBox85.Text
-        objcon2.Open()
-        ' Blank fields are replaced with "a" in the controls themselves, so the form keeps showing
-        ' "a" after the update and no empty string is sent for these fields. If TextBox58 is
-        ' blank, the WHERE clause looks for customerid "a".
-        If TextBox58.Text = "" Then TextBox58.Text = "a"
-        If TextBox17.Text = "" Then TextBox17.Text = "a"
-        If TextBox16.Text = "" Then TextBox16.Text = "a"
-        If TextBox15.Text = "" Then TextBox15.Text = "a"
-        If TextBox14.Text = "" Then TextBox14.Text = "a"
-        If TextBox13.Text = "" Then TextBox13.Text = "a"
-        If DateTimePicker2.Text = "" Then DateTimePicker2.Text = "a"
-        If TextBox26.Text = "" Then TextBox26.Text = "a"
-        If TextBox99.Text = "" Then TextBox99.Text = "a"
-        If TextBox98.Text = "" Then TextBox98.Text = "a"
-        If TextBox97.Text = "" Then TextBox97.Text = "a"
-        If TextBox96.Text = "" Then TextBox96.Text = "a"
-        If TextBox94.Text = "" Then TextBox94.Text = "a"
-        If ComboBox12.Text = "" Then ComboBox12.Text = "a"
-        If ComboBox11.Text = "" Then ComboBox11.Text = "a"
-        If TextBox65.Text = "" Then TextBox65.Text = "a"
-        If TextBox64.Text = "" Then TextBox64.Text = "a"
-        If TextBox62.Text = "" Then TextBox62.Text = "a"
-        Dim DtariSql As String = "UPDATE Invoices SET invoicenumber = @invoicenumber, billtoparty = @billtoparty, billtopartyaddress = @billtopartyaddress, billtopartycity = @billtopartycity, billtopartycountry = @billtopartycountry, dateinvoices = @dateinvoices, duedate = @duedate, shiptoparty = @shiptoparty, shiptopartyaddress = @shiptopartyaddress, shiptopartycity = @shiptopartycity, shiptopartycountry = @shiptopartycountry, nameoftheproduct = @nameoftheproduct, description = @description, createdby = @createdby, ponumber = @ponumber, quantity = @quantity, unitammount = @unitammount,  taxpercentage = @taxpercentage, totalammount = @totalammount, alreadypaid = @alreadypaid, additionalinfo = @additionalinfo, addscan = @addscan, status = @status where  customerid = @customerid"
-        ' OleDb ignores parameter names and binds by position. The AddWithValue calls must stay in
-        ' the same order as the @ placeholders in the SQL; @customerid is last in both, matching
-        ' the WHERE clause.
-        Dim objcommand As OleDbCommand = New OleDbCommand(DtariSql, objcon2)
-        ' Every value is added as a String, so Access has to convert the text to each column's
-        ' type when it writes it.
-        objcommand.Parameters.AddWithValue("@invoicenumber", TextBox17.Text)
-        objcommand.Parameters.AddWithValue("@billtoparty", TextBox16.Text)
-        objcommand.Parameters.AddWithValue("@billtopartyaddress", TextBox15.Text)
-        objcommand.Parameters.AddWithValue("@billtopartycity", TextBox14.Text)
-        objcommand.Parameters.AddWithValue("@billtopartycountry", TextBox13.Text)
-        objcommand.Parameters.AddWithValue("@dateinvoices", DateTimePicker2.Text)
-        objcommand.Parameters.AddWithValue("@duedate", DateTimePicker9.Text)
-        objcommand.Parameters.AddWithValue("@shiptoparty", TextBox54.Text)
-        objcommand.Parameters.AddWithValue("@shiptopartyaddress", TextBox53.Text)
-        objcommand.Parameters.AddWithValue("@shiptopartycity", TextBox52.Text)
-        objcommand.Parameters.AddWithValue("@shiptopartycountry", TextBox55.Text)
-        objcommand.Parameters.AddWithValue("@nameoftheproduct", TextBox11.Text)
-        objcommand.Parameters.AddWithValue("@description", TextBox10.Text)
-        ' createdby always comes from login.cc and not from the form, so every update overwrites
-        ' it.
-        objcommand.Parameters.AddWithValue("@createdby", login.cc)
-        objcommand.Parameters.AddWithValue("@ponumber", TextBox59.Text)
-        objcommand.Parameters.AddWithValue("@quantity", TextBox12.Text)
-        objcommand.Parameters.AddWithValue("@unitammount", TextBox51.Text)
-        objcommand.Parameters.AddWithValue("@taxpercentage", TextBox50.Text)
-        objcommand.Parameters.AddWithValue("@totalammount", TextBox60.Text)
-        objcommand.Parameters.AddWithValue("@alreadypaid", ComboBox10.Text)
-        objcommand.Parameters.AddWithValue("@additionalinfo", TextBox56.Text)
-        objcommand.Parameters.AddWithValue("@addscan", TextBox61.Text)
-        objcommand.Parameters.AddWithValue("@status", ComboBox3.Text)
-        objcommand.Parameters.AddWithValue("@customerid", TextBox58.Text)
-        ' If no row has this customerid, zero rows change and the success message below is still
-        ' shown.
-        objcommand.ExecuteNonQuery()
-        MessageBox.Show("Updated Successfully!", "Register", MessageBoxButtons.OK, MessageBoxIcon.Information)
-        ' The grid is reloaded from the whole Invoices table, so it shows the row exactly as
-        ' stored after the update.
-        Dim DataSql4 As String = "select * from Invoices"
-        Dim dt4 As New DataTable
-        Dim adp4 As New OleDbDataAdapter(DataSql4, objcon2)
-        adp4.Fill(dt4)
-        DataGridView2.DataSource = dt4
+        Try
+            objcon2.Open()
+            ' Blank fields are replaced with "a" in the controls themselves, so the form keeps showing
+            ' "a" after the update and no empty string is sent for these fields. If TextBox58 is
+            ' blank, the WHERE clause looks for customerid "a".
+            If TextBox58.Text = "" Then TextBox58.Text = "a"
+            If TextBox17.Text = "" Then TextBox17.Text = "a"
+            If TextBox16.Text = "" Then TextBox16.Text = "a"
+            If TextBox15.Text = "" Then TextBox15.Text = "a"
+            If TextBox14.Text = "" Then TextBox14.Text = "a"
+            If TextBox13.Text = "" Then TextBox13.Text = "a"
+            If DateTimePicker2.Text = "" Then DateTimePicker2.Text = "a"
+            If TextBox26.Text = "" Then TextBox26.Text = "a"
+            If TextBox99.Text = "" Then TextBox99.Text = "a"
+            If TextBox98.Text = "" Then TextBox98.Text = "a"
+            If TextBox97.Text = "" Then TextBox97.Text = "a"
+            If TextBox96.Text = "" Then TextBox96.Text = "a"
+            If TextBox94.Text = "" Then TextBox94.Text = "a"
+            If ComboBox12.Text = "" Then ComboBox12.Text = "a"
+            If ComboBox11.Text = "" Then ComboBox11.Text = "a"
+            If TextBox65.Text = "" Then TextBox65.Text = "a"
+            If TextBox64.Text = "" Then TextBox64.Text = "a"
+            If TextBox62.Text = "" Then TextBox62.Text = "a"
+            Dim DtariSql As String = "UPDATE Invoices SET invoicenumber = @invoicenumber, billtoparty = @billtoparty, billtopartyaddress = @billtopartyaddress, billtopartycity = @billtopartycity, billtopartycountry = @billtopartycountry, dateinvoices = @dateinvoices, duedate = @duedate, shiptoparty = @shiptoparty, shiptopartyaddress = @shiptopartyaddress, shiptopartycity = @shiptopartycity, shiptopartycountry = @shiptopartycountry, nameoftheproduct = @nameoftheproduct, description = @description, createdby = @createdby, ponumber = @ponumber, quantity = @quantity, unitammount = @unitammount,  taxpercentage = @taxpercentage, totalammount = @totalammount, alreadypaid = @alreadypaid, additionalinfo = @additionalinfo, addscan = @addscan, status = @status where  customerid = @customerid"
+            ' OleDb ignores parameter names and binds by position. The AddWithValue calls must stay in
+            ' the same order as the @ placeholders in the SQL; @customerid is last in both, matching
+            ' the WHERE clause.
+            Dim objcommand As OleDbCommand = New OleDbCommand(DtariSql, objcon2)
+            ' Every value is added as a String, so Access has to convert the text to each column's
+            ' type when it writes it.
+            objcommand.Parameters.AddWithValue("@invoicenumber", TextBox17.Text)
+            objcommand.Parameters.AddWithValue("@billtoparty", TextBox16.Text)
+            objcommand.Parameters.AddWithValue("@billtopartyaddress", TextBox15.Text)
+            objcommand.Parameters.AddWithValue("@billtopartycity", TextBox14.Text)
+            objcommand.Parameters.AddWithValue("@billtopartycountry", TextBox13.Text)
+            objcommand.Parameters.AddWithValue("@dateinvoices", DateTimePicker2.Text)
+            objcommand.Parameters.AddWithValue("@duedate", DateTimePicker9.Text)
+            objcommand.Parameters.AddWithValue("@shiptoparty", TextBox54.Text)
+            objcommand.Parameters.AddWithValue("@shiptopartyaddress", TextBox53.Text)
+            objcommand.Parameters.AddWithValue("@shiptopartycity", TextBox52.Text)
+            objcommand.Parameters.AddWithValue("@shiptopartycountry", TextBox55.Text)
+            objcommand.Parameters.AddWithValue("@nameoftheproduct", TextBox11.Text)
+            objcommand.Parameters.AddWithValue("@description", TextBox10.Text)
+            ' createdby always comes from login.cc and not from the form, so every update overwrites
+            ' it.
+            objcommand.Parameters.AddWithValue("@createdby", login.cc)
+            objcommand.Parameters.AddWithValue("@ponumber", TextBox59.Text)
+            objcommand.Parameters.AddWithValue("@quantity", TextBox12.Text)
+            objcommand.Parameters.AddWithValue("@unitammount", TextBox51.Text)
+            objcommand.Parameters.AddWithValue("@taxpercentage", TextBox50.Text)
+            objcommand.Parameters.AddWithValue("@totalammount", TextBox60.Text)
+            objcommand.Parameters.AddWithValue("@alreadypaid", ComboBox10.Text)
+            objcommand.Parameters.AddWithValue("@additionalinfo", TextBox56.Text)
+            objcommand.Parameters.AddWithValue("@addscan", TextBox61.Text)
+            objcommand.Parameters.AddWithValue("@status", ComboBox3.Text)
+            objcommand.Parameters.AddWithValue("@customerid", TextBox58.Text)
+            ' If no row has this customerid, zero rows change and the user is told so.
+            If objcommand.ExecuteNonQuery() = 0 Then
+                MessageBox.Show("No record has this ID.", "Register", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Else
+                MessageBox.Show("Updated Successfully!", "Register", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
+            ' The grid is reloaded from the whole Invoices table, so it shows the row exactly as
+            ' stored after the update.
+            Dim DataSql4 As String = "select * from Invoices"
+            Dim dt4 As New DataTable
+            Dim adp4 As New OleDbDataAdapter(DataSql4, objcon2)
+            adp4.Fill(dt4)
+            DataGridView2.DataSource = dt4
+        Catch ex As OleDb.OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            objcon2.Close()
+        End Try
 
     End Sub
 
@@ -131,7 +141,7 @@ Partial Public Class Form1
             ' Because binding is by position, spelling differences between these placeholders and
             ' the names passed below, such as "@itemid " or "@Margin", have no effect. Only the
             ' order of the Add calls matters, and it must follow the column list here.
-            part3 = "INSERT INTO Inventory  ([itemid], [nameinventory], [internaldescription], [code], [manufacturer], [category], [purchaseunitprice], [margin], [sellingprice], [profitmargin], [tax], [currency1], [quantity], [datemodified], [endofwarranty], [countryoforigin], [warehouse], [location], [submitedby]) values (@itemid,@nameinventory,@internaldescription,@code,@manufacturer,@category,@purchaseunitprice,@margin,@sellingprice,@profitmargin, @tax,@currency1,@quantity,@datemodified,@endofwarranty,@countryoforigin,@warehouse,@location,@submitedby)"
+            part3 = "INSERT INTO Inventory  ([itemid], [nameinventory], [internaldescription], [code], [manufacturer], [category], [purchaseunitprice], [margin], [sellingprice], [profitmargin], [tax], [currency1], [quantity], [picture], [datemodified], [endofwarranty], [countryoforigin], [warehouse], [location], [submitedby]) values (@itemid,@nameinventory,@internaldescription,@code,@manufacturer,@category,@purchaseunitprice,@margin,@sellingprice,@profitmargin, @tax,@currency1,@quantity,@picture,@datemodified,@endofwarranty,@countryoforigin,@warehouse,@location,@submitedby)"
             Dim command As OleDbCommand = New OleDbCommand(part3, connection)
             command.Parameters.AddWithValue("@itemid ", itemid)
             command.Parameters.AddWithValue("@nameinventory", nameinventory)
@@ -146,6 +156,7 @@ Partial Public Class Form1
             command.Parameters.AddWithValue("@tax", tax)
             command.Parameters.AddWithValue("@currency1", currency1)
             command.Parameters.AddWithValue("@quantity", quantity)
+            command.Parameters.AddWithValue("@picture", picture)
             command.Parameters.AddWithValue("@datemodified", datemodified)
             command.Parameters.AddWithValue("@endofwarranty", endofwarranty)
             command.Parameters.AddWithValue("@countryoforigin", countryoforigin)
@@ -167,13 +178,19 @@ Partial Public Class Form1
         End Try
 
         ' This reload runs after a successful insert and after a caught error alike. Fill opens
-        ' the closed connection itself and closes it again. Any exception raised from here on is
-        ' outside the Try, so the handlers above do not catch it.
+        ' the closed connection itself and closes it again; one left open by a failed insert is
+        ' closed by Finally. An error here is reported by its own Catch.
         Dim sSql4 As String = "select * from Inventory"
         Dim dt4 As New DataTable
         Dim adp4 As New OleDbDataAdapter(sSql4, connection)
-        adp4.Fill(dt4)
-        Me.DataGridView3.DataSource = dt4
+        Try
+            adp4.Fill(dt4)
+            Me.DataGridView3.DataSource = dt4
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            connection.Close()
+        End Try
 
 
     End Sub
@@ -186,69 +203,79 @@ Partial Public Class Form1
         Dim objcon2 As New OleDbConnection
         DataGridView3.EditMode = DataGridViewEditMode.EditOnEnter
         objcon2.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" & TextBox85.Text
-        objcon2.Open()
+        Try
+            objcon2.Open()
 
-        ' As in the invoice update, blank fields become "a" in the controls. A blank TextBox25
-        ' makes the WHERE clause look for itemid "a".
-        If TextBox25.Text = "" Then TextBox25.Text = "a"
-        If TextBox24.Text = "" Then TextBox24.Text = "a"
-        If TextBox23.Text = "" Then TextBox23.Text = "a"
-        If TextBox22.Text = "" Then TextBox22.Text = "a"
-        If TextBox102.Text = "" Then TextBox102.Text = "a"
-        If ComboBox2.Text = "" Then ComboBox2.Text = "a"
-        If TextBox21.Text = "" Then TextBox21.Text = "a"
-        If TextBox7.Text = "" Then TextBox7.Text = "a"
-        If TextBox8.Text = "" Then TextBox8.Text = "a"
-        If TextBox9.Text = "" Then TextBox9.Text = "a"
-        If TextBox107.Text = "" Then TextBox107.Text = "a"
-        If TextBox106.Text = "" Then TextBox106.Text = "a"
-        If TextBox101.Text = "" Then TextBox101.Text = "a"
-        If TextBox81.Text = "" Then TextBox81.Text = "a"
-        If DateTimePicker3.Text = "" Then DateTimePicker3.Text = "a"
-        If DateTimePicker1.Text = "" Then DateTimePicker1.Text = "a"
-        If TextBox103.Text = "" Then TextBox103.Text = "a"
-        If TextBox104.Text = "" Then TextBox104.Text = "a"
-        If TextBox105.Text = "" Then TextBox105.Text = "a"
-        If TextBox18.Text = "" Then TextBox18.Text = "a"
+            ' As in the invoice update, blank fields become "a" in the controls. A blank TextBox25
+            ' makes the WHERE clause look for itemid "a".
+            If TextBox25.Text = "" Then TextBox25.Text = "a"
+            If TextBox24.Text = "" Then TextBox24.Text = "a"
+            If TextBox23.Text = "" Then TextBox23.Text = "a"
+            If TextBox22.Text = "" Then TextBox22.Text = "a"
+            If TextBox102.Text = "" Then TextBox102.Text = "a"
+            If ComboBox2.Text = "" Then ComboBox2.Text = "a"
+            If TextBox21.Text = "" Then TextBox21.Text = "a"
+            If TextBox7.Text = "" Then TextBox7.Text = "a"
+            If TextBox8.Text = "" Then TextBox8.Text = "a"
+            If TextBox9.Text = "" Then TextBox9.Text = "a"
+            If TextBox107.Text = "" Then TextBox107.Text = "a"
+            If TextBox106.Text = "" Then TextBox106.Text = "a"
+            If TextBox101.Text = "" Then TextBox101.Text = "a"
+            If TextBox81.Text = "" Then TextBox81.Text = "a"
+            If DateTimePicker3.Text = "" Then DateTimePicker3.Text = "a"
+            If DateTimePicker1.Text = "" Then DateTimePicker1.Text = "a"
+            If TextBox103.Text = "" Then TextBox103.Text = "a"
+            If TextBox104.Text = "" Then TextBox104.Text = "a"
+            If TextBox105.Text = "" Then TextBox105.Text = "a"
+            If TextBox18.Text = "" Then TextBox18.Text = "a"
 
 
 
-        Dim DtariSql As String = "UPDATE Inventory SET nameinventory = @nameinventory, internaldescription = @internaldescription, code = @code, manufacturer = @manufacturer, category = @category, purchaseunitprice = @purchaseunitprice, Margin = @Margin, sellingprice = @sellingprice, profitmargin = @profitmargin, tax = @tax, currency1 = @currency1,quantity = @quantity, picture = @picture, datemodified = @datemodified, endofwarranty = @endofwarranty, countryoforigin = @countryoforigin,  warehouse = @warehouse, location = @location, submitedby = @submitedby  where itemid = @itemid"
+            Dim DtariSql As String = "UPDATE Inventory SET nameinventory = @nameinventory, internaldescription = @internaldescription, code = @code, manufacturer = @manufacturer, category = @category, purchaseunitprice = @purchaseunitprice, Margin = @Margin, sellingprice = @sellingprice, profitmargin = @profitmargin, tax = @tax, currency1 = @currency1,quantity = @quantity, picture = @picture, datemodified = @datemodified, endofwarranty = @endofwarranty, countryoforigin = @countryoforigin,  warehouse = @warehouse, location = @location, submitedby = @submitedby  where itemid = @itemid"
 
-        ' Parameters bind by position, so this order has to match the placeholders in the UPDATE
-        ' text, with @itemid added last for the WHERE clause.
-        Dim objcommand As OleDbCommand = New OleDbCommand(DtariSql, objcon2)
-        objcommand.Parameters.AddWithValue("@nameinventory", TextBox24.Text)
-        objcommand.Parameters.AddWithValue("@internaldescription", TextBox23.Text)
-        objcommand.Parameters.AddWithValue("@code", TextBox22.Text)
-        objcommand.Parameters.AddWithValue("@manufacturer", TextBox102.Text)
-        objcommand.Parameters.AddWithValue("@category", ComboBox2.Text)
-        objcommand.Parameters.AddWithValue("@purchaseunitprice", TextBox21.Text)
-        objcommand.Parameters.AddWithValue("@Margin", TextBox7.Text)
-        objcommand.Parameters.AddWithValue("@sellingprice", TextBox8.Text)
-        objcommand.Parameters.AddWithValue("@profitmargin", TextBox9.Text)
-        objcommand.Parameters.AddWithValue("@tax", TextBox107.Text)
-        objcommand.Parameters.AddWithValue("@currency1", TextBox106.Text)
-        objcommand.Parameters.AddWithValue("@quantity", TextBox101.Text)
-        objcommand.Parameters.AddWithValue("@picture", TextBox81.Text)
-        objcommand.Parameters.AddWithValue("@datemodified", DateTimePicker3.Text)
-        objcommand.Parameters.AddWithValue("@endofwarranty", DateTimePicker1.Text)
-        objcommand.Parameters.AddWithValue("@countryoforigin", TextBox103.Text)
-        objcommand.Parameters.AddWithValue("@warehouse", TextBox104.Text)
-        objcommand.Parameters.AddWithValue("@location", TextBox105.Text)
-        ' submitedby always comes from login.cc, so each update overwrites the stored value.
-        objcommand.Parameters.AddWithValue("@submitedby", login.cc)
-        objcommand.Parameters.AddWithValue("@itemid", TextBox25.Text)
-        ' If no row has this itemid, nothing is updated and the success message still appears.
-        objcommand.ExecuteNonQuery()
+            ' Parameters bind by position, so this order has to match the placeholders in the UPDATE
+            ' text, with @itemid added last for the WHERE clause.
+            Dim objcommand As OleDbCommand = New OleDbCommand(DtariSql, objcon2)
+            objcommand.Parameters.AddWithValue("@nameinventory", TextBox24.Text)
+            objcommand.Parameters.AddWithValue("@internaldescription", TextBox23.Text)
+            objcommand.Parameters.AddWithValue("@code", TextBox22.Text)
+            objcommand.Parameters.AddWithValue("@manufacturer", TextBox102.Text)
+            objcommand.Parameters.AddWithValue("@category", ComboBox2.Text)
+            objcommand.Parameters.AddWithValue("@purchaseunitprice", TextBox21.Text)
+            objcommand.Parameters.AddWithValue("@Margin", TextBox7.Text)
+            objcommand.Parameters.AddWithValue("@sellingprice", TextBox8.Text)
+            objcommand.Parameters.AddWithValue("@profitmargin", TextBox9.Text)
+            objcommand.Parameters.AddWithValue("@tax", TextBox107.Text)
+            objcommand.Parameters.AddWithValue("@currency1", TextBox106.Text)
+            objcommand.Parameters.AddWithValue("@quantity", TextBox101.Text)
+            objcommand.Parameters.AddWithValue("@picture", TextBox81.Text)
+            objcommand.Parameters.AddWithValue("@datemodified", DateTimePicker3.Text)
+            objcommand.Parameters.AddWithValue("@endofwarranty", DateTimePicker1.Text)
+            objcommand.Parameters.AddWithValue("@countryoforigin", TextBox103.Text)
+            objcommand.Parameters.AddWithValue("@warehouse", TextBox104.Text)
+            objcommand.Parameters.AddWithValue("@location", TextBox105.Text)
+            ' submitedby always comes from login.cc, so each update overwrites the stored value.
+            objcommand.Parameters.AddWithValue("@submitedby", login.cc)
+            objcommand.Parameters.AddWithValue("@itemid", TextBox25.Text)
+            ' If no row has this itemid, nothing is updated and the user is told so.
+            If objcommand.ExecuteNonQuery() = 0 Then
+                MessageBox.Show("No record has this ID.", "Register", MessageBoxButtons.OK, MessageBoxIcon.Warning)
+            Else
+                MessageBox.Show("Updated Successfully!", "Register", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            End If
 
-        MessageBox.Show("Updated Successfully!", "Register", MessageBoxButtons.OK, MessageBoxIcon.Information)
-
-        Dim DataSql4 As String = "select * from Inventory"
-        Dim dt4 As New DataTable
-        Dim adp4 As New OleDbDataAdapter(DataSql4, objcon2)
-        adp4.Fill(dt4)
-        DataGridView3.DataSource = dt4
+            Dim DataSql4 As String = "select * from Inventory"
+            Dim dt4 As New DataTable
+            Dim adp4 As New OleDbDataAdapter(DataSql4, objcon2)
+            adp4.Fill(dt4)
+            DataGridView3.DataSource = dt4
+        Catch ex As OleDb.OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            objcon2.Close()
+        End Try
 
 
     End Sub
@@ -351,8 +378,14 @@ Partial Public Class Form1
         Dim sSql4 As String = "select * from employees"
         Dim dt4 As New DataTable
         Dim adp4 As New OleDbDataAdapter(sSql4, connection)
-        adp4.Fill(dt4)
-        Me.DataGridView4.DataSource = dt4
+        Try
+            adp4.Fill(dt4)
+            Me.DataGridView4.DataSource = dt4
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            connection.Close()
+        End Try
 
     End Sub
 

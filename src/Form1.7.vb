@@ -10,8 +10,7 @@ Partial Public Class Form1
     Private Sub Button58_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button58.Click
 
 
-        ' If the dialog is cancelled, TextBox85 keeps its previous text, and the connection and
-        ' update below still run against that path.
+        ' If the dialog is cancelled, TextBox85 keeps its previous text and nothing is stored.
         Dim in_DB_Path As New OpenFileDialog
         With in_DB_Path
             .CheckFileExists = True
@@ -25,6 +24,8 @@ Partial Public Class Form1
 
             If .ShowDialog = Windows.Forms.DialogResult.OK Then
                 TextBox85.Text = in_DB_Path.FileName
+            Else
+                Exit Sub
             End If
         End With
 
@@ -34,16 +35,24 @@ Partial Public Class Form1
         ' The ACE 12.0 OLE DB provider must be installed for the bitness this process runs as, or
         ' Open fails. The same rule applies to every read handler below.
         acc_db1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + TextBox85.Text
-        acc_db1.Open()
-        ' This stores the chosen path inside the Dbpath table of the same file it points to. The
-        ' row it updates is the one whose dbid is the text '1'.
-        Dim query As String = "UPDATE Dbpath SET path1 = ? where dbid='1'"
-        Dim command As New OleDbCommand(query, acc_db1)
-        ' OleDb binds parameters by position, not by name, so "@path1" is only a label and each
-        ' AddWithValue call must follow the order of the ? marks in the query.
-        command.Parameters.AddWithValue("@path1", TextBox85.Text)
-        command.ExecuteNonQuery()
-        MessageBox.Show("Updated Successfully!", "Register", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Try
+            acc_db1.Open()
+            ' This stores the chosen path inside the Dbpath table of the same file it points to. The
+            ' row it updates is the one whose dbid is the text '1'.
+            Dim query As String = "UPDATE Dbpath SET path1 = ? where dbid='1'"
+            Dim command As New OleDbCommand(query, acc_db1)
+            ' OleDb binds parameters by position, not by name, so "@path1" is only a label and each
+            ' AddWithValue call must follow the order of the ? marks in the query.
+            command.Parameters.AddWithValue("@path1", TextBox85.Text)
+            command.ExecuteNonQuery()
+            MessageBox.Show("Updated Successfully!", "Register", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        Catch ex As OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            acc_db1.Close()
+        End Try
 
     End Sub
 
@@ -53,18 +62,26 @@ Partial Public Class Form1
         Dim acc_dbread1 As OleDbConnection
         acc_dbread1 = New OleDbConnection
         acc_dbread1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + TextBox85.Text
-        acc_dbread1.Open()
-        Dim sql8 As String = "select * from Customers"
+        Try
+            acc_dbread1.Open()
+            Dim sql8 As String = "select * from Customers"
 
-        Dim dt1 As New DataTable
+            Dim dt1 As New DataTable
 
-        ' The adapter uses the connection that is already open. Fill loads every row of the table
-        ' into memory at once.
-        Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
-        da1.Fill(dt1)
-        ' Rebinding replaces the grid's earlier DataTable, which drops any search highlights and
-        ' the old selection.
-        DataGridView1.DataSource = dt1
+            ' The adapter uses the connection that is already open. Fill loads every row of the table
+            ' into memory at once.
+            Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
+            da1.Fill(dt1)
+            ' Rebinding replaces the grid's earlier DataTable, which drops any search highlights and
+            ' the old selection.
+            DataGridView1.DataSource = dt1
+        Catch ex As OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            acc_dbread1.Close()
+        End Try
 
 
 
@@ -230,14 +247,22 @@ Partial Public Class Form1
         Dim acc_dbread1 As OleDbConnection
         acc_dbread1 = New OleDbConnection
         acc_dbread1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + TextBox85.Text
-        acc_dbread1.Open()
-        Dim sql8 As String = "select * from Invoices"
+        Try
+            acc_dbread1.Open()
+            Dim sql8 As String = "select * from Invoices"
 
-        Dim dt1 As New DataTable
+            Dim dt1 As New DataTable
 
-        Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
-        da1.Fill(dt1)
-        DataGridView2.DataSource = dt1
+            Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
+            da1.Fill(dt1)
+            DataGridView2.DataSource = dt1
+        Catch ex As OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            acc_dbread1.Close()
+        End Try
     End Sub
 
     Private Sub Button63_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button63.Click
@@ -246,14 +271,22 @@ Partial Public Class Form1
         Dim acc_dbread1 As OleDbConnection
         acc_dbread1 = New OleDbConnection
         acc_dbread1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + TextBox85.Text
-        acc_dbread1.Open()
-        Dim sql8 As String = "select * from Inventory"
+        Try
+            acc_dbread1.Open()
+            Dim sql8 As String = "select * from Inventory"
 
-        Dim dt1 As New DataTable
+            Dim dt1 As New DataTable
 
-        Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
-        da1.Fill(dt1)
-        DataGridView3.DataSource = dt1
+            Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
+            da1.Fill(dt1)
+            DataGridView3.DataSource = dt1
+        Catch ex As OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            acc_dbread1.Close()
+        End Try
     End Sub
 
     Private Sub Button65_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button65.Click
@@ -262,14 +295,22 @@ Partial Public Class Form1
         Dim acc_dbread1 As OleDbConnection
         acc_dbread1 = New OleDbConnection
         acc_dbread1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + TextBox85.Text
-        acc_dbread1.Open()
-        Dim sql8 As String = "select * from Employees"
+        Try
+            acc_dbread1.Open()
+            Dim sql8 As String = "select * from Employees"
 
-        Dim dt1 As New DataTable
+            Dim dt1 As New DataTable
 
-        Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
-        da1.Fill(dt1)
-        DataGridView4.DataSource = dt1
+            Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
+            da1.Fill(dt1)
+            DataGridView4.DataSource = dt1
+        Catch ex As OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            acc_dbread1.Close()
+        End Try
     End Sub
 
     Private Sub Button67_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button67.Click
@@ -278,16 +319,24 @@ Partial Public Class Form1
         Dim acc_dbread1 As OleDbConnection
         acc_dbread1 = New OleDbConnection
         acc_dbread1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + TextBox85.Text
-        acc_dbread1.Open()
-        Dim sql8 As String = "select * from Employees"
+        Try
+            acc_dbread1.Open()
+            Dim sql8 As String = "select * from Employees"
 
-        Dim dt1 As New DataTable
+            Dim dt1 As New DataTable
 
-        Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
-        da1.Fill(dt1)
-        ' DataGridView6, the grid that FindItemsAdmin searches, loads the same Employees table as
-        ' DataGridView4 in Button65_Click.
-        DataGridView6.DataSource = dt1
+            Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
+            da1.Fill(dt1)
+            ' DataGridView6, the grid that FindItemsAdmin searches, loads the same Employees table as
+            ' DataGridView4 in Button65_Click.
+            DataGridView6.DataSource = dt1
+        Catch ex As OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            acc_dbread1.Close()
+        End Try
     End Sub
 
     Private Sub Button66_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button66.Click
@@ -296,14 +345,22 @@ Partial Public Class Form1
         Dim acc_dbread1 As OleDbConnection
         acc_dbread1 = New OleDbConnection
         acc_dbread1.ConnectionString = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source=" + TextBox85.Text
-        acc_dbread1.Open()
-        Dim sql8 As String = "select * from Expenses"
+        Try
+            acc_dbread1.Open()
+            Dim sql8 As String = "select * from Expenses"
 
-        Dim dt1 As New DataTable
+            Dim dt1 As New DataTable
 
-        Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
-        da1.Fill(dt1)
-        DataGridView5.DataSource = dt1
+            Dim da1 As New OleDbDataAdapter(sql8, acc_dbread1)
+            da1.Fill(dt1)
+            DataGridView5.DataSource = dt1
+        Catch ex As OleDbException
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "Oledb Error")
+        Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
+        Finally
+            acc_dbread1.Close()
+        End Try
 
     End Sub
 
@@ -312,9 +369,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub Button27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
-        ' RowCount counts every grid row, including the new-row placeholder when the grid allows
-        ' adding rows. The Integer is turned into text by implicit conversion.
-        TextBox34.Text = DataGridView5.RowCount
+        ' The next id of the grid; the Integer is turned into text by implicit conversion.
+        TextBox34.Text = NextId(DataGridView5)
         TextBox29.Clear()
         TextBox33.Clear()
         TextBox32.Clear()
@@ -411,65 +467,67 @@ Partial Public Class Form1
     Private Sub DataGridView7_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView7.CellDoubleClick
         Form7.Show()
         ' The values come from the current row of DataGridView3, not from the grid that was
-        ' double-clicked. That row must exist, because this read sits outside the Try.
+        ' double-clicked. With no such row there is nothing to copy.
+        If DataGridView3.CurrentRow Is Nothing Then Exit Sub
         Dim i As Integer = DataGridView3.CurrentRow.Index
 
-        ' An assignment that throws, such as a DBNull cell going into Text, ends the block
-        ' silently and leaves the remaining Form7 fields unfilled.
+        ' An assignment that throws, such as a date that does not parse, ends the block, which the
+        ' Catch reports, and leaves the remaining Form7 fields unfilled. & "" makes a DBNull cell
+        ' an empty text.
         Try
             ' Column indexes 0 to 19 follow the column order that "select * from Inventory"
             ' returns. Changing the table's columns shifts which field receives which value.
-            Form7.TextBox25.Text = DataGridView3.Item(0, i).Value
-            Form7.TextBox24.Text = DataGridView3.Item(1, i).Value
-            Form7.TextBox23.Text = DataGridView3.Item(2, i).Value
-            Form7.TextBox22.Text = DataGridView3.Item(3, i).Value
-            Form7.TextBox102.Text = DataGridView3.Item(4, i).Value
-            Form7.ComboBox2.Text = DataGridView3.Item(5, i).Value
-            Form7.TextBox21.Text = DataGridView3.Item(6, i).Value
-            Form7.TextBox7.Text = DataGridView3.Item(7, i).Value
-            Form7.TextBox8.Text = DataGridView3.Item(8, i).Value
-            Form7.TextBox9.Text = DataGridView3.Item(9, i).Value
-            Form7.TextBox107.Text = DataGridView3.Item(10, i).Value
-            Form7.TextBox106.Text = DataGridView3.Item(11, i).Value
-            Form7.TextBox101.Text = DataGridView3.Item(12, i).Value
-            Form7.TextBox81.Text = DataGridView3.Item(13, i).Value
-            Form7.DateTimePicker3.Text = DataGridView3.Item(14, i).Value
-            Form7.DateTimePicker1.Text = DataGridView3.Item(15, i).Value
-            Form7.TextBox103.Text = DataGridView3.Item(16, i).Value
-            Form7.TextBox104.Text = DataGridView3.Item(17, i).Value
-            Form7.TextBox105.Text = DataGridView3.Item(18, i).Value
-            Form7.TextBox18.Text = DataGridView3.Item(19, i).Value
-            Form7.PictureBox3.Image = Image.FromFile(Form7.TextBox81.Text)
+            Form7.TextBox25.Text = DataGridView3.Item(0, i).Value & ""
+            Form7.TextBox24.Text = DataGridView3.Item(1, i).Value & ""
+            Form7.TextBox23.Text = DataGridView3.Item(2, i).Value & ""
+            Form7.TextBox22.Text = DataGridView3.Item(3, i).Value & ""
+            Form7.TextBox102.Text = DataGridView3.Item(4, i).Value & ""
+            Form7.ComboBox2.Text = DataGridView3.Item(5, i).Value & ""
+            Form7.TextBox21.Text = DataGridView3.Item(6, i).Value & ""
+            Form7.TextBox7.Text = DataGridView3.Item(7, i).Value & ""
+            Form7.TextBox8.Text = DataGridView3.Item(8, i).Value & ""
+            Form7.TextBox9.Text = DataGridView3.Item(9, i).Value & ""
+            Form7.TextBox107.Text = DataGridView3.Item(10, i).Value & ""
+            Form7.TextBox106.Text = DataGridView3.Item(11, i).Value & ""
+            Form7.TextBox101.Text = DataGridView3.Item(12, i).Value & ""
+            Form7.TextBox81.Text = DataGridView3.Item(13, i).Value & ""
+            Form7.DateTimePicker3.Text = DataGridView3.Item(14, i).Value & ""
+            Form7.DateTimePicker1.Text = DataGridView3.Item(15, i).Value & ""
+            Form7.TextBox103.Text = DataGridView3.Item(16, i).Value & ""
+            Form7.TextBox104.Text = DataGridView3.Item(17, i).Value & ""
+            Form7.TextBox105.Text = DataGridView3.Item(18, i).Value & ""
+            Form7.TextBox18.Text = DataGridView3.Item(19, i).Value & ""
+            Form7.PictureBox3.Image = If(IO.File.Exists(Form7.TextBox81.Text), Image.FromFile(Form7.TextBox81.Text), Nothing)
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 
     Private Sub RibbonButton2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonButton2.Click
         Form8.Show()
-        ' The form is shown before the count is written, so its Load handler runs without this
+        ' The form is shown before the id is written, so its Load handler runs without this
         ' value.
-        Form8.TextBox20.Text = DataGridView1.RowCount
+        Form8.TextBox20.Text = NextId(DataGridView1)
     End Sub
 
     Private Sub RibbonButton10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonButton10.Click
         Form9.Show()
-        Form9.TextBox58.Text = DataGridView2.RowCount
+        Form9.TextBox58.Text = NextId(DataGridView2)
     End Sub
 
     Private Sub RibbonButton14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonButton14.Click
         Form10.Show()
-        Form10.TextBox25.Text = DataGridView3.RowCount
+        Form10.TextBox25.Text = NextId(DataGridView3)
     End Sub
 
     Private Sub RibbonButton18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonButton18.Click
         Form11.Show()
-        Form11.TextBox93.Text = DataGridView4.RowCount
+        Form11.TextBox93.Text = NextId(DataGridView4)
     End Sub
 
     Private Sub RibbonButton22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonButton22.Click
         Form12.Show()
-        Form12.TextBox34.Text = DataGridView5.RowCount
+        Form12.TextBox34.Text = NextId(DataGridView5)
     End Sub
 
     Private Sub RibbonButton26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RibbonButton26.Click
@@ -488,57 +546,58 @@ Partial Public Class Form1
 
     Private Sub DataGridView1_DoubleClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DataGridView1.DoubleClick
 
-        ' A current row must exist for this line, because it sits outside the Try.
+        ' With no current row there is nothing to copy.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim i As Integer = DataGridView1.CurrentRow.Index
         Try
             ' Columns 0 to 18 fill this form's fields in the order returned by "select * from
             ' Customers".
-            TextBox20.Text = DataGridView1.Item(0, i).Value
-            TextBox6.Text = DataGridView1.Item(1, i).Value
-            TextBox95.Text = DataGridView1.Item(2, i).Value
-            TextBox2.Text = DataGridView1.Item(3, i).Value
-            TextBox3.Text = DataGridView1.Item(4, i).Value
-            TextBox4.Text = DataGridView1.Item(5, i).Value
-            TextBox5.Text = DataGridView1.Item(6, i).Value
-            TextBox26.Text = DataGridView1.Item(7, i).Value
-            TextBox99.Text = DataGridView1.Item(8, i).Value
-            TextBox98.Text = DataGridView1.Item(9, i).Value
-            TextBox97.Text = DataGridView1.Item(10, i).Value
-            TextBox96.Text = DataGridView1.Item(11, i).Value
-            TextBox94.Text = DataGridView1.Item(12, i).Value
-            TextBox69.Text = DataGridView1.Item(13, i).Value
-            ComboBox12.Text = DataGridView1.Item(14, i).Value
-            ComboBox11.Text = DataGridView1.Item(15, i).Value
-            TextBox65.Text = DataGridView1.Item(16, i).Value
-            TextBox64.Text = DataGridView1.Item(17, i).Value
-            TextBox62.Text = DataGridView1.Item(18, i).Value
+            TextBox20.Text = DataGridView1.Item(0, i).Value & ""
+            TextBox6.Text = DataGridView1.Item(1, i).Value & ""
+            TextBox95.Text = DataGridView1.Item(2, i).Value & ""
+            TextBox2.Text = DataGridView1.Item(3, i).Value & ""
+            TextBox3.Text = DataGridView1.Item(4, i).Value & ""
+            TextBox4.Text = DataGridView1.Item(5, i).Value & ""
+            TextBox5.Text = DataGridView1.Item(6, i).Value & ""
+            TextBox26.Text = DataGridView1.Item(7, i).Value & ""
+            TextBox99.Text = DataGridView1.Item(8, i).Value & ""
+            TextBox98.Text = DataGridView1.Item(9, i).Value & ""
+            TextBox97.Text = DataGridView1.Item(10, i).Value & ""
+            TextBox96.Text = DataGridView1.Item(11, i).Value & ""
+            TextBox94.Text = DataGridView1.Item(12, i).Value & ""
+            TextBox69.Text = DataGridView1.Item(13, i).Value & ""
+            ComboBox12.Text = DataGridView1.Item(14, i).Value & ""
+            ComboBox11.Text = DataGridView1.Item(15, i).Value & ""
+            TextBox65.Text = DataGridView1.Item(16, i).Value & ""
+            TextBox64.Text = DataGridView1.Item(17, i).Value & ""
+            TextBox62.Text = DataGridView1.Item(18, i).Value & ""
 
             ' Form8 opens only if every assignment above succeeded. A failure at any column skips
             ' the rest of this block, including the Show call.
             Form8.Show()
-            Form8.TextBox20.Text = DataGridView1.Item(0, i).Value
-            Form8.TextBox6.Text = DataGridView1.Item(1, i).Value
-            Form8.TextBox95.Text = DataGridView1.Item(2, i).Value
-            Form8.TextBox2.Text = DataGridView1.Item(3, i).Value
-            Form8.TextBox3.Text = DataGridView1.Item(4, i).Value
-            Form8.TextBox4.Text = DataGridView1.Item(5, i).Value
-            Form8.TextBox5.Text = DataGridView1.Item(6, i).Value
-            Form8.TextBox26.Text = DataGridView1.Item(7, i).Value
-            Form8.TextBox99.Text = DataGridView1.Item(8, i).Value
-            Form8.TextBox98.Text = DataGridView1.Item(9, i).Value
-            Form8.TextBox97.Text = DataGridView1.Item(10, i).Value
-            Form8.TextBox96.Text = DataGridView1.Item(11, i).Value
-            Form8.TextBox94.Text = DataGridView1.Item(12, i).Value
-            Form8.TextBox69.Text = DataGridView1.Item(13, i).Value
-            Form8.ComboBox12.Text = DataGridView1.Item(14, i).Value
-            Form8.ComboBox11.Text = DataGridView1.Item(15, i).Value
-            Form8.TextBox65.Text = DataGridView1.Item(16, i).Value
-            Form8.TextBox64.Text = DataGridView1.Item(17, i).Value
-            Form8.TextBox62.Text = DataGridView1.Item(18, i).Value
+            Form8.TextBox20.Text = DataGridView1.Item(0, i).Value & ""
+            Form8.TextBox6.Text = DataGridView1.Item(1, i).Value & ""
+            Form8.TextBox95.Text = DataGridView1.Item(2, i).Value & ""
+            Form8.TextBox2.Text = DataGridView1.Item(3, i).Value & ""
+            Form8.TextBox3.Text = DataGridView1.Item(4, i).Value & ""
+            Form8.TextBox4.Text = DataGridView1.Item(5, i).Value & ""
+            Form8.TextBox5.Text = DataGridView1.Item(6, i).Value & ""
+            Form8.TextBox26.Text = DataGridView1.Item(7, i).Value & ""
+            Form8.TextBox99.Text = DataGridView1.Item(8, i).Value & ""
+            Form8.TextBox98.Text = DataGridView1.Item(9, i).Value & ""
+            Form8.TextBox97.Text = DataGridView1.Item(10, i).Value & ""
+            Form8.TextBox96.Text = DataGridView1.Item(11, i).Value & ""
+            Form8.TextBox94.Text = DataGridView1.Item(12, i).Value & ""
+            Form8.TextBox69.Text = DataGridView1.Item(13, i).Value & ""
+            Form8.ComboBox12.Text = DataGridView1.Item(14, i).Value & ""
+            Form8.ComboBox11.Text = DataGridView1.Item(15, i).Value & ""
+            Form8.TextBox65.Text = DataGridView1.Item(16, i).Value & ""
+            Form8.TextBox64.Text = DataGridView1.Item(17, i).Value & ""
+            Form8.TextBox62.Text = DataGridView1.Item(18, i).Value & ""
 
 
         Catch ex As Exception
-
+            MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")
         End Try
     End Sub
 

@@ -23,10 +23,17 @@ Public Class Form10
             .FilterIndex = 2
 
             If .ShowDialog() = DialogResult.OK Then
-                ' Image.FromFile keeps the file locked while the image is shown.
-                PictureBox3.Image = Image.FromFile(.FileName)
-                ' The stored path is what PictureBox3_Click opens.
-                TextBox81.Text = choofdlog.FileName
+                ' Image.FromFile keeps the file locked while the image is shown; the picture it
+                ' replaces is disposed, which releases its file.
+                Try
+                    Dim old As Image = PictureBox3.Image
+                    PictureBox3.Image = Image.FromFile(.FileName)
+                    If old IsNot Nothing Then old.Dispose()
+                    ' The stored path is what PictureBox3_Click opens.
+                    TextBox81.Text = choofdlog.FileName
+                Catch ex As Exception
+                    MsgBox("Unable to load the file.")
+                End Try
             End If
         End With
     End Sub
@@ -49,12 +56,16 @@ Public Class Form10
         ' Printer units default to hundredths of an inch, so y = 1000 puts this footer about 10
         ' inches down the page.
         e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.software.example.", font3, Brushes.Black, 100, 1000)
+        font.Dispose()
+        font2.Dispose()
+        font3.Dispose()
     End Sub
 
     Private Sub RibbonButton4_Click(sender As System.Object, e As System.EventArgs) Handles RibbonButton4.Click
-        ' The message does not stop the preview, which still opens below.
+        ' With no item ID the message is shown instead of the preview.
         If TextBox25.Text = "" Then
             MsgBox("Please fill up the Form")
+            Exit Sub
         End If
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
         PrintPreviewDialog1.Icon = Me.Icon
@@ -118,12 +129,18 @@ Public Class Form10
             dlg.Filter = "All Files|*.*|Excel Files (*)|*.xls;*.xlsx"
             If (dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK) Then
 
-                MyBook.SaveAs(dlg.FileName)
-                MsgBox("File Saved Successfully.")
+                ' A file that can't be written is reported, and Excel still quits below.
+                Try
+                    MyBook.SaveAs(dlg.FileName)
+                    MsgBox("File Saved Successfully.")
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
 
             End If
         End Using
-        ' Quit runs whether or not a file was saved, so a cancelled dialog discards the workbook.
+        ' Quit runs whether or not a file was saved, so a cancelled dialog or a failed save
+        ' discards the workbook.
         MySheet = Nothing : MyBook = Nothing
         MyApp.Quit() : MyApp = Nothing
         ' Collecting after the references are dropped lets the COM wrappers be released, so the

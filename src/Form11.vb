@@ -25,9 +25,16 @@ Public Class Form11
             .FilterIndex = 2
         End With
         If Dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            PictureBox4.Image = Image.FromFile(Dialog.FileName)
-            ' The path is kept here so that clicking the picture can reopen the file.
-            TextBox84.Text = Dialog.FileName
+            ' The picture replaced is disposed, which releases its file.
+            Try
+                Dim old As Image = PictureBox4.Image
+                PictureBox4.Image = Image.FromFile(Dialog.FileName)
+                If old IsNot Nothing Then old.Dispose()
+                ' The path is kept here so that clicking the picture can reopen the file.
+                TextBox84.Text = Dialog.FileName
+            Catch ex As Exception
+                MsgBox("Unable to load the file.")
+            End Try
         End If
     End Sub
 
@@ -43,6 +50,7 @@ Public Class Form11
     Private Sub RibbonButton4_Click(sender As Object, e As EventArgs) Handles RibbonButton4.Click
         If TextBox93.Text = "" Then
             Dim dialResult As MsgBoxResult = MsgBox("Please fill up the Form")
+            Exit Sub
         End If
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
         PrintPreviewDialog1.Icon = Icon
@@ -64,6 +72,9 @@ Public Class Form11
         e.Graphics.DrawString(label, regularFont, Brushes.Black, 100, 100)
         e.Graphics.DrawString("Employees", titleFont, Brushes.Black, 100, 30)
         e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.vendor.example.", dateFont, Brushes.Black, 100, 1000)
+        regularFont.Dispose()
+        titleFont.Dispose()
+        dateFont.Dispose()
     End Sub
 
     Private Sub RibbonButton5_Click(sender As Object, e As EventArgs) Handles RibbonButton5.Click
@@ -139,10 +150,15 @@ Public Class Form11
             With Dialog
                 .Filter = "All Files|*.*|Excel Files (*)|*.xls;*.xlsx"
             End With
-            ' On cancel nothing is saved, but Excel is still quit below.
+            ' On cancel nothing is saved, but Excel is still quit below; so too when the file can't
+            ' be written, which is reported.
             If Dialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
-                myWorkBook.SaveAs(Dialog.FileName)
-                MsgBox("File Saved Successfully.")
+                Try
+                    myWorkBook.SaveAs(Dialog.FileName)
+                    MsgBox("File Saved Successfully.")
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         End Using
         ' Dropping the references and forcing a collection lets the runtime release its COM

@@ -24,12 +24,18 @@ Public Class Form12
 
             If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
 
-                ' Image.FromFile keeps the file open while the image is shown. A file that is not
-                ' a readable image throws here.
-                PictureBox6.Image = Image.FromFile(.FileName)
-                ' The click handler on PictureBox6 opens this stored path, so it must stay the
-                ' full file name.
-                TextBox39.Text = FileToOpen.FileName
+                ' Image.FromFile keeps the file open while the image is shown, and the scan it
+                ' replaces is disposed. A file that is not a readable image is reported.
+                Try
+                    Dim old As Image = PictureBox6.Image
+                    PictureBox6.Image = Image.FromFile(.FileName)
+                    If old IsNot Nothing Then old.Dispose()
+                    ' The click handler on PictureBox6 opens this stored path, so it must stay the
+                    ' full file name.
+                    TextBox39.Text = FileToOpen.FileName
+                Catch ex As Exception
+                    MsgBox("Unable to load the file.")
+                End Try
 
             End If
         End With
@@ -39,6 +45,7 @@ Public Class Form12
     Private Sub RibbonButton4_Click(sender As Object, e As EventArgs) Handles RibbonButton4.Click
         If TextBox34.Text = "" Then
             MsgBox("Please fill up the Form")
+            Exit Sub
         End If
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
         PrintPreviewDialog1.Icon = Icon
@@ -76,6 +83,9 @@ Public Class Form12
         e.Graphics.DrawString(printString, myFont, Brushes.Black, 100, 100)
         e.Graphics.DrawString("Expenses - Invoices Received", myFontBold, Brushes.Black, 100, 30)
         e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.erp-vendor.example.", myFontLogo, Brushes.Black, 100, 1000)
+        myFont.Dispose()
+        myFontBold.Dispose()
+        myFontLogo.Dispose()
     End Sub
 
     Private Sub RibbonButton5_Click(sender As Object, e As EventArgs) Handles RibbonButton5.Click
@@ -152,12 +162,17 @@ Public Class Form12
         Using dlg As New SaveFileDialog()
             dlg.Filter = "All Files|*.*|Excel Files (*)|*.xls;*.xlsx"
             If dlg.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                wb.SaveAs(dlg.FileName)
-                MsgBox("File Saved Successfully.")
+                Try
+                    wb.SaveAs(dlg.FileName)
+                    MsgBox("File Saved Successfully.")
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         End Using
         ' References are dropped before Quit and GC.Collect so the COM wrappers can be released
-        ' and Excel can exit. This runs even when the save dialog is cancelled.
+        ' and Excel can exit. This runs even when the save dialog is cancelled or the file can't
+        ' be written.
         ws = Nothing
         wb = Nothing
         app.Quit()

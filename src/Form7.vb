@@ -13,9 +13,16 @@ Public Class Form7
             .FilterIndex = 2 'Sets formats
             If .ShowDialog = Windows.Forms.DialogResult.OK Then 'If user selects OK continue
 
-                ' Image.FromFile keeps the file locked while the image is in use.
-                PictureBox3.Image = Image.FromFile(.FileName) 'Set PictureBox image to the selected file
-                TextBox81.Text = openFile.FileName 'Set TextBox to display the address of the file
+                ' Image.FromFile keeps the file locked while the image is in use; the picture it
+                ' replaces is disposed, which releases its file.
+                Try
+                    Dim old As Image = PictureBox3.Image
+                    PictureBox3.Image = Image.FromFile(.FileName) 'Set PictureBox image to the selected file
+                    If old IsNot Nothing Then old.Dispose()
+                    TextBox81.Text = openFile.FileName 'Set TextBox to display the address of the file
+                Catch ex As Exception
+                    MsgBox("Unable to load the file.") 'Displays error message if the file is not a picture
+                End Try
             End If
         End With
 
@@ -44,6 +51,7 @@ Public Class Form7
     Private Sub RibbonButton6_Click(sender As Object, e As EventArgs) Handles RibbonButton6.Click
         If TextBox25.Text = "" Then
             MsgBox("Please fill up the Form")
+            Exit Sub
         End If
         With PrintPreviewDialog1
             .WindowState = FormWindowState.Maximized
@@ -85,6 +93,9 @@ Public Class Form7
         e.Graphics.DrawString(strOutput, fntNormal, Brushes.Black, 100, 100)
         e.Graphics.DrawString("Inventory - Inventory Item", fntUnderline, Brushes.Black, 100, 10)
         e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.inventory-app.example.", fntBold, Brushes.Black, 100, 1000)
+        fntNormal.Dispose()
+        fntUnderline.Dispose()
+        fntBold.Dispose()
     End Sub
     Private Sub RibbonButton4_Click(sender As Object, e As EventArgs) Handles RibbonButton4.Click
 
@@ -147,9 +158,14 @@ Public Class Form7
         Using sfd As New SaveFileDialog
             sfd.Filter = "All Files|*.*|Excel Files (*)|*.xls;*.xlsx" 'Select file formats
             If sfd.ShowDialog = Windows.Forms.DialogResult.OK Then
-                ' SaveAs writes to the path exactly as chosen in the dialog.
-                xlWB.SaveAs(sfd.FileName)
-                MsgBox("File Saved Successfully.")
+                ' SaveAs writes to the path exactly as chosen in the dialog. A file it can't write
+                ' is reported, and Excel is closed below all the same.
+                Try
+                    xlWB.SaveAs(sfd.FileName)
+                    MsgBox("File Saved Successfully.")
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         End Using
 

@@ -22,6 +22,7 @@ Public Class Form8
     Private Sub RibbonButton4_Click(sender As Object, e As EventArgs) Handles RibbonButton4.Click
         If TextBox20.Text = "" Then
             MsgBox("Please fill up the Form")
+            Exit Sub
         End If
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
         PrintPreviewDialog1.Icon = Me.Icon
@@ -63,6 +64,9 @@ Public Class Form8
         e.Graphics.DrawString(text, printFont, Brushes.Black, 100, 100)
         e.Graphics.DrawString("Customers - Customers Data", printFont2, Brushes.Black, 100, 30)
         e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.product-site.example.", printFont3, Brushes.Black, 100, 1000 / 1)
+        printFont.Dispose()
+        printFont2.Dispose()
+        printFont3.Dispose()
 
     End Sub
 
@@ -125,8 +129,13 @@ Public Class Form8
             SFD.Filter = "All Files|*.*|Excel Files (*)|*.xls;*.xlsx"
             ' On cancel nothing is written, and the workbook is dropped when Excel quits.
             If SFD.ShowDialog = DialogResult.OK Then
-                xlwb.SaveAs(SFD.FileName)
-                MsgBox("File Saved Successfully.")
+                ' A file that can't be written is reported, and Excel still quits below.
+                Try
+                    xlwb.SaveAs(SFD.FileName)
+                    MsgBox("File Saved Successfully.")
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         End Using
         ' References are dropped before Quit and GC.Collect so the runtime wrappers holding

@@ -31,11 +31,18 @@ Public Class Form9
             ' Files".
             .FilterIndex = 2
             If .ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                ' Image.FromFile keeps the file open for as long as the image is in use.
-                PictureBox5.Image = Image.FromFile(.FileName)
-                ' The path kept here is what PictureBox5_Click opens, so it must stay a full file
-                ' path.
-                TextBox61.Text = fd.FileName
+                ' Image.FromFile keeps the file open for as long as the image is in use; the scan
+                ' it replaces is disposed, which releases its file.
+                Try
+                    Dim old As Image = PictureBox5.Image
+                    PictureBox5.Image = Image.FromFile(.FileName)
+                    If old IsNot Nothing Then old.Dispose()
+                    ' The path kept here is what PictureBox5_Click opens, so it must stay a full file
+                    ' path.
+                    TextBox61.Text = fd.FileName
+                Catch ex As Exception
+                    MsgBox("Unable to load the file.")
+                End Try
 
             End If
         End With
@@ -50,6 +57,7 @@ Public Class Form9
     Private Sub RibbonButton4_Click(sender As System.Object, e As System.EventArgs) Handles RibbonButton4.Click
         If TextBox58.Text = "" Then
             MsgBox("Please fill up the Form")
+            Exit Sub
         End If
         PrintPreviewDialog1.WindowState = System.Windows.Forms.FormWindowState.Maximized
         PrintPreviewDialog1.Icon = Me.Icon
@@ -101,6 +109,9 @@ Public Class Form9
         e.Graphics.DrawString(s, printFont, Brushes.Black, 100, 100)
         e.Graphics.DrawString("Income - Invoices issued", printFont2, Brushes.Black, 100, 30)
         e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.vendor.example.", printFont3, Brushes.Black, 100, 1000)
+        printFont.Dispose()
+        printFont2.Dispose()
+        printFont3.Dispose()
     End Sub
 
     Private Sub RibbonButton5_Click(sender As System.Object, e As System.EventArgs) Handles RibbonButton5.Click
@@ -171,8 +182,13 @@ Public Class Form9
             sfd.Filter = "All Files|*.*|Excel Files (*)|*.xls;*.xlsx"
 
             If sfd.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                objBook.SaveAs(sfd.FileName)
-                MsgBox("File Saved Successfully.")
+                ' A file that can't be written is reported, and Excel is still shut down below.
+                Try
+                    objBook.SaveAs(sfd.FileName)
+                    MsgBox("File Saved Successfully.")
+                Catch ex As Exception
+                    MsgBox(ex.Message)
+                End Try
             End If
         End Using
         ' Dropping every reference and then collecting releases the COM objects so the Excel

@@ -40,12 +40,13 @@ Public Class DetailWindowTests
         Return If(p.ExitCode = 0, text, "")
     End Function
 
+    ' With the id empty, the notice is shown instead of the preview.
     <Fact>
     Public Sub PreviewShowsTheNoticeOnlyWhenTheIdIsEmpty()
         Using f As New Form8()
             f.Show()
             Dim seen = Answering(Sub() ClickRibbon(f.Ribbon1, f.RibbonButton4))
-            Assert.Equal({"Please fill up the Form", f.PrintPreviewDialog1.Text}, seen)
+            Assert.Equal({"Please fill up the Form"}, seen)
             f.TextBox20.Text = "17"
             seen = Answering(Sub() ClickRibbon(f.Ribbon1, f.RibbonButton4))
             Assert.Equal({f.PrintPreviewDialog1.Text}, seen)

@@ -121,12 +121,15 @@ Public Class Form1FrameTests
         End Try
     End Sub
 
+    ' Button58 stores the picked file's path in that file's Dbpath; cancelled, it stores nothing.
     <Fact>
-    Public Sub Button58CancelledStoresTheShownPathInDbpath()
+    Public Sub Button58StoresThePickedPathInDbpathAndNothingWhenCancelled()
         Reach(7)
-        Dim seen = Answering(Sub() Find(Of Button)("Button58").PerformClick())
+        Assert.Equal({"Open"}, Answering(Sub() Find(Of Button)("Button58").PerformClick()))
+        Assert.Equal("", UI.Sql(database, "SELECT path1 FROM Dbpath WHERE dbid = '1';"))
+        Dim seen = Answering(Sub() Find(Of Button)("Button58").PerformClick(), database)
         Assert.Equal("Updated Successfully!", seen.Last())
-        Assert.Equal("|DataDirectory|\Database.accdb", UI.Sql(database, "SELECT path1 FROM Dbpath WHERE dbid = '1';"))
+        Assert.Equal(database, UI.Sql(database, "SELECT path1 FROM Dbpath WHERE dbid = '1';"))
     End Sub
 
     <Fact>
