@@ -31,4 +31,19 @@ Public Class ExportTests
         End Using
         Assert.Empty(WindowsApplication5.Excel.Application.Running)
     End Sub
+
+    ' A file that another program holds open can't be written: the export says why and still quits.
+    <Fact>
+    Public Sub ExportToAFileInUseShowsWhyAndStillQuits()
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "export-item.xlsx")
+        Using held As New IO.FileStream(file, IO.FileMode.Create, IO.FileAccess.ReadWrite, IO.FileShare.None)
+            Using f As New WindowsApplication5.Form7
+                f.Show()
+                Dim seen = UI.Answering(Sub() UI.ClickRibbon(f.Ribbon1, f.RibbonButton4), file)
+                Assert.DoesNotContain("File Saved Successfully.", seen)
+                Assert.Contains("Sharing violation on path " & file, seen)
+            End Using
+        End Using
+        Assert.Empty(WindowsApplication5.Excel.Application.Running)
+    End Sub
 End Class

@@ -8,11 +8,14 @@ Friend Module UI
         Dim timer As New Timer With {.Interval = 150}
         AddHandler timer.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                ' The newest modal window first: a message box that a dialog opened is answered first.
+                For Each f As Form In Application.OpenForms.Cast(Of Form)().Reverse().ToList()
                     If Not f.Modal Then Continue For
                     If f.GetType().Name = "MessageBoxForm" Then
+                        ' A question (a save dialog's "overwrite it?") is answered OK.
                         seen.Add(CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)))
-                        f.Close()
+                        Dim buttons = Descendants(f).OfType(Of Button)().ToList()
+                        If buttons.Count < 2 Then f.Close() Else buttons.First(Function(b) b.Text = "OK").PerformClick()
                     ElseIf f.GetType().Name = "DialogForm" Then
                         seen.Add(f.Text)
                         Dim all = Descendants(f)
@@ -20,7 +23,9 @@ Friend Module UI
                             all.OfType(Of Button)().First(Function(b) b.Text = "Cancel").PerformClick()
                         Else
                             all.OfType(Of ComboBox)().First(Function(c) c.Visible AndAlso c.Enabled AndAlso c.DropDownStyle = ComboBoxStyle.DropDown).Text = fileName
-                            all.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save").PerformClick()
+                            ' Clicked after this tick, so that a message box it opens meets the next tick.
+                            Dim ok = all.OfType(Of Button)().First(Function(b) b.Text = "Open" OrElse b.Text = "Save")
+                            f.BeginInvoke(New MethodInvoker(AddressOf ok.PerformClick))
                         End If
                     Else
                         seen.Add(f.Text)
