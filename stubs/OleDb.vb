@@ -123,13 +123,18 @@ Namespace Global.System.Data.OleDb
             Return Connected(Function() Engine.Update(dataTable))
         End Function
 
-        ' A closed connection is opened for the work and closed again; an open one stays open.
+        ' A closed connection is opened for the work and closed again; an open one stays open. The
+        ' select statement is let go after the work, as ACE's is: SQLite keeps the file open while
+        ' a statement of the connection is prepared, even after the connection's Close.
         Private Function Connected(work As Func(Of Integer)) As Integer
             Dim wasClosed As Boolean = connection.State = ConnectionState.Closed
             If wasClosed Then connection.Open()
             Try
                 Return Run(work)
             Finally
+                Dim used As SqliteCommand = Engine.SelectCommand
+                Engine.SelectCommand = CType(used.Clone(), SqliteCommand)
+                used.Dispose()
                 If wasClosed Then connection.Close()
             End Try
         End Function

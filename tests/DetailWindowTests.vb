@@ -67,6 +67,22 @@ Public Class DetailWindowTests
         End Using
     End Sub
 
+    ' A file that is no picture is refused with the notice, and no path is kept.
+    <Fact>
+    Public Sub PictureButtonsRefuseAFileThatIsNoPicture()
+        Dim file = Path.Combine(Path.GetTempPath(), "notes.txt")
+        IO.File.WriteAllText(file, "no picture")
+        For Each c In {(CType(New Form7(), Form), "Button24", "TextBox81"), (New Form9(), "Button33", "TextBox61"),
+                       (New Form10(), "Button24", "TextBox81"), (New Form11(), "Button12", "TextBox84"), (New Form12(), "Button10", "TextBox39")}
+            Using f = c.Item1
+                f.Show()
+                Dim seen = Answering(Sub() CType(f.Controls.Find(c.Item2, True).Single(), Button).PerformClick(), file)
+                Assert.Contains("Unable to load the file.", seen)
+                Assert.Equal("", f.Controls.Find(c.Item3, True).Single().Text)
+            End Using
+        Next
+    End Sub
+
     <Fact>
     Public Sub DemoButtonsShowTheNotice()
         Using f As New Form12()

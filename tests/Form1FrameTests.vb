@@ -98,6 +98,58 @@ Public Class Form1FrameTests
         Assert.Equal(NaviLayoutStyle.Office2003Green, bar.LayoutStyle)
     End Sub
 
+    ' New proposes one past the highest id, not the row count, which here is the id after 1.
+    <Fact>
+    Public Sub NewProposesTheIdPastTheHighest()
+        Reach(1)
+        f.Button59.PerformClick()
+        f.Button50.PerformClick()
+        Assert.Equal("4", f.TextBox20.Text)
+        Reach(3)
+        f.Button63.PerformClick()
+        f.Button55.PerformClick()
+        Assert.Equal("6", f.TextBox25.Text)
+    End Sub
+
+    ' Save new with the database path box empty reports the error, page after page.
+    <Fact>
+    Public Sub SaveNewWithNoDatabasePathReportsTheError()
+        f.TextBox85.Clear()
+        For Each p In {(1, f.Button36), (2, f.Button38), (3, f.Button40), (8, f.Button44)}
+            Reach(p.Item1)
+            Dim seen = Answering(Sub() p.Item2.PerformClick())
+            Assert.NotEmpty(seen)
+            Assert.All(seen, Sub(s) Assert.StartsWith("Could not find file", s))
+        Next
+    End Sub
+
+    ' A double-click on a row with empty cells (those the SQL above leaves out) fills the fields
+    ' and opens the window with them, without the previous employee's photo; on a grid with no
+    ' rows it does nothing.
+    <Fact>
+    Public Sub DoubleClickOnARowWithEmptyCellsOpensItsWindow()
+        Forms.Form11.PictureBox4.Image = New Bitmap(2, 2)
+        For Each p In {(3, f.Button63, f.DataGridView3, "TextBox24", "Desk", CType(Forms.Form10, Form)),
+                       (5, f.Button65, f.DataGridView4, "TextBox92", "Eva", Forms.Form11),
+                       (8, f.Button66, f.DataGridView5, "TextBox29", "Rent", Forms.Form12)}
+            Reach(p.Item1)
+            p.Item2.PerformClick()
+            Raise(p.Item3, "OnDoubleClick", EventArgs.Empty)
+            Assert.True(p.Item6.Visible)
+            Assert.Equal(p.Item5, p.Item6.Controls.Find(p.Item4, True).Single().Text)
+        Next
+        Assert.Equal("", f.TextBox23.Text & f.TextBox75.Text & f.TextBox39.Text)
+        Assert.Null(Forms.Form11.PictureBox4.Image)
+
+        ' DataGridView7 fills Form7 from DataGridView3's current row.
+        Raise(f.DataGridView7, "OnCellDoubleClick", New DataGridViewCellEventArgs(1, 0))
+        Assert.Equal("Desk", Forms.Form7.TextBox24.Text)
+        Assert.Equal("", Forms.Form7.TextBox18.Text)
+
+        f.DataGridView5.DataSource = Nothing
+        Raise(f.DataGridView5, "OnDoubleClick", EventArgs.Empty)
+    End Sub
+
     <Fact>
     Public Sub TasksSavedHoldWhatRemains()
         Dim before = Environment.CurrentDirectory
@@ -116,6 +168,9 @@ Public Class Form1FrameTests
                 Assert.False(r.ReadBoolean())
                 Assert.Equal(r.BaseStream.Length, r.BaseStream.Position)
             End Using
+            ' In a folder where no file can be made, the save says why.
+            Environment.CurrentDirectory = "/proc"
+            Assert.DoesNotContain("Personal Tasks saved", Assert.Single(Answering(Sub() f.Button1.PerformClick())))
         Finally
             Environment.CurrentDirectory = before
         End Try

@@ -19,11 +19,6 @@ Public Class RecordPagesTests
         forms.login.Close()
     End Sub
 
-    ' Raises a control's protected On<Event>, as a click or double-click of the mouse does.
-    Private Shared Sub Raise(c As Control, name As String, e As EventArgs)
-        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
-    End Sub
-
     ' The cells of the grid's row whose first cell is id (Nothing where the database holds none).
     Private Shared Function Cells(g As DataGridView, id As String) As String()
         Dim r = g.Rows.Cast(Of DataGridViewRow)().Single(Function(x) Not x.IsNewRow AndAlso CStr(x.Cells(0).Value) = id)
@@ -73,9 +68,11 @@ Public Class RecordPagesTests
         Assert.Equal(CStr(f.DataGridView3.RowCount), id)
         f.TextBox24.Text = "Drill"
         f.TextBox23.Text = "cordless"
+        f.TextBox81.Text = "drill.bmp"
         Assert.Equal({"Data Saved!"}, UI.Answering(Sub() f.Button40.PerformClick()))
         Dim saved = Cells(f.DataGridView3, id)
         Assert.Equal({"Drill", "cordless", "0", "0"}, saved.Skip(1).Take(4))
+        Assert.Equal("drill.bmp", saved(13))
         Assert.Equal("admin", saved(19))
 
         f.TextBox24.Text = "Hammer"
@@ -128,6 +125,30 @@ Public Class RecordPagesTests
         Delete(f.TextBox34, id, f.Button48)
         Assert.DoesNotContain(id, Ids(f.DataGridView5))
     End Sub
+
+    ' An update of an id that no row has says so, and the updates leave no connection open.
+    <Fact>
+    Public Sub UpdateOfAnUnknownIdSaysSoAndLeavesNoConnectionOpen()
+        ' Connections that earlier work left to the collector are let go first.
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+        Dim before = OpenDatabaseFiles()
+        Reach(5)
+        f.TextBox93.Text = "0"
+        Assert.Equal({"No record has this ID."}, UI.Answering(Sub() f.Button43.PerformClick()))
+        Reach(8)
+        f.TextBox34.Text = "0"
+        Assert.Equal({"No record has this ID."}, UI.Answering(Sub() f.Button45.PerformClick()))
+        Assert.Equal(before, OpenDatabaseFiles())
+    End Sub
+
+    ' How many of this process's open files are the database beside the tests.
+    Private Shared Function OpenDatabaseFiles() As Integer
+        Dim p = Process.Start(New ProcessStartInfo("ls", "-l /proc/" & Process.GetCurrentProcess().Id & "/fd") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim listing = p.StandardOutput.ReadToEnd()
+        p.WaitForExit()
+        Return listing.Split(ChrW(10)).Count(Function(l) l.EndsWith(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Database.accdb")))
+    End Function
 
     <Fact>
     Public Sub InventoryRowIsFoundAndOpensForm10AndForm7()

@@ -62,6 +62,11 @@ Friend Module UI
         End If
     End Sub
 
+    ' Raises a control's protected On<Event>, as a click or double-click of the mouse does.
+    Friend Sub Raise(c As Control, name As String, e As EventArgs)
+        c.GetType().GetMethod(name, BindingFlags.NonPublic Or BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(c, {e})
+    End Sub
+
     Friend Sub Press(c As Control, r As Rectangle)
         Dim e As New MouseEventArgs(MouseButtons.Left, 1, r.X + r.Width \ 2, r.Y + r.Height \ 2, 0)
         For Each name In {"OnMouseDown", "OnMouseUp"}
