@@ -146,8 +146,10 @@ Public Class Form1FrameTests
         Assert.Equal("Desk", Forms.Form7.TextBox24.Text)
         Assert.Equal("", Forms.Form7.TextBox18.Text)
 
-        f.DataGridView5.DataSource = Nothing
-        Raise(f.DataGridView5, "OnDoubleClick", EventArgs.Empty)
+        For Each grid In {f.DataGridView2, f.DataGridView3, f.DataGridView5}
+            grid.DataSource = Nothing
+            Raise(grid, "OnDoubleClick", EventArgs.Empty)
+        Next
     End Sub
 
     <Fact>
