@@ -229,7 +229,7 @@ Partial Public Class Form1
     Private Function NextId(ByVal grid As DataGridView) As Integer
         Dim id As Integer = 0
         For Each r As DataGridViewRow In grid.Rows
-            If Not r.IsNewRow AndAlso Val(r.Cells(0).Value & "") > id Then id = Val(r.Cells(0).Value & "")
+            If Not r.IsNewRow Then id = Math.Max(id, CInt(Val(r.Cells(0).Value & "")))
         Next
         Return id + 1
     End Function
