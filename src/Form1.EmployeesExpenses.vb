@@ -538,7 +538,7 @@ Partial Class Form1
     End Sub
 
     ''' <summary>
-    ''' Copies the double-clicked employee row into this form's fields and into the matching fields
+    ''' Copies the double-clicked invoice row into this form's fields and into the matching fields
     ''' of Form9.
     ''' </summary>
     Private Sub DataGridView2_DoubleClick(sender As Object, e As EventArgs) Handles DataGridView2.DoubleClick
@@ -546,7 +546,7 @@ Partial Class Form1
         ' The row index is taken once, before the Try. All reads below refer to the row that was
         ' current when the double-click fired.
         If DataGridView2.CurrentRow Is Nothing Then Exit Sub
-        Dim No1 As Integer = DataGridView2.CurrentRow.Index
+        Dim row As Integer = DataGridView2.CurrentRow.Index
         ' Each .Value is an Object converted to text on assignment, a database null to an empty
         ' text by & "". A value a field can't take, such as a date that does not parse, throws;
         ' the Catch then stops the copy at that cell and reports it, so later fields keep their
@@ -556,59 +556,59 @@ Partial Class Form1
 
             ' Grid columns are read by fixed index, so this mapping only holds while the grid's
             ' column order matches the field order below. Column 23 is not copied to any control.
-            TextBox58.Text = DataGridView2.Item(0, (No1)).Value & ""
-            TextBox17.Text = DataGridView2.Item(1, (No1)).Value & ""
-            TextBox16.Text = DataGridView2.Item(2, (No1)).Value & ""
-            TextBox15.Text = DataGridView2.Item(3, (No1)).Value & ""
-            TextBox14.Text = DataGridView2.Item(4, (No1)).Value & ""
-            TextBox13.Text = DataGridView2.Item(5, (No1)).Value & ""
-            DateTimePicker2.Text = DataGridView2.Item(6, (No1)).Value & ""
-            DateTimePicker9.Text = DataGridView2.Item(7, (No1)).Value & ""
-            TextBox54.Text = DataGridView2.Item(8, (No1)).Value & ""
-            TextBox53.Text = DataGridView2.Item(9, (No1)).Value & ""
-            TextBox52.Text = DataGridView2.Item(10, (No1)).Value & ""
-            TextBox55.Text = DataGridView2.Item(11, (No1)).Value & ""
-            TextBox11.Text = DataGridView2.Item(12, (No1)).Value & ""
-            TextBox10.Text = DataGridView2.Item(13, (No1)).Value & ""
-            TextBox70.Text = DataGridView2.Item(14, (No1)).Value & ""
-            TextBox59.Text = DataGridView2.Item(15, (No1)).Value & ""
-            TextBox12.Text = DataGridView2.Item(16, (No1)).Value & ""
-            TextBox51.Text = DataGridView2.Item(17, (No1)).Value & ""
-            TextBox50.Text = DataGridView2.Item(18, (No1)).Value & ""
-            TextBox60.Text = DataGridView2.Item(19, (No1)).Value & ""
-            ComboBox10.Text = DataGridView2.Item(20, (No1)).Value & ""
-            TextBox56.Text = DataGridView2.Item(21, (No1)).Value & ""
-            TextBox61.Text = DataGridView2.Item(22, (No1)).Value & ""
+            TextBox58.Text = DataGridView2.Item(0, row).Value & ""
+            TextBox17.Text = DataGridView2.Item(1, row).Value & ""
+            TextBox16.Text = DataGridView2.Item(2, row).Value & ""
+            TextBox15.Text = DataGridView2.Item(3, row).Value & ""
+            TextBox14.Text = DataGridView2.Item(4, row).Value & ""
+            TextBox13.Text = DataGridView2.Item(5, row).Value & ""
+            DateTimePicker2.Text = DataGridView2.Item(6, row).Value & ""
+            DateTimePicker9.Text = DataGridView2.Item(7, row).Value & ""
+            TextBox54.Text = DataGridView2.Item(8, row).Value & ""
+            TextBox53.Text = DataGridView2.Item(9, row).Value & ""
+            TextBox52.Text = DataGridView2.Item(10, row).Value & ""
+            TextBox55.Text = DataGridView2.Item(11, row).Value & ""
+            TextBox11.Text = DataGridView2.Item(12, row).Value & ""
+            TextBox10.Text = DataGridView2.Item(13, row).Value & ""
+            TextBox70.Text = DataGridView2.Item(14, row).Value & ""
+            TextBox59.Text = DataGridView2.Item(15, row).Value & ""
+            TextBox12.Text = DataGridView2.Item(16, row).Value & ""
+            TextBox51.Text = DataGridView2.Item(17, row).Value & ""
+            TextBox50.Text = DataGridView2.Item(18, row).Value & ""
+            TextBox60.Text = DataGridView2.Item(19, row).Value & ""
+            ComboBox10.Text = DataGridView2.Item(20, row).Value & ""
+            TextBox56.Text = DataGridView2.Item(21, row).Value & ""
+            TextBox61.Text = DataGridView2.Item(22, row).Value & ""
 
-            ComboBox3.Text = DataGridView2.Item(24, (No1)).Value & ""
+            ComboBox3.Text = DataGridView2.Item(24, row).Value & ""
             ' Form9 is shown before its fields are filled, so it may appear briefly with its
             ' previous contents. Its controls get the same column-to-field mapping as this form's.
             Form9.Show()
-            Form9.TextBox58.Text = DataGridView2.Item(0, (No1)).Value & ""
-            Form9.TextBox17.Text = DataGridView2.Item(1, (No1)).Value & ""
-            Form9.TextBox16.Text = DataGridView2.Item(2, (No1)).Value & ""
-            Form9.TextBox15.Text = DataGridView2.Item(3, (No1)).Value & ""
-            Form9.TextBox14.Text = DataGridView2.Item(4, (No1)).Value & ""
-            Form9.TextBox13.Text = DataGridView2.Item(5, (No1)).Value & ""
-            Form9.DateTimePicker2.Text = DataGridView2.Item(6, (No1)).Value & ""
-            Form9.DateTimePicker9.Text = DataGridView2.Item(7, (No1)).Value & ""
-            Form9.TextBox54.Text = DataGridView2.Item(8, (No1)).Value & ""
-            Form9.TextBox53.Text = DataGridView2.Item(9, (No1)).Value & ""
-            Form9.TextBox52.Text = DataGridView2.Item(10, (No1)).Value & ""
-            Form9.TextBox55.Text = DataGridView2.Item(11, (No1)).Value & ""
-            Form9.TextBox11.Text = DataGridView2.Item(12, (No1)).Value & ""
-            Form9.TextBox10.Text = DataGridView2.Item(13, (No1)).Value & ""
-            Form9.TextBox70.Text = DataGridView2.Item(14, (No1)).Value & ""
-            Form9.TextBox59.Text = DataGridView2.Item(15, (No1)).Value & ""
-            Form9.TextBox12.Text = DataGridView2.Item(16, (No1)).Value & ""
-            Form9.TextBox51.Text = DataGridView2.Item(17, (No1)).Value & ""
-            Form9.TextBox50.Text = DataGridView2.Item(18, (No1)).Value & ""
-            Form9.TextBox60.Text = DataGridView2.Item(19, (No1)).Value & ""
-            Form9.ComboBox10.Text = DataGridView2.Item(20, (No1)).Value & ""
-            Form9.TextBox56.Text = DataGridView2.Item(21, (No1)).Value & ""
-            Form9.TextBox61.Text = DataGridView2.Item(22, (No1)).Value & ""
+            Form9.TextBox58.Text = DataGridView2.Item(0, row).Value & ""
+            Form9.TextBox17.Text = DataGridView2.Item(1, row).Value & ""
+            Form9.TextBox16.Text = DataGridView2.Item(2, row).Value & ""
+            Form9.TextBox15.Text = DataGridView2.Item(3, row).Value & ""
+            Form9.TextBox14.Text = DataGridView2.Item(4, row).Value & ""
+            Form9.TextBox13.Text = DataGridView2.Item(5, row).Value & ""
+            Form9.DateTimePicker2.Text = DataGridView2.Item(6, row).Value & ""
+            Form9.DateTimePicker9.Text = DataGridView2.Item(7, row).Value & ""
+            Form9.TextBox54.Text = DataGridView2.Item(8, row).Value & ""
+            Form9.TextBox53.Text = DataGridView2.Item(9, row).Value & ""
+            Form9.TextBox52.Text = DataGridView2.Item(10, row).Value & ""
+            Form9.TextBox55.Text = DataGridView2.Item(11, row).Value & ""
+            Form9.TextBox11.Text = DataGridView2.Item(12, row).Value & ""
+            Form9.TextBox10.Text = DataGridView2.Item(13, row).Value & ""
+            Form9.TextBox70.Text = DataGridView2.Item(14, row).Value & ""
+            Form9.TextBox59.Text = DataGridView2.Item(15, row).Value & ""
+            Form9.TextBox12.Text = DataGridView2.Item(16, row).Value & ""
+            Form9.TextBox51.Text = DataGridView2.Item(17, row).Value & ""
+            Form9.TextBox50.Text = DataGridView2.Item(18, row).Value & ""
+            Form9.TextBox60.Text = DataGridView2.Item(19, row).Value & ""
+            Form9.ComboBox10.Text = DataGridView2.Item(20, row).Value & ""
+            Form9.TextBox56.Text = DataGridView2.Item(21, row).Value & ""
+            Form9.TextBox61.Text = DataGridView2.Item(22, row).Value & ""
 
-            Form9.ComboBox3.Text = DataGridView2.Item(24, (No1)).Value & ""
+            Form9.ComboBox3.Text = DataGridView2.Item(24, row).Value & ""
 
         Catch ex As Exception
             MsgBox(ex.Message, MsgBoxStyle.Critical, "General Error")

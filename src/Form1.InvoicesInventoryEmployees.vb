@@ -38,11 +38,11 @@ Partial Public Class Form1
             If TextBox65.Text = "" Then TextBox65.Text = "a"
             If TextBox64.Text = "" Then TextBox64.Text = "a"
             If TextBox62.Text = "" Then TextBox62.Text = "a"
-            Dim DtariSql As String = "UPDATE Invoices SET invoicenumber = @invoicenumber, billtoparty = @billtoparty, billtopartyaddress = @billtopartyaddress, billtopartycity = @billtopartycity, billtopartycountry = @billtopartycountry, dateinvoices = @dateinvoices, duedate = @duedate, shiptoparty = @shiptoparty, shiptopartyaddress = @shiptopartyaddress, shiptopartycity = @shiptopartycity, shiptopartycountry = @shiptopartycountry, nameoftheproduct = @nameoftheproduct, description = @description, createdby = @createdby, ponumber = @ponumber, quantity = @quantity, unitammount = @unitammount,  taxpercentage = @taxpercentage, totalammount = @totalammount, alreadypaid = @alreadypaid, additionalinfo = @additionalinfo, addscan = @addscan, status = @status where  customerid = @customerid"
+            Dim strsql As String = "UPDATE Invoices SET invoicenumber = @invoicenumber, billtoparty = @billtoparty, billtopartyaddress = @billtopartyaddress, billtopartycity = @billtopartycity, billtopartycountry = @billtopartycountry, dateinvoices = @dateinvoices, duedate = @duedate, shiptoparty = @shiptoparty, shiptopartyaddress = @shiptopartyaddress, shiptopartycity = @shiptopartycity, shiptopartycountry = @shiptopartycountry, nameoftheproduct = @nameoftheproduct, description = @description, createdby = @createdby, ponumber = @ponumber, quantity = @quantity, unitammount = @unitammount,  taxpercentage = @taxpercentage, totalammount = @totalammount, alreadypaid = @alreadypaid, additionalinfo = @additionalinfo, addscan = @addscan, status = @status where  customerid = @customerid"
             ' OleDb ignores parameter names and binds by position. The AddWithValue calls must stay in
             ' the same order as the @ placeholders in the SQL; @customerid is last in both, matching
             ' the WHERE clause.
-            Dim objcommand As OleDbCommand = New OleDbCommand(DtariSql, objcon2)
+            Dim objcommand As OleDbCommand = New OleDbCommand(strsql, objcon2)
             ' Every value is added as a String, so Access has to convert the text to each column's
             ' type when it writes it.
             objcommand.Parameters.AddWithValue("@invoicenumber", TextBox17.Text)
@@ -102,17 +102,16 @@ Partial Public Class Form1
         Dim connection As OleDbConnection = New OleDbConnection()
 
         Try
-            Dim sDtariSql As String
-            Dim part1, part2, DtariName As String
+            Dim providerstring, filepath, filestring As String
 
-            part1 = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source ="
-            part2 = TextBox85.Text
+            providerstring = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source ="
+            filepath = TextBox85.Text
 
-            DtariName = part1 & part2
-            connection.ConnectionString = DtariName
+            filestring = providerstring & filepath
+            connection.ConnectionString = filestring
             connection.Open()
 
-            Dim part3 As String
+            Dim strsql As String
             Dim itemid As String = TextBox25.Text
             ' Assigning 0 to a String stores "0", so a blank field is saved as the text "0". This
             ' differs from the "a" the update handlers use. itemid is not defaulted and is
@@ -141,8 +140,8 @@ Partial Public Class Form1
             ' Because binding is by position, spelling differences between these placeholders and
             ' the names passed below, such as "@itemid " or "@Margin", have no effect. Only the
             ' order of the Add calls matters, and it must follow the column list here.
-            part3 = "INSERT INTO Inventory  ([itemid], [nameinventory], [internaldescription], [code], [manufacturer], [category], [purchaseunitprice], [margin], [sellingprice], [profitmargin], [tax], [currency1], [quantity], [picture], [datemodified], [endofwarranty], [countryoforigin], [warehouse], [location], [submitedby]) values (@itemid,@nameinventory,@internaldescription,@code,@manufacturer,@category,@purchaseunitprice,@margin,@sellingprice,@profitmargin, @tax,@currency1,@quantity,@picture,@datemodified,@endofwarranty,@countryoforigin,@warehouse,@location,@submitedby)"
-            Dim command As OleDbCommand = New OleDbCommand(part3, connection)
+            strsql = "INSERT INTO Inventory  ([itemid], [nameinventory], [internaldescription], [code], [manufacturer], [category], [purchaseunitprice], [margin], [sellingprice], [profitmargin], [tax], [currency1], [quantity], [picture], [datemodified], [endofwarranty], [countryoforigin], [warehouse], [location], [submitedby]) values (@itemid,@nameinventory,@internaldescription,@code,@manufacturer,@category,@purchaseunitprice,@margin,@sellingprice,@profitmargin, @tax,@currency1,@quantity,@picture,@datemodified,@endofwarranty,@countryoforigin,@warehouse,@location,@submitedby)"
+            Dim command As OleDbCommand = New OleDbCommand(strsql, connection)
             command.Parameters.AddWithValue("@itemid ", itemid)
             command.Parameters.AddWithValue("@nameinventory", nameinventory)
             command.Parameters.AddWithValue("@internaldescription", internaldescription)
@@ -231,11 +230,11 @@ Partial Public Class Form1
 
 
 
-            Dim DtariSql As String = "UPDATE Inventory SET nameinventory = @nameinventory, internaldescription = @internaldescription, code = @code, manufacturer = @manufacturer, category = @category, purchaseunitprice = @purchaseunitprice, Margin = @Margin, sellingprice = @sellingprice, profitmargin = @profitmargin, tax = @tax, currency1 = @currency1,quantity = @quantity, picture = @picture, datemodified = @datemodified, endofwarranty = @endofwarranty, countryoforigin = @countryoforigin,  warehouse = @warehouse, location = @location, submitedby = @submitedby  where itemid = @itemid"
+            Dim strsql As String = "UPDATE Inventory SET nameinventory = @nameinventory, internaldescription = @internaldescription, code = @code, manufacturer = @manufacturer, category = @category, purchaseunitprice = @purchaseunitprice, Margin = @Margin, sellingprice = @sellingprice, profitmargin = @profitmargin, tax = @tax, currency1 = @currency1,quantity = @quantity, picture = @picture, datemodified = @datemodified, endofwarranty = @endofwarranty, countryoforigin = @countryoforigin,  warehouse = @warehouse, location = @location, submitedby = @submitedby  where itemid = @itemid"
 
             ' Parameters bind by position, so this order has to match the placeholders in the UPDATE
             ' text, with @itemid added last for the WHERE clause.
-            Dim objcommand As OleDbCommand = New OleDbCommand(DtariSql, objcon2)
+            Dim objcommand As OleDbCommand = New OleDbCommand(strsql, objcon2)
             objcommand.Parameters.AddWithValue("@nameinventory", TextBox24.Text)
             objcommand.Parameters.AddWithValue("@internaldescription", TextBox23.Text)
             objcommand.Parameters.AddWithValue("@code", TextBox22.Text)
@@ -288,17 +287,16 @@ Partial Public Class Form1
         Dim connection As OleDbConnection = New OleDbConnection()
 
         Try
-            Dim sDtariSql As String
-            Dim part1, part2, DtariName As String
+            Dim providerstring, filepath, filestring As String
 
-            part1 = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source ="
-            part2 = TextBox85.Text
+            providerstring = "Provider=Microsoft.ACE.OLEDB.12.0;Data Source ="
+            filepath = TextBox85.Text
 
-            DtariName = part1 & part2
-            connection.ConnectionString = DtariName
+            filestring = providerstring & filepath
+            connection.ConnectionString = filestring
             connection.Open()
 
-            Dim part3 As String
+            Dim strsql As String
             Dim employeeid As String = TextBox93.Text
             ' A blank field is stored as the text "0" because 0 is converted to a String here.
             ' employeeid is not defaulted and goes in as typed.
@@ -329,8 +327,8 @@ Partial Public Class Form1
             Dim picture As String = TextBox84.Text : If picture = "" Then picture = 0
 
 
-            part3 = "INSERT INTO Employees  ([employeeid], [firstname], [middlename], [surname], [jobposition], [email], [country], [personalnumber], [businessnumber], [contractsince], [isactive], [contractofindefiniteduration], [endofcontract], [bruttoincome], [costpermonth], [managersname], [location], [department], [fulltimeparttime], [maritalstatus], [sex], [bankaccountnumber], [socialsecuritynumber], [pernamentaddress], [correspondenceaddress], [picture]) values (@employeeid,@firstname,@middlename,@surname,@jobposition,@email,@country,@personalnumber,@businessnumber,@contractsince, @isactive,@contractofindefiniteduration,@endofcontract,@bruttoincome,@costpermonth,@managersname,@location,@department,@fulltimeparttime,@maritalstatus,@sex,@bankaccountnumber,@socialsecuritynumber,@pernamentaddress,@correspondenceaddress,@picture)"
-            Dim command As OleDbCommand = New OleDbCommand(part3, connection)
+            strsql = "INSERT INTO Employees  ([employeeid], [firstname], [middlename], [surname], [jobposition], [email], [country], [personalnumber], [businessnumber], [contractsince], [isactive], [contractofindefiniteduration], [endofcontract], [bruttoincome], [costpermonth], [managersname], [location], [department], [fulltimeparttime], [maritalstatus], [sex], [bankaccountnumber], [socialsecuritynumber], [pernamentaddress], [correspondenceaddress], [picture]) values (@employeeid,@firstname,@middlename,@surname,@jobposition,@email,@country,@personalnumber,@businessnumber,@contractsince, @isactive,@contractofindefiniteduration,@endofcontract,@bruttoincome,@costpermonth,@managersname,@location,@department,@fulltimeparttime,@maritalstatus,@sex,@bankaccountnumber,@socialsecuritynumber,@pernamentaddress,@correspondenceaddress,@picture)"
+            Dim command As OleDbCommand = New OleDbCommand(strsql, connection)
             ' The 26 parameters bind by position and must follow the column order of the INSERT
             ' above.
             command.Parameters.AddWithValue("@employeeid", employeeid)

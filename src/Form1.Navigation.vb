@@ -384,8 +384,6 @@ Partial Public Class Form1
 
 
         Dim da As SqlDataAdapter
-        Dim dt As New DataTable
-        Dim bs As New BindingSource
 
 
         CustomersBindingSource.EndEdit()
@@ -415,8 +413,6 @@ Partial Public Class Form1
 
 
         Dim da As SqlDataAdapter
-        Dim dt As New DataTable
-        Dim bs As New BindingSource
 
 
         CustomersBindingSource.EndEdit()
@@ -463,8 +459,6 @@ Partial Public Class Form1
 
 
         Dim da As SqlDataAdapter
-        Dim dt As New DataTable
-        Dim bs As New BindingSource
 
 
         InventoryBindingSource.EndEdit()
@@ -494,8 +488,6 @@ Partial Public Class Form1
 
 
         Dim da As SqlDataAdapter
-        Dim dt As New DataTable
-        Dim bs As New BindingSource
 
 
         InventoryBindingSource.EndEdit()
@@ -525,8 +517,6 @@ Partial Public Class Form1
 
 
         Dim da As SqlDataAdapter
-        Dim dt As New DataTable
-        Dim bs As New BindingSource
 
 
         InventoryBindingSource.EndEdit()
@@ -785,7 +775,7 @@ Partial Public Class Form1
         For i = 0 To CheckedListBox1.CheckedItems.Count - 1
             ' The item number is IndexOf + 1, a one-based position. IndexOf finds the first equal
             ' item, so two items with the same text both report the first one's number.
-            myList.Add(sCheckedItems & "Item " & (CheckedListBox1.Items.IndexOf(CheckedListBox1.CheckedItems(i)) + 1).ToString() & " = " & CheckedListBox1.GetItemText(CheckedListBox1.CheckedItems(i)).ToString())
+            myList.Add(sCheckedItems & "Item " & (CheckedListBox1.Items.IndexOf(CheckedListBox1.CheckedItems(i)) + 1).ToString() & " = " & CheckedListBox1.GetItemText(CheckedListBox1.CheckedItems(i)))
         Next i
 
         ' FileMode.Create creates the file or truncates an existing one, so each save replaces the
@@ -909,7 +899,7 @@ Partial Public Class Form1
                     PictureBox1.Image = Image.FromFile(path)
                     If old IsNot Nothing Then old.Dispose()
 
-                    TextBox57.Text = (openFileDialog1.FileName)
+                    TextBox57.Text = openFileDialog1.FileName
 
                 End If
             Catch Ex As Exception
@@ -950,7 +940,7 @@ Partial Public Class Form1
                 Try
                     PictureBox5.Image = Image.FromFile(.FileName)
                     ' TextBox61 keeps the path so that Button5 can reload the same picture.
-                    TextBox61.Text = (openFileDialog1.FileName)
+                    TextBox61.Text = openFileDialog1.FileName
                 Catch Ex As Exception
                     MessageBox.Show("Cannot read file from disk. Original error: " & Ex.Message)
                 End Try

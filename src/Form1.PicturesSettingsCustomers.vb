@@ -136,15 +136,12 @@ Partial Public Class Form1
             MsgBox("Error occured")
 
         End Try
-        Dim scmd As SqlClient.SqlCommand
         Dim sdap As SqlClient.SqlDataAdapter
-        Dim sdataset As DataTable = New DataTable
-        Dim bs As BindingSource = New BindingSource
 
         ' This commits any pending edit on the Inventory binding.
         Me.InventoryBindingSource.EndEdit()
 
-        Dim komandoqw As New SqlCommandBuilder(sdap)
+        Dim Cb As New SqlCommandBuilder(sdap)
         Try
 
             sdap.Update(Me.DatabaseDataSet5.Employees)
