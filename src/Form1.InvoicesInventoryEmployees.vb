@@ -58,9 +58,9 @@ Partial Public Class Form1
             objcommand.Parameters.AddWithValue("@shiptopartycountry", TextBox55.Text)
             objcommand.Parameters.AddWithValue("@nameoftheproduct", TextBox11.Text)
             objcommand.Parameters.AddWithValue("@description", TextBox10.Text)
-            ' createdby always comes from login.cc and not from the form, so every update overwrites
+            ' createdby always comes from login.username and not from the form, so every update overwrites
             ' it.
-            objcommand.Parameters.AddWithValue("@createdby", login.cc)
+            objcommand.Parameters.AddWithValue("@createdby", login.username)
             objcommand.Parameters.AddWithValue("@ponumber", TextBox59.Text)
             objcommand.Parameters.AddWithValue("@quantity", TextBox12.Text)
             objcommand.Parameters.AddWithValue("@unitammount", TextBox51.Text)
@@ -135,7 +135,7 @@ Partial Public Class Form1
             Dim warehouse As String = TextBox104.Text : If warehouse = "" Then warehouse = 0
             Dim location As String = TextBox105.Text : If location = "" Then location = 0
 
-            Dim submitedby As String = login.cc : If submitedby = "" Then submitedby = 0
+            Dim submitedby As String = login.username : If submitedby = "" Then submitedby = 0
 
             ' Because binding is by position, spelling differences between these placeholders and
             ' the names passed below, such as "@itemid " or "@Margin", have no effect. Only the
@@ -253,8 +253,8 @@ Partial Public Class Form1
             objcommand.Parameters.AddWithValue("@countryoforigin", TextBox103.Text)
             objcommand.Parameters.AddWithValue("@warehouse", TextBox104.Text)
             objcommand.Parameters.AddWithValue("@location", TextBox105.Text)
-            ' submitedby always comes from login.cc, so each update overwrites the stored value.
-            objcommand.Parameters.AddWithValue("@submitedby", login.cc)
+            ' submitedby always comes from login.username, so each update overwrites the stored value.
+            objcommand.Parameters.AddWithValue("@submitedby", login.username)
             objcommand.Parameters.AddWithValue("@itemid", TextBox25.Text)
             ' If no row has this itemid, nothing is updated and the user is told so.
             If objcommand.ExecuteNonQuery() = 0 Then

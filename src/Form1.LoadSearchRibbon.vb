@@ -464,7 +464,7 @@ Partial Public Class Form1
         tabControl1.SelectedIndex = 9
     End Sub
 
-    Private Sub DataGridView7_CellContentClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView7.CellDoubleClick
+    Private Sub DataGridView7_CellDoubleClick(ByVal sender As Object, ByVal e As DataGridViewCellEventArgs) Handles DataGridView7.CellDoubleClick
         Form7.Show()
         ' The values come from the current row of DataGridView3, not from the grid that was
         ' double-clicked. With no such row there is nothing to copy.

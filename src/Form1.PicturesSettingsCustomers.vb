@@ -550,8 +550,8 @@ Partial Public Class Form1
             If description = "" Then
                 description = 0
             End If
-            ' createdby comes from login.cc, not from a box on this form.
-            createdby = login.cc
+            ' createdby comes from login.username, not from a box on this form.
+            createdby = login.username
             If createdby = "" Then
                 createdby = 0
             End If

@@ -49,7 +49,7 @@ Public Class Form11
 
     Private Sub RibbonButton4_Click(sender As Object, e As EventArgs) Handles RibbonButton4.Click
         If TextBox93.Text = "" Then
-            Dim dialResult As MsgBoxResult = MsgBox("Please fill up the Form")
+            MsgBox("Please fill up the Form")
             Exit Sub
         End If
         PrintPreviewDialog1.WindowState = FormWindowState.Maximized
@@ -63,7 +63,7 @@ Public Class Form11
     Private Sub PrintDocument1_PrintPage(ByVal sender As System.Object, ByVal e As System.Drawing.Printing.PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim regularFont As New Font("Segoe UI", 14, FontStyle.Regular)
         Dim titleFont As New Font("Segoe UI", 16, FontStyle.Bold)
-        Dim dateFont As New Font("Segoe UI", 11, FontStyle.Regular)
+        Dim footerFont As New Font("Segoe UI", 11, FontStyle.Regular)
 
         Dim label As String
         label = "Employee ID: " & TextBox93.Text & vbNewLine & "First name: " & TextBox92.Text & vbNewLine & "Middle name: " & TextBox91.Text & vbNewLine & "Surname: " & TextBox90.Text & vbNewLine & "Job Position: " & TextBox110.Text & vbNewLine & "Email: " & TextBox109.Text & vbNewLine & "Country: " & TextBox108.Text & vbNewLine & "Personal Telephone number: " & TextBox83.Text & vbNewLine & "Business Telephone number: " & TextBox82.Text & vbNewLine & "Contract since: " & DateTimePicker11.Text & vbNewLine & "Is Active: " & ComboBox4.Text & vbNewLine & "Contract of Indefinite Duration: " & ComboBox5.Text & vbNewLine & "End of Contract: " & DateTimePicker12.Text & vbNewLine & "Brutto Income:  " & TextBox86.Text & vbNewLine & "Cost per Month: " & TextBox78.Text & vbNewLine & "Manager's name: " & TextBox73.Text & vbNewLine & "Location: " & TextBox77.Text & vbNewLine & "Department: " & TextBox72.Text & vbNewLine & "Full Time/Part Time: " & ComboBox8.Text & vbNewLine & "Marital Status: " & ComboBox6.Text & vbNewLine & "Gender: " & ComboBox7.Text & vbNewLine & "Bank account number: " & TextBox71.Text & vbNewLine & "Social Security Number: " & TextBox74.Text & vbNewLine & "Pernament Address: " & TextBox76.Text & vbNewLine & "Correspondence Address: " & TextBox75.Text & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine & vbNewLine
@@ -71,10 +71,10 @@ Public Class Form11
         ' ten inches down, below the 25-line block.
         e.Graphics.DrawString(label, regularFont, Brushes.Black, 100, 100)
         e.Graphics.DrawString("Employees", titleFont, Brushes.Black, 100, 30)
-        e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.vendor.example.", dateFont, Brushes.Black, 100, 1000)
+        e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.vendor.example.", footerFont, Brushes.Black, 100, 1000)
         regularFont.Dispose()
         titleFont.Dispose()
-        dateFont.Dispose()
+        footerFont.Dispose()
     End Sub
 
     Private Sub RibbonButton5_Click(sender As Object, e As EventArgs) Handles RibbonButton5.Click

@@ -156,7 +156,7 @@ Public Class Form12
         ws.Range("A19").Value = "Regular/Ad Hoc expense: "
         ws.Range("B19").Value = ComboBox9.Text
 
-        ws.Range("A22").Font.Size = ("10")
+        ws.Range("A22").Font.Size = "10"
         ws.Range("A22").Value = "Exported from CYLATRA Information System Software. http://www.erp-vendor.example."
 
         Using dlg As New SaveFileDialog()

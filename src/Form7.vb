@@ -64,8 +64,8 @@ Public Class Form7
     ''' </summary>
     Private Sub PrintDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles PrintDocument1.PrintPage
         Dim fntNormal As Font = New Font("Segoe UI", 14, FontStyle.Regular)
-        Dim fntUnderline As Font = New Font("Segoe UI", 16, FontStyle.Bold)
-        Dim fntBold As Font = New Font("Segoe UI", 11, FontStyle.Regular)
+        Dim fntTitle As Font = New Font("Segoe UI", 16, FontStyle.Bold)
+        Dim fntFooter As Font = New Font("Segoe UI", 11, FontStyle.Regular)
         Dim strOutput As String = ("Item ID: " & TextBox25.Text & vbCrLf & _
         "Name: " & TextBox24.Text & vbCrLf & _
         "Internal description: " & TextBox23.Text & vbCrLf & _
@@ -91,11 +91,11 @@ Public Class Form7
         ' top-left. The title at y=10 sits 0.1 inch down, and the footer at y=1000 sits 10 inches
         ' down.
         e.Graphics.DrawString(strOutput, fntNormal, Brushes.Black, 100, 100)
-        e.Graphics.DrawString("Inventory - Inventory Item", fntUnderline, Brushes.Black, 100, 10)
-        e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.inventory-app.example.", fntBold, Brushes.Black, 100, 1000)
+        e.Graphics.DrawString("Inventory - Inventory Item", fntTitle, Brushes.Black, 100, 10)
+        e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.inventory-app.example.", fntFooter, Brushes.Black, 100, 1000)
         fntNormal.Dispose()
-        fntUnderline.Dispose()
-        fntBold.Dispose()
+        fntTitle.Dispose()
+        fntFooter.Dispose()
     End Sub
     Private Sub RibbonButton4_Click(sender As Object, e As EventArgs) Handles RibbonButton4.Click
 

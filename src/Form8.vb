@@ -2,7 +2,7 @@ Public Class Form8
     ''' <summary>
     ''' DropDownStyle keeps its default, so users can still type values other than these.
     ''' </summary>
-    Private Sub Form12_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub Form8_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ComboBox11.Items.Add("Married")
         ComboBox11.Items.Add("Single")
         ComboBox12.Items.Add("Male")
@@ -63,7 +63,7 @@ Public Class Form8
         ' the footer drawn at 1000.
         e.Graphics.DrawString(text, printFont, Brushes.Black, 100, 100)
         e.Graphics.DrawString("Customers - Customers Data", printFont2, Brushes.Black, 100, 30)
-        e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.product-site.example.", printFont3, Brushes.Black, 100, 1000 / 1)
+        e.Graphics.DrawString("Printed from CYLATRA Information System Software. http://www.product-site.example.", printFont3, Brushes.Black, 100, 1000)
         printFont.Dispose()
         printFont2.Dispose()
         printFont3.Dispose()

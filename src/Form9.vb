@@ -7,7 +7,7 @@ Public Class Form9
     ''' Fills the two status lists once per form instance. Loading the form again on the same
     ''' instance would add the entries a second time.
     ''' </summary>
-    Private Sub Form12_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
+    Private Sub Form9_Load(sender As System.Object, e As System.EventArgs) Handles Me.Load
         ComboBox10.Items.Add("YES")
         ComboBox10.Items.Add("NO")
         ComboBox3.Items.Add("Sent")

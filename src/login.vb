@@ -1,7 +1,7 @@
 Public Class login
 
     ' The user name of the login, read by Form1 as the creator of the records it saves.
-    Public cc As String
+    Public username As String
 
     Private Sub btnLogin_Click(sender As Object, e As EventArgs) Handles btnLogin.Click
         Using con As New OleDb.OleDbConnection(My.Settings.DatabaseConnectionString)
@@ -10,7 +10,7 @@ Public Class login
             cmd.Parameters.AddWithValue("@password", txtPassword.Text)
             con.Open()
             If CInt(cmd.ExecuteScalar()) > 0 Then
-                cc = txtUsername.Text
+                username = txtUsername.Text
                 ' This window stays, hidden, for main, Form1 and Form10 to read; closing main closes it.
                 Me.Hide()
                 main.Show()

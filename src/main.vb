@@ -11,7 +11,7 @@ Public Class main
         Next
     End Sub
 
-    Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub main_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Label2.Text = login.txtUsername.Text
     End Sub
 

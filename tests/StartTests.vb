@@ -35,7 +35,7 @@ Public Class StartTests
     Public Sub StartingAccountOpensMainWithItsName()
         Assert.Empty(LogIn("admin", "admin"))
         Assert.False(Forms.login.Visible)
-        Assert.Equal("admin", Forms.login.cc)
+        Assert.Equal("admin", Forms.login.username)
         Assert.True(Forms.main.Visible)
         Assert.Equal("Logged in as:", Forms.main.Label1.Text)
         Assert.Equal("admin", Forms.main.Label2.Text)
