@@ -1,4 +1,4 @@
-' D3: a detail window's "Export to Excel" (Form8's RibbonButton5).
+' A detail window's "Export to Excel" (Form8's RibbonButton5).
 Public Class ExportTests
 
     <Fact>

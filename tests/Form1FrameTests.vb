@@ -1,4 +1,4 @@
-' Form1's frame (issue 7), through Form1 as main's Sklad opens it: the ways to its pages, the
+' Form1's frame, through Form1 as main's Sklad opens it: the ways to its pages, the
 ' main page's personal tasks, the settings and admin zone pages, and its Load.
 Public Class Form1FrameTests
     Implements IDisposable

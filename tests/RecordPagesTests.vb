@@ -1,4 +1,4 @@
-' Form1's Inventory, Employees and Expenses pages (issue 9), worked through their own buttons on the
+' Form1's Inventory, Employees and Expenses pages, worked through their own buttons on the
 ' database beside the tests. Each test deletes the rows it adds.
 Public Class RecordPagesTests
     Implements IDisposable

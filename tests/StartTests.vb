@@ -1,4 +1,4 @@
-' The start (issue 6): the login window, main and the lists main's menu opens.
+' The start: the login window, main and the lists main's menu opens.
 Public Class StartTests
     Implements IDisposable
 

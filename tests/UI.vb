@@ -1,5 +1,6 @@
 ' Test helper: runs a click that opens modal windows (message boxes, file dialogs, print
-' previews) and answers each as it appears, as ../shared/MONO.md tells.
+' previews) and answers each as it appears: a Windows Forms timer started before the click still
+' ticks inside the modal loop.
 Friend Module UI
 
     ' The texts of the message boxes and the titles of the other modal windows seen.
